@@ -1,0 +1,74 @@
+Partial Class A10系統15統計圖_1_長條Form
+    Inherits Vic.frm最底層
+
+    Friend WithEvents vvLabelG09 As System.Windows.Forms.Label
+    Friend WithEvents Panel16 As System.Windows.Forms.Panel
+    Friend WithEvents vvLabelG08 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額00 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額13 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額12 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額11 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額10 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額09 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額08 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額07 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額06 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額05 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額04 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額03 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額02 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel金額01 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label92 As System.Windows.Forms.Label
+    Friend WithEvents Label91 As System.Windows.Forms.Label
+    Friend WithEvents Label90 As System.Windows.Forms.Label
+    Friend WithEvents Label89 As System.Windows.Forms.Label
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents vvLabel標題 As System.Windows.Forms.Label
+
+    Friend WithEvents vbtn離開 As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelG02 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP22 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP21 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP20 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP19 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP18 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP17 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP16 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP15 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP14 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP13 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP12 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP11 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP10 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP09 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP08 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP07 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP06 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP05 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP04 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP03 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP02 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP01 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelP00 As System.Windows.Forms.Label
+    Friend WithEvents vvBtn列印 As System.Windows.Forms.Button
+    Friend WithEvents vvPanel長條圖 As System.Windows.Forms.Panel
+    Friend WithEvents vvBtn預覽 As System.Windows.Forms.Button
+    Friend WithEvents vvPrintDialogA As System.Windows.Forms.PrintDialog
+    Friend WithEvents Panel32 As System.Windows.Forms.Panel
+    Friend WithEvents vvLabelP23 As System.Windows.Forms.Label
+    Friend WithEvents vvLabelG23 As System.Windows.Forms.Label
+    Friend WithEvents vvLabel名稱23 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+
+End Class

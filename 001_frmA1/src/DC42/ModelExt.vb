@@ -1,0 +1,5 @@
+Namespace DC42
+Partial Class A4紙張異動
+
+End Class
+End Namespace

@@ -1,0 +1,326 @@
+Imports System.Data.Linq.Mapping
+Imports System.Data.Linq
+Imports System.Data.Linq.SqlClient
+Imports System.ComponentModel
+Imports Vic
+
+Namespace DC68
+    ''' <summary>
+    ''' Read-only mapping of the view Acc32.VF22客戶月份X, with the same columns as VF21客戶月份N. No key is
+    ''' mapped, so LINQ to SQL does not track these rows and SubmitChanges cannot change them.
+    ''' Setters serve materialization only.
+    ''' </summary>
+    <System.Data.Linq.Mapping.TableAttribute(Name:="Acc32.VF22客戶月份X")> _
+    Public Class VF22客戶月份X
+
+        Private _年 As String
+
+        Private _年月 As String
+
+        Private _應收月份 As String
+
+        Private _關帳 As Boolean
+
+        Private _客戶代號 As String
+
+        Private _客戶簡稱 As String
+
+        Private _支付方式 As String
+
+        Private _币別 As String
+
+        Private _分帳 As Integer
+
+        Private _稅別 As Byte
+
+        Private _稅率 As Decimal
+
+        Private _笔数 As System.Nullable(Of Integer)
+
+        Private _請款金額 As System.Nullable(Of Decimal)
+
+        Private _未稅 As System.Nullable(Of Double)
+
+        Private _稅额 As System.Nullable(Of Double)
+
+        Private _未稅RMB As System.Nullable(Of Double)
+
+        Private _稅额RMB As System.Nullable(Of Double)
+
+        Public Sub New()
+            MyBase.New()
+        End Sub
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_年", DbType:="Char(4)")> _
+        Public Property 年() As String
+            Get
+                Return Me._年
+            End Get
+            Set(ByVal value As String)
+                ' There is no notification here. The guard only avoids assigning an equal value.
+                If (String.Equals(Me._年, value) = False) Then
+                    Me._年 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Char(7) is fixed-width, so values shorter than seven characters come back with trailing
+        ''' spaces. An ordinal comparison then sees them as different from the unpadded text.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_年月", DbType:="Char(7)")> _
+        Public Property 年月() As String
+            Get
+                Return Me._年月
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._年月, value) = False) Then
+                    Me._年月 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Declared NOT NULL, unlike 年 and 年月 above.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_應收月份", DbType:="Char(4) NOT NULL", CanBeNull:=False)> _
+        Public Property 應收月份() As String
+            Get
+                Return Me._應收月份
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._應收月份, value) = False) Then
+                    Me._應收月份 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_關帳", DbType:="Bit NOT NULL")> _
+        Public Property 關帳() As Boolean
+            Get
+                Return Me._關帳
+            End Get
+            Set(ByVal value As Boolean)
+                If ((Me._關帳 = value) _
+                            = False) Then
+                    Me._關帳 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_客戶代號", DbType:="VarChar(8) NOT NULL", CanBeNull:=False)> _
+        Public Property 客戶代號() As String
+            Get
+                Return Me._客戶代號
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._客戶代號, value) = False) Then
+                    Me._客戶代號 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_客戶簡稱", DbType:="NVarChar(12) NOT NULL", CanBeNull:=False)> _
+        Public Property 客戶簡稱() As String
+            Get
+                Return Me._客戶簡稱
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._客戶簡稱, value) = False) Then
+                    Me._客戶簡稱 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_支付方式", DbType:="NVarChar(8) NOT NULL", CanBeNull:=False)> _
+        Public Property 支付方式() As String
+            Get
+                Return Me._支付方式
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._支付方式, value) = False) Then
+                    Me._支付方式 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_币別", DbType:="VarChar(3)")> _
+        Public Property 币別() As String
+            Get
+                Return Me._币別
+            End Get
+            Set(ByVal value As String)
+                If (String.Equals(Me._币別, value) = False) Then
+                    Me._币別 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' This is a mapped Int column, not the computed string 分帳 found on 應付沖帳.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_分帳", DbType:="Int NOT NULL")> _
+        Public Property 分帳() As Integer
+            Get
+                Return Me._分帳
+            End Get
+            Set(ByVal value As Integer)
+                If ((Me._分帳 = value) _
+                            = False) Then
+                    Me._分帳 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_稅別", DbType:="TinyInt NOT NULL")> _
+        Public Property 稅別() As Byte
+            Get
+                Return Me._稅別
+            End Get
+            Set(ByVal value As Byte)
+                If ((Me._稅別 = value) _
+                            = False) Then
+                    Me._稅別 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Decimal(5,2) ranges from -999.99 to 999.99 with two decimal places.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_稅率", DbType:="Decimal(5,2) NOT NULL")> _
+        Public Property 稅率() As Decimal
+            Get
+                Return Me._稅率
+            End Get
+            Set(ByVal value As Decimal)
+                If ((Me._稅率 = value) _
+                            = False) Then
+                    Me._稅率 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' A NULL arrives as Nothing. Nothing.Equals(Nothing) is True, so the assignment is skipped
+        ''' when both are missing.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_笔数", DbType:="Int")> _
+        Public Property 笔数() As System.Nullable(Of Integer)
+            Get
+                Return Me._笔数
+            End Get
+            Set(ByVal value As System.Nullable(Of Integer))
+                If (Me._笔数.Equals(value) = False) Then
+                    Me._笔数 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_請款金額", DbType:="Money")> _
+        Public Property 請款金額() As System.Nullable(Of Decimal)
+            Get
+                Return Me._請款金額
+            End Get
+            Set(ByVal value As System.Nullable(Of Decimal))
+                If (Me._請款金額.Equals(value) = False) Then
+                    Me._請款金額 = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Float becomes Double, which is binary. Adding values can leave residue; for example, 0.1
+        ''' + 0.2 yields 0.30000000000000004.
+        ''' </summary>
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_未稅", DbType:="Float")> _
+        Public Property 未稅() As System.Nullable(Of Double)
+            Get
+                Return Me._未稅
+            End Get
+            Set(ByVal value As System.Nullable(Of Double))
+                If (Me._未稅.Equals(value) = False) Then
+                    Me._未稅 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_稅额", DbType:="Float")> _
+        Public Property 稅额() As System.Nullable(Of Double)
+            Get
+                Return Me._稅额
+            End Get
+            Set(ByVal value As System.Nullable(Of Double))
+                If (Me._稅额.Equals(value) = False) Then
+                    Me._稅额 = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_未稅RMB", DbType:="Float")> _
+        Public Property 未稅RMB() As System.Nullable(Of Double)
+            Get
+                Return Me._未稅RMB
+            End Get
+            Set(ByVal value As System.Nullable(Of Double))
+                If (Me._未稅RMB.Equals(value) = False) Then
+                    Me._未稅RMB = value
+                End If
+            End Set
+        End Property
+
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_稅额RMB", DbType:="Float")> _
+        Public Property 稅额RMB() As System.Nullable(Of Double)
+            Get
+                Return Me._稅额RMB
+            End Get
+            Set(ByVal value As System.Nullable(Of Double))
+                If (Me._稅额RMB.Equals(value) = False) Then
+                    Me._稅额RMB = value
+                End If
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' Computed on every read through Data_東莞 and not mapped. A LINQ to SQL query that uses it
+        ''' cannot be translated to SQL.
+        ''' </summary>
+        <Bindable(True), RefreshProperties(RefreshProperties.Repaint)> _
+        Public ReadOnly Property 代號() As String
+            Get
+                Return Data_東莞.Data_東莞_客戶代號_X(_客戶代號)
+            End Get
+        End Property
+
+        <RefreshProperties(RefreshProperties.Repaint), Bindable(True)> _
+        Public ReadOnly Property 客戶() As String
+            Get
+                Return Data_東莞.Data_東莞_客戶簡稱_X(_客戶代號, _客戶簡稱)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The result is a Double sum of 未稅RMB and 稅额RMB, each passed through VFunction.IsNull with
+        ''' 0.0. Float rounding residue carries into the total.
+        ''' </summary>
+        <RefreshProperties(RefreshProperties.Repaint), Bindable(True)> _
+        Public ReadOnly Property 总额RMB() As Double
+            Get
+                Return VFunction.IsNull(_未稅RMB, 0.0) + VFunction.IsNull(_稅额RMB, 0.0)
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' Val keeps only the leading number: "4" gives 4, "9x" gives 9, and "" or "x" give 0. CInt
+        ''' rounds halves to even, so "3.5" gives 4 and "2.5" gives 2. A value with no EI_付款政策
+        ''' member prints as its digits. Exponent text such as "1E10" overflows CInt and throws.
+        ''' </summary>
+        <RefreshProperties(RefreshProperties.Repaint), Bindable(True)> _
+        Public ReadOnly Property 支付方式S() As String
+            Get
+                Return CType(CInt(Val(VFunction.IsNull(_支付方式, ""))), EI_付款政策).ToString()
+            End Get
+        End Property
+    End Class
+
+End Namespace

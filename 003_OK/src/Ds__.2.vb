@@ -1,0 +1,2 @@
+Partial Class Ds廠商 
+End Class

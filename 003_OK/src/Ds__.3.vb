@@ -1,0 +1,6 @@
+Partial Class Ds進度
+    Partial Class V1工單DataTable
+
+    End Class
+
+End Class
