@@ -5,4 +5,12 @@ cd "$(dirname "$0")/.."
 export MONO_IOMAP=all
 dotnet build TELRAREL.slnx -nologo -v q
 if [ -x scripts/db-up.sh ]; then scripts/db-up.sh; fi
-xvfb-run -a dotnet test TELRAREL.slnx --no-build -nologo
+log=$(mktemp)
+set +e
+xvfb-run -a dotnet test TELRAREL.slnx --no-build -nologo 2>&1 | tee "$log"
+rc=${PIPESTATUS[0]}
+set -e
+# the plain closing line: N passed, N failed
+sed -n 's/.*Failed: *\([0-9]*\), Passed: *\([0-9]*\), Skipped: *\([0-9]*\).*/\2 passed, \1 failed, \3 skipped/p' "$log" | tail -1
+rm -f "$log"
+exit "$rc"
