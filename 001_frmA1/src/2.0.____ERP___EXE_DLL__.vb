@@ -18,7 +18,7 @@ Public Module Lib_ERP員工_From薪資
             If (i.TestConnection()) Then
                 reValue = i.ConnectionString
                 Try
-                    Using dc27 As New DC27.DC27訂單出貨DataContext(reValue)
+                    Using dc27 As New DC27訂單出貨DataContext(reValue)
 
                         ' ToArray forces the query to run, so this proves the catalog holds the
                         ' table DC27 maps, not just that the login works; any exception clears the
@@ -49,7 +49,7 @@ Public Module Lib_ERP員工_From薪資
             If (i.TestConnection()) Then
                 reValue = i.ConnectionString
                 Try
-                    Using dc17 As New DC17.DC17階層價目DataContext(reValue)
+                    Using dc17 As New DC17階層價目DataContext(reValue)
 
                         Dim _序號 = (From aa In dc17.PP印品0全部
                                     Select aa.PP序號
@@ -69,7 +69,7 @@ Public Module Lib_ERP員工_From薪資
     ''' </summary>
     Public Sub Sub_ERP_新增_員工資料(ByVal ssERP_ConnString As String, ByVal s01分機號碼 As String, ByVal s02代號 As String, ByVal d03出生日期? As Date, ByVal s04行動電話 As String, ByVal s05住家電話 As String, ByVal s06身分證號 As String, ByVal d07到職日期 As Date, ByVal s08姓名 As String, ByVal b09性別 As Boolean, ByVal b10相片 As System.Data.Linq.Binary, ByVal s11通訊地址 As String, ByVal s12連絡人 As String, ByVal s13連絡人電話 As String, ByVal s14連絡人關係 As String, ByVal s15部門 As String, ByVal s16備註 As String, ByVal s17郵遞區號 As String, ByVal s18電子信箱 As String, ByVal s19縣市鄉鎮 As String, ByVal s20職稱 As String, ByVal d21離職日期 As System.Nullable(Of Date))
         If (Not String.IsNullOrEmpty(ssERP_ConnString)) Then
-            Using dc14 As New DC14.DC14員工資料DataContext(ssERP_ConnString)
+            Using dc14 As New DC14員工資料DataContext(ssERP_ConnString)
                 dc14.Take_員工_新增一筆(s01分機號碼, s02代號, d03出生日期, s04行動電話, s05住家電話, s06身分證號, d07到職日期, s08姓名, b09性別, b10相片, s11通訊地址, s12連絡人, s13連絡人電話, s14連絡人關係, s15部門, s16備註, s17郵遞區號, s18電子信箱, s19縣市鄉鎮, s20職稱, d21離職日期, True)
             End Using
 
@@ -78,7 +78,7 @@ Public Module Lib_ERP員工_From薪資
     End Sub
     Public Sub Sub_ERP_修改_員工資料(ByVal ssERP_ConnString As String, ByVal s01分機號碼 As String, ByVal s02代號 As String, ByVal d03出生日期? As Date, ByVal s04行動電話 As String, ByVal s05住家電話 As String, ByVal s06身分證號 As String, ByVal d07到職日期 As Date, ByVal s08姓名 As String, ByVal b09性別 As Boolean, ByVal b10相片 As System.Data.Linq.Binary, ByVal s11通訊地址 As String, ByVal s12連絡人 As String, ByVal s13連絡人電話 As String, ByVal s14連絡人關係 As String, ByVal s15部門 As String, ByVal s16備註 As String, ByVal s17郵遞區號 As String, ByVal s18電子信箱 As String, ByVal s19縣市鄉鎮 As String, ByVal s20職稱 As String, ByVal d21離職日期 As System.Nullable(Of Date))
         If (Not String.IsNullOrEmpty(ssERP_ConnString)) Then
-            Using dc14 As New DC14.DC14員工資料DataContext(ssERP_ConnString)
+            Using dc14 As New DC14員工資料DataContext(ssERP_ConnString)
                 dc14.Take_員工_修改資料(s01分機號碼, s02代號, d03出生日期, s04行動電話, s05住家電話, s06身分證號, d07到職日期, s08姓名, b09性別, b10相片, s11通訊地址, s12連絡人, s13連絡人電話, s14連絡人關係, s15部門, s16備註, s17郵遞區號, s18電子信箱, s19縣市鄉鎮, s20職稱, d21離職日期)
             End Using
 
@@ -91,7 +91,7 @@ Public Module Lib_ERP員工_From薪資
     ''' </summary>
     Public Sub Sub_ERP_修改_員工_根據姓名改新代號(ByVal ssERP_ConnString As String, ByVal ss姓名 As String, ByVal ss新代號 As String)
         If (Not String.IsNullOrEmpty(ssERP_ConnString)) Then
-            Using dc14 As New DC14.DC14員工資料DataContext(ssERP_ConnString)
+            Using dc14 As New DC14員工資料DataContext(ssERP_ConnString)
                 dc14.Take_員工_根據姓名改新代號(ss姓名, ss新代號)
             End Using
 

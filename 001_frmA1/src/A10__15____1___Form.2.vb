@@ -1,7 +1,7 @@
 Imports System.Drawing.Printing
 
 Partial Public Class A10系統15統計圖_1_長條Form
-    Inherits Pridania.frm最底層
+    Inherits Vic.frm最底層
 
     '首頁取得資料，帶入此
     Private m_list級距 As New List(Of Label)

@@ -1,5 +1,5 @@
 Partial Class A10系統15統計圖_1_長條Form
-    Inherits Pridania.frm最底層
+    Inherits Vic.frm最底層
 
     '注意:  以下為 Windows Form 設計工具所需的程序
     '可以使用 Windows Form 設計工具進行修改。

@@ -1,6 +1,6 @@
 Imports Pridania.Win.Forms6
 Partial Public Class A10系統15統計圖_2_長條Form
-    Inherits Pridania.frm最底層
+    Inherits Vic.frm最底層
 
     Dim m_list級距 As New List(Of Label)
     Dim m_list名稱 As New List(Of Label)

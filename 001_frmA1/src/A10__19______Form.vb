@@ -29,7 +29,7 @@ Public Class A10系統19秀出異動記錄Form
 
         ' Without a user id the name is left blank rather than looked up.
         If m_異動紀錄.使用者.HasValue = True Then
-            VicLabel操作姓名.Text = Global.Dim_Module.TOP_DC常駐.Take_員工_姓名(m_異動紀錄.使用者.Value)
+            VicLabel操作姓名.Text = Dim_Module.TOP_DC常駐.Take_員工_姓名(m_異動紀錄.使用者.Value)
         Else
             VicLabel操作姓名.Text = ""
         End If

@@ -411,17 +411,11 @@ ex:
     ''' </summary>
     Public Shared Function sub測試_伺服器_本機() As Boolean
         Dim OK As Boolean = False
-        Dim m_conn_Temp As New Microsoft.SqlServer.Management.Common.ServerConnection
+        ' SMO's ServerConnection replaced by a plain SqlConnection probe (no SMO build runs under Mono).
+        Dim m_conn_Temp As New System.Data.SqlClient.SqlConnection("Data Source=" & My.Computer.Name & ";Integrated Security=True;Connect Timeout=3")
 
         Try
-            With m_conn_Temp
-                .ServerInstance = My.Computer.Name
-                .SqlExecutionModes = SqlExecutionModes.ExecuteSql
-                .ConnectTimeout = 3
-                .LoginSecure = True '支援Windows驗證security 
-
-            End With
-            m_conn_Temp.Connect()
+            m_conn_Temp.Open()
             OK = True
 
         Catch ex As Exception
@@ -429,7 +423,7 @@ ex:
 
         Finally
 
-            m_conn_Temp.Disconnect()
+            m_conn_Temp.Close()
         End Try
 
         Return OK

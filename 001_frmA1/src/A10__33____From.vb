@@ -176,14 +176,14 @@ Public Class A10系統33登入系統From
     End Sub
 
     Private Sub vvTextBoxUsername_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles vvTextBoxUsername.KeyDown
-        If e.KeyCode = Keys.Enter Or e.KeyCode = vbKeyReturn Then
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Return Then
             SendKeys.Send("{Tab}")
             e.Handled = True
         End If
     End Sub
 
     Private Sub vvTextBoxPassword_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles vvTextBoxPassword.KeyDown
-        If e.KeyCode = Keys.Enter Or e.KeyCode = vbKeyReturn Then
+        If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Return Then
             OK_Click(sender, e)
         End If
     End Sub

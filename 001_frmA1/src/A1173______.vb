@@ -47,4 +47,31 @@ Partial Public Class A1173複製假日日期Form
             VicDate1.vv注釋文字 = m_ArrX33.Count.ToString + "筆"
         End With
     End Sub
+    ''' <summary>
+    ''' Copies the holidays of VicDate1's year (m_ArrX33) into VicDate2's year with the same name and
+    ''' 工作日 flag. Missing from the repository: written from its caller (AddHandler in New), as
+    ''' A1172's save does it.
+    ''' </summary>
+    Private Sub Form_v1儲存Click(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Cursor.Current = Cursors.WaitCursor
+            Dim nn年差 As Integer = VicDate2.Value.Value.Year - VicDate1.Value.Value.Year
+            Dim m_X33 As DC11.X33假日日期 = Nothing
+            For Each r In m_ArrX33
+                m_X33 = New DC11.X33假日日期
+                m_X33.假日日期 = r.假日日期.AddYears(nn年差)
+                m_X33.假日名稱 = r.假日名稱
+                m_X33.工作日 = r.工作日
+                m_Dc.X33假日日期.InsertOnSubmit(m_X33)
+            Next
+            m_Dc.SubmitChanges()
+            If m_X33 IsNot Nothing Then Ret_序 = m_X33.序
+            DialogResult = Windows.Forms.DialogResult.OK
+        Catch ex As Exception
+            App錯誤訊息.Write_錯誤訊息(ex)
+            Close()
+        Finally
+            Cursor.Current = Cursors.Default
+        End Try
+    End Sub
 End Class

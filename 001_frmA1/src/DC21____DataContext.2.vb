@@ -28,6 +28,47 @@ Partial Public Class DC21常駐資料DataContext
     End Function
 
 
+    ' Customer readers on LSX11客戶, written from their callers after the supplier ones here.
+    Public Function Take_客戶_Row(ByVal ss代號或簡稱 As String) As DC21.LSX11客戶
+      Take_客戶_Row = Nothing
+      If Not String.IsNullOrEmpty(ss代號或簡稱) Then
+        Take_客戶_Row = LSX11客戶.SingleOrDefault(Function(r) r.客戶代號 = ss代號或簡稱)
+        If Take_客戶_Row Is Nothing Then
+          Take_客戶_Row = LSX11客戶.SingleOrDefault(Function(r) r.客戶簡稱 = ss代號或簡稱)
+        End If
+      End If
+      If Take_客戶_Row IsNot Nothing Then
+        If Take_客戶_Row.暫停交易.HasValue Then
+          MsgBox("客戶代號: < " & Take_客戶_Row.客戶代號 & "> 已 暫停交易 ...   ", vbCritical, "禁止操作:")
+          Take_客戶_Row = Nothing
+        End If
+      End If
+    End Function
+
+    Public Function Take_客戶_簡稱(ByVal ss代號 As String) As String
+      Take_客戶_簡稱 = ""
+      If Not String.IsNullOrEmpty(ss代號) Then
+        Dim row = LSX11客戶.SingleOrDefault(Function(r) r.客戶代號 = ss代號)
+        If row IsNot Nothing Then Take_客戶_簡稱 = row.客戶簡稱
+      End If
+    End Function
+
+    Public Function Take_客戶_幣別E(ByVal ss代號 As String) As E0_幣別      '[帳款幣別] E0
+      Take_客戶_幣別E = Dim_Module.SYS.參數A_E1決算幣別
+      If Not String.IsNullOrEmpty(ss代號) Then
+        Dim row = LSX11客戶.SingleOrDefault(Function(r) r.客戶代號 = ss代號)
+        If row IsNot Nothing Then Take_客戶_幣別E = CType(row.帳款幣別, E0_幣別)
+      End If
+    End Function
+
+    Public Function Take_客戶_東莞_帳單分帳E(ByVal ss代號 As String) As EI_訂單分帳      '[業務歸屬] as 分帳E
+      Take_客戶_東莞_帳單分帳E = EI_訂單分帳.X稅票
+      If Not String.IsNullOrEmpty(ss代號) Then
+        Dim row = LSX11客戶.SingleOrDefault(Function(r) r.客戶代號 = ss代號)
+        If row IsNot Nothing Then Take_客戶_東莞_帳單分帳E = row.分帳E
+      End If
+    End Function
+
     Public Function Take_廠商_Row(ByVal ss代號或簡稱 As String) As DC21.LSX21廠商
       Take_廠商_Row = Nothing
       If Not String.IsNullOrEmpty(ss代號或簡稱) Then

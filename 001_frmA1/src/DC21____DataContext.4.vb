@@ -256,7 +256,7 @@ Partial Public Class DC21常駐資料DataContext
 
 #Region "   " 'TB0312_隸屬公司
     Public Sub Take_隸屬公司_ComBox(ByVal cbo As VicCombo)
-        Using dc2 As New frm.A1.DC22.DC22使用權限DataContext(CS_Sys.ConnectionString)
+        Using dc2 As New DC22使用權限DataContext(CS_Sys.ConnectionString)
             Dim xx2 = From dr In dc2.X91公司 _
                       Where dr.停用 = False _
                       Order By dr.序號 _

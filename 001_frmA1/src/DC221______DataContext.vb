@@ -30,6 +30,52 @@ Partial Public Class DC221加入異動紀錄DataContext
     Return myBo
   End Function
 
+  ' The change-log writers Lib_異動_鎖定 calls. Add_異動紀錄 keeps one 修改 row per record, which the
+  ' latest change overwrites (the single-row history dialog shows it); Add_異動紀錄_連續 appends a
+  ' row for every change (the 多筆 dialog lists them). 新增 and 刪除 always append. 動作 is the
+  ' E_DataAction value (0 新增, 1 修改, 2 刪除), as the Get_異動_* readers expect.
+  Function Add_異動紀錄(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal pkValue As String, ByVal eeAction As E_DataAction, Optional ByVal memo As String = "") As Boolean
+    Return Add_異動紀錄_寫入(table, pkValue, Nothing, eeAction, memo, False)
+  End Function
+  Function Add_異動紀錄(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal pkValue As Integer, ByVal eeAction As E_DataAction, Optional ByVal memo As String = "") As Boolean
+    Return Add_異動紀錄_寫入(table, Nothing, pkValue, eeAction, memo, False)
+  End Function
+  Function Add_異動紀錄_連續(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal pkValue As String, ByVal eeAction As E_DataAction, Optional ByVal memo As String = "") As Boolean
+    Return Add_異動紀錄_寫入(table, pkValue, Nothing, eeAction, memo, True)
+  End Function
+  Function Add_異動紀錄_連續(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal pkValue As Integer, ByVal eeAction As E_DataAction, Optional ByVal memo As String = "") As Boolean
+    Return Add_異動紀錄_寫入(table, Nothing, pkValue, eeAction, memo, True)
+  End Function
+
+  Private Function Add_異動紀錄_寫入(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal ssKey As String, ByVal nnKey As Integer?, ByVal eeAction As E_DataAction, ByVal memo As String, ByVal bb連續 As Boolean) As Boolean
+    Dim tableName As Integer = table
+    Dim nn動作 As Byte = CByte(eeAction)
+    Dim r As DC221.異動紀錄 = Nothing
+    If Not bb連續 AndAlso eeAction = E_DataAction.修改 Then
+      Dim q = From rec In Me.異動紀錄 Where rec.資料表 = tableName AndAlso rec.動作 = nn動作
+      If nnKey.HasValue Then
+        q = q.Where(Function(rec) rec.PKeyInt = nnKey.Value)
+      Else
+        q = q.Where(Function(rec) rec.PkeyChar = ssKey)
+      End If
+      r = q.OrderByDescending(Function(rec) rec.序).FirstOrDefault
+    End If
+    If r Is Nothing Then
+      r = New DC221.異動紀錄
+      r.資料表 = tableName
+      r.動作 = nn動作
+      r.PkeyChar = ssKey
+      r.PKeyInt = nnKey
+      Me.異動紀錄.InsertOnSubmit(r)
+    End If
+    r.時間 = Mai_現在時間
+    If TOP_使用者C IsNot Nothing Then r.使用者 = TOP_使用者C.人事序號
+    r.電腦 = My.Computer.Name
+    r.備註 = VB.Left(If(memo, ""), 30)
+    Me.SubmitChanges()
+    Return True
+  End Function
+
   Function Get_異動_建檔(ByVal table As Lib_異動_鎖定.E0_SQLTable, ByVal pkValue As String) As DC221.V異動ByChar
     Dim tableName As Integer = table
     Dim ls_key As String = pkValue

@@ -299,17 +299,17 @@ Public Module Mai_Module
                 Dim Frm As New A10系統14顯示等待狀態Form
                 Frm.Show("連線中 請稍候 ...")
                 Frm.vvMAX = nn持續秒數
-                Dim Start時間 As Double = Timer
+                Dim Start時間 As Double = DateAndTime.Timer
                 dT迄 = Start時間 + nn持續秒數
                 ' Timer counts seconds since midnight. The loop retries with no pause until it
                 ' connects or nn持續秒數 seconds pass.
-                Do While Timer < dT迄
+                Do While DateAndTime.Timer < dT迄
                     VFunction.ConnString = Dim_Module.TOP_ConnectionBuilder.ConnectionString
                     '---------- < 測試連線 > ----------
                     ok = Dim_Module.TOP_ConnectionBuilder.TestConnection()
                     If ok Then Exit Do
                     ' Progress is shown in whole seconds since the start, against vvMAX = nn持續秒數.
-                    Frm.vvValue = CInt(Timer - Start時間)
+                    Frm.vvValue = CInt(DateAndTime.Timer - Start時間)
                 Loop
                 Frm.Close() : Frm.Dispose()
             End If
@@ -654,6 +654,21 @@ Public Module Mai_Module
             End If
         End With
         Return ResultS
+    End Function
+
+    ''' <summary>
+    ''' Next code after ssCode, the highest code of the prefix ssGroup: the digits at its end (after the
+    ''' prefix) go up by one and keep their width (A0099 gives A0100); with no digits, "1" is appended.
+    ''' Missing from the repository: written from its callers (DC12/DC13/DC14 GetNew*代號).
+    ''' </summary>
+    Public Function Data_字首代號累加1號(ByVal ssGroup As String, ByVal ssCode As String) As String
+        Dim n As Integer = ssCode.Length
+        Do While n > If(ssGroup, "").Length AndAlso Char.IsDigit(ssCode(n - 1))
+            n -= 1
+        Loop
+        Dim ssDigits As String = ssCode.Substring(n)
+        If ssDigits.Length = 0 Then Return ssCode & "1"
+        Return ssCode.Substring(0, n) & (Decimal.Parse(ssDigits) + 1).ToString.PadLeft(ssDigits.Length, "0"c)
     End Function
 
 End Module

@@ -56,8 +56,18 @@ Public Module Pass_Module
     Private Const C_分隔內 As Char = "!"c
 
     ''' <summary>加密鎖func</summary>
-    <System.Runtime.InteropServices.DllImport("Ry4S.dll")> _
+    <System.Runtime.InteropServices.DllImport("Ry4S.dll", EntryPoint:="Rockey")> _
+    Private Function Rockey_Ry4S(ByVal func As Short, ByRef handle As UInt16, ByRef lp1 As UInt32, ByRef lp2 As UInt32, ByRef p1 As UInt16, ByRef p2 As UInt16, ByRef p3 As UInt16, ByRef p4 As UInt16, ByRef buffer As Byte) As Short
+    End Function
+    ''' <summary>Where the device library Ry4S.dll is not installed (it is Windows-only: under Mono it never
+    ''' is), Rockey answers as the library does when no dongle is plugged in: error 3 (ERR_NO_ROCKEY), so
+    ''' every caller takes its own failure path.</summary>
     Public Function Rockey(ByVal func As Short, ByRef handle As UInt16, ByRef lp1 As UInt32, ByRef lp2 As UInt32, ByRef p1 As UInt16, ByRef p2 As UInt16, ByRef p3 As UInt16, ByRef p4 As UInt16, ByRef buffer As Byte) As Short
+        Try
+            Return Rockey_Ry4S(func, handle, lp1, lp2, p1, p2, p3, p4, buffer)
+        Catch ex As DllNotFoundException
+            Return 3
+        End Try
     End Function
 
 

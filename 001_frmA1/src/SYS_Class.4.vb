@@ -11,7 +11,7 @@ Partial Public Class SYS_Class
         ' Every SetValue call gets this same context, so the single SubmitChanges at the end sends
         ' all the changes tracked on it together. The context is disposed at End Using, before the
         ' folder logic below runs.
-        Using mDC11 As New DC11.DC11系統設定DataContext(ConnString)
+        Using mDC11 As New DC11系統設定DataContext(ConnString)
             With mDC11
                 Dim iQuery = From r In .系統設定
                 ' Calls are grouped by topic, not sorted by key (1002 is written before 1001), so

@@ -7,12 +7,12 @@ Partial Public Class SYS_Class
     Public Delegate Sub Go訂單EventEventHandler(ByVal sender As Object, ByVal nnO2序號 As Integer)
     Public Delegate Sub Go配方EventEventHandler(ByVal sender As Object, ByVal nnM1序號 As Integer)
 
-    Public Function GetBitmap2001(Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
+    Public Function GetBitmap2001(Optional ByRef dc As DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
         Dim out As System.Drawing.Bitmap = Nothing
         ' Because dc is ByRef, a context created here is handed back in the caller's variable. The
         ' result is Nothing when the row is missing or holds no picture.
         If dc Is Nothing Then
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2001 Select r
@@ -25,13 +25,13 @@ Partial Public Class SYS_Class
         Return out
     End Function
 
-    Public Sub SetImage2101(ByVal ooImage As System.Drawing.Image, Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing)
+    Public Sub SetImage2101(ByVal ooImage As System.Drawing.Image, Optional ByRef dc As DC11系統設定DataContext = Nothing)
         ' Only a context created here is submitted. When the caller passes a context, the caller
         ' must call SubmitChanges.
         Dim bSubmit As Boolean = False
         If dc Is Nothing Then
             bSubmit = True
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2101 Select r
@@ -56,10 +56,10 @@ Partial Public Class SYS_Class
         End If
     End Sub
 
-    Public Function GetImage2101(Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing) As System.Drawing.Image
+    Public Function GetImage2101(Optional ByRef dc As DC11系統設定DataContext = Nothing) As System.Drawing.Image
         Dim out As System.Drawing.Image = Nothing
         If dc Is Nothing Then
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2101 Select r
@@ -72,10 +72,10 @@ Partial Public Class SYS_Class
         Return out
     End Function
 
-    Public Function GetBitmap2101(Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
+    Public Function GetBitmap2101(Optional ByRef dc As DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
         Dim out As System.Drawing.Bitmap = Nothing
         If dc Is Nothing Then
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2101 Select r
@@ -88,12 +88,12 @@ Partial Public Class SYS_Class
         Return out
     End Function
 
-    Public Sub SetImage2102(ByVal ooImage As System.Drawing.Image, Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing)
+    Public Sub SetImage2102(ByVal ooImage As System.Drawing.Image, Optional ByRef dc As DC11系統設定DataContext = Nothing)
         Dim bSubmit As Boolean = False
         ' Same submit rule as SetImage2101.
         If dc Is Nothing Then
             bSubmit = True
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2102 Select r
@@ -116,10 +116,10 @@ Partial Public Class SYS_Class
         End If
     End Sub
 
-    Public Function GetImage2102(Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing) As System.Drawing.Image
+    Public Function GetImage2102(Optional ByRef dc As DC11系統設定DataContext = Nothing) As System.Drawing.Image
         Dim out As System.Drawing.Image = Nothing
         If dc Is Nothing Then
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2102 Select r
@@ -132,10 +132,10 @@ Partial Public Class SYS_Class
         Return out
     End Function
 
-    Public Function GetBitmap2102(Optional ByRef dc As DC11.DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
+    Public Function GetBitmap2102(Optional ByRef dc As DC11系統設定DataContext = Nothing) As System.Drawing.Bitmap
         Dim out As System.Drawing.Bitmap = Nothing
         If dc Is Nothing Then
-            dc = New DC11.DC11系統設定DataContext(Vic.VFunction.ConnString)
+            dc = New DC11系統設定DataContext(Vic.VFunction.ConnString)
         End If
 
         Dim rs = From r In dc.系統設定相片 Where r.序號 = 2102 Select r

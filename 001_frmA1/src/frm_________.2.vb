@@ -166,7 +166,7 @@ Public Class frm最底層_建明_薪資
         ' The stamp goes into the title before the capture so it shows in the image. Because it
         ' follows the tail, the tail is appended again while stamped. The saved text already has
         ' both marks, so restoring it at the end adds nothing.
-        Me.Text = Me.Text & "  ( 列印: " & Mai_Module.Mai_操作姓名 & " " & Mai_Module.Mai_現在時間.ToString("yyyy/MM/dd HH:mm") & " )"
+        Me.Text = Me.Text & "  ( 列印: " & Vic.Mai_Module.Mai_操作姓名 & " " & Vic.Mai_Module.Mai_現在時間.ToString("yyyy/MM/dd HH:mm") & " )"
         ' Capture before the print dialog opens, or the dialog would be in the picture.
         m_Image = subp截取本畫面()
         Dim oPrintDialog As New System.Windows.Forms.PrintDialog
@@ -232,8 +232,8 @@ Public Class frm最底層_建明_薪資
                 Me.Text = m_Head & Me.Text
             End If
         End If
-        If Mai_Module.Mai_啟動次數 > 1 Then
-            Dim m_Tail As String = "(" & Mai_Module.Mai_啟動次數 & ")"
+        If Vic.Mai_Module.Mai_啟動次數 > 1 Then
+            Dim m_Tail As String = "(" & Vic.Mai_Module.Mai_啟動次數 & ")"
             If Me.Text.EndsWith(m_Tail) = False Then
                 Me.Text = Me.Text & m_Tail
             End If

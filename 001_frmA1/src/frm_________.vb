@@ -201,7 +201,7 @@ Public Class frm最底層_建明_印刷
         Dim oldText As String = Me.Text
         ' The title is stamped before the capture so the printed image carries the operator and
         ' the time. oldText is put back at the end.
-        Me.Text = Me.Text & "  ( 列印: " & Mai_Module.Mai_操作姓名 & " " & Mai_Module.Mai_現在時間().ToString("yyyy/MM/dd HH:mm") & " )"
+        Me.Text = Me.Text & "  ( 列印: " & Vic.Mai_Module.Mai_操作姓名 & " " & Vic.Mai_Module.Mai_現在時間().ToString("yyyy/MM/dd HH:mm") & " )"
         ' The capture is taken before the print dialog opens, so the dialog never appears in the
         ' image.
         Me.m_Image = Me.subp截取本畫面()
@@ -266,8 +266,8 @@ Public Class frm最底層_建明_印刷
                 Me.Text = strA & Me.Text
             End If
         End If
-        If Mai_Module.Mai_啟動次數 > 1 Then
-            Dim strB As String = "(" & Mai_Module.Mai_啟動次數 & ")"
+        If Vic.Mai_Module.Mai_啟動次數 > 1 Then
+            Dim strB As String = "(" & Vic.Mai_Module.Mai_啟動次數 & ")"
             If Me.Text.EndsWith(strB) = False Then Me.Text &= strB
         End If
     End Sub

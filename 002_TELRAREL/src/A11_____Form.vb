@@ -157,7 +157,7 @@ Public Class A11華山主程式Form
   Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
     Me.Cursor = Cursors.WaitCursor
     vIs暫停動作 = True
-    TOP_資料庫伺服器 = "203.0.113.10"
+    TOP_資料庫伺服器 = My.Settings.vv資料庫伺服器
     TOP_資料庫名稱 = If(m_Is崇源, "崇源彩印", "華山彩印")
 
     TOP_資料庫LoginName = "Sender"
@@ -208,7 +208,7 @@ Public Class A11華山主程式Form
 
 
   Private Sub Form_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
-    If Not My.Computer.Network.Ping("168.95.1.1") Then
+    If Not My.Computer.Network.Ping(My.Settings.vv連線測試位址) Then
       If T_是否_開啟簡体字 Then
         MsgBox("请先連上網 , 谢谢 !!", MsgBoxStyle.OkOnly, "禁止操作:")
       Else

@@ -306,7 +306,7 @@ Partial Public Class A12華山傳檔更名Form
         If String.IsNullOrEmpty(ss) Then
             Console.Beep()
         Else
-            Dim frm As A13華山秀出公圖Form = New A13華山秀出公圖Form(ss, False, T_Module.T_是否_開啟簡体字)
+            Dim frm As Global.frm.A1.A10系統41秀出網路圖檔Form = New Global.frm.A1.A10系統41秀出網路圖檔Form(ss, False, T_Module.T_是否_開啟簡体字)
             frm.ShowDialog()
         End If
     End Sub

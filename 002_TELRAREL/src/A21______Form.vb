@@ -299,7 +299,7 @@ Public Class A21採購商品材料Form
         With oO2
             .品名 = VicLabel採購料號.Text & " " & VicLabel品名規格.Text
             ' Left returns the whole text when it is shorter than 200 characters.
-            .摘要 = Left(VicRich訂單說明.Text, 200)
+            .摘要 = Strings.Left(VicRich訂單說明.Text, 200)
             .CM1序號 = VicLabel採購料號.Tag
             .不印單價 = T_Module.T_X11客戶傳檔.不印單價
             .送貨方式 = Ret_送貨方式

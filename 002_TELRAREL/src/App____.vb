@@ -1,5 +1,6 @@
 Option Strict On
 Option Explicit On
+Imports frm.A1
 
 Public Module App錯誤訊息
 #Region "程式宣告區"
@@ -58,7 +59,7 @@ Public Module App錯誤訊息
 
         oErrStru.v31發送郵件 = ""
         '--- 網路可用時，才發電子郵件
-        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("168.95.1.1") Then
+        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.vv連線測試位址) Then
             ' The returned record is assigned back so the v31 text set during sending reaches the
             ' log.
             oErrStru = Sub_Send電子郵件(oErrStru)
@@ -107,7 +108,7 @@ Public Module App錯誤訊息
 
         oErrStru.v31發送郵件 = ""
         '--- 網路可用時，才發電子郵件
-        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("168.95.1.1") Then
+        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.vv連線測試位址) Then
             oErrStru = Sub_Send電子郵件(oErrStru)
         End If
 

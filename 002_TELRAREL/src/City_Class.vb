@@ -13,7 +13,7 @@ Public Class City_Class
     Private m_zipv As VicText
 
     Private m_zipChanged As Boolean
-    Private m_dc As DC系統設定DataContext
+    Private m_dc As frm.A1.DC11系統設定DataContext
     Private m_X31City() As String
     Private m_X32s As DataTable
 
@@ -28,7 +28,7 @@ Public Class City_Class
     ''' Loads every city name and the whole town table once; each dropdown filters this copy.
     ''' </summary>
     Public Sub New(ByVal connStr As String)
-        m_dc = New DC系統設定DataContext(connStr)
+        m_dc = New frm.A1.DC11系統設定DataContext(connStr)
         m_X31City = (From r In m_dc.X31郵遞區號縣市 Select r.縣市).ToArray
         m_X32s = VFunction.ToDataTable((From r In m_dc.X32郵遞區號鄉鎮 Select r))
     End Sub

@@ -45,7 +45,7 @@ Partial Public Class DC材料DataContext
                             ' rows already submitted stay if a later one fails.
                             Me.SubmitChanges()
                             nnMS3序號 = oo.序號
-                            Call Rep_A1VB.Add_異動紀錄(Rep_A1VB.E0_SQLTable.MS3材料異動, oo.序號, Vic.E_DataAction.Add, Nothing)
+                            Call frm.A1.Lib_異動_鎖定.Add_異動紀錄(frm.A1.Lib_異動_鎖定.E0_SQLTable.MS3材料異動, oo.序號, Vic.E_DataAction.Add, Nothing)
                         End If
                     Next
 
@@ -66,7 +66,7 @@ Partial Public Class DC材料DataContext
                         Me.MS3材料異動.InsertOnSubmit(oo)
                         Me.SubmitChanges()
                         nnMS3序號 = oo.序號
-                        Call Rep_A1VB.Add_異動紀錄(Rep_A1VB.E0_SQLTable.MS3材料異動, oo.序號, Vic.E_DataAction.Add, Nothing)
+                        Call frm.A1.Lib_異動_鎖定.Add_異動紀錄(frm.A1.Lib_異動_鎖定.E0_SQLTable.MS3材料異動, oo.序號, Vic.E_DataAction.Add, Nothing)
                     End If
                 End If
 

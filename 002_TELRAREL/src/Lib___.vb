@@ -3,7 +3,7 @@ Imports Vic.VFunction
 
 Public Module Lib_傳檔
 
-    Public Function Sub_取得_傳檔簡稱(dc As OK.DC傳檔DataContext, ss客戶代號 As String, ss查貨密碼 As String) As Boolean
+    Public Function Sub_取得_傳檔簡稱(dc As DC傳檔DataContext, ss客戶代號 As String, ss查貨密碼 As String) As Boolean
         Dim bl確定 = False
         Try
             Cursor.Current = Cursors.WaitCursor
@@ -45,7 +45,7 @@ Public Module Lib_傳檔
                     Else
                         T_價格序號 = 0
                     End If
-                    Dim rr As OK.SS送貨方式
+                    Dim rr As SS送貨方式
                     rr = (From r In dc.SS送貨方式 Where r.名稱 = "代寄").FirstOrDefault
                     If rr IsNot Nothing Then
                         ' If no 代寄 row exists, T_送貨代寄 keeps its previous value.

@@ -54,10 +54,10 @@ Public Module SYS_系統設定
 
         Public Sub Get_ValueAll()
 
-            With New DC系統設定DataContext(ConnString)
+            With New frm.A1.DC11系統設定DataContext(ConnString)
 
                 Dim qq = From p In .系統設定 Select p
-                Dim r As 系統設定
+                Dim r As frm.A1.DC11.系統設定
 
                 ' Each key is fetched on its own, and a missing row leaves the field
                 ' unchanged. SingleOrDefault throws if two rows share a key.

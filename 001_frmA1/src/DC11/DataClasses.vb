@@ -325,6 +325,27 @@ Namespace DC11
             End Set
         End Property
 #End Region
+        ' Names its callers use: 印刷序號 is the key 序, azy the policy column 印刷方式 (an E0_印刷方式 item
+        ' index), and 單雙 tells double-sided printing (the only kind with back plates) from the rest.
+        Public ReadOnly Property 印刷序號() As Integer
+            Get
+                Return Me.序
+            End Get
+        End Property
+        Public Property azy() As Byte
+            Get
+                Return Me.印刷方式
+            End Get
+            Set(ByVal value As Byte)
+                Me.印刷方式 = value
+            End Set
+        End Property
+        Public ReadOnly Property 單雙() As E0_單雙
+            Get
+                If CType(Me._印刷方式, E0_印刷方式) = E0_印刷方式.雙面 Then Return E0_單雙.雙
+                Return E0_單雙.單
+            End Get
+        End Property
 
         Protected Overridable Sub SendPropertyChanging()
             If (Not Me.PropertyChangingEvent Is Nothing) Then

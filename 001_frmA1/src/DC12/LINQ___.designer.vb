@@ -145,6 +145,9 @@ Namespace DC12
 		
 		Private _dbX13客戶帳務I As EntitySet(Of X13客戶帳務I)
 		
+		Partial Private Sub OnCreated()
+		End Sub
+		
 		Public Sub New()
             MyBase.New()
             _X15客戶紙箱 = Nothing

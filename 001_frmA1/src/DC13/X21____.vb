@@ -726,7 +726,7 @@ Public Class X21廠商資料
 		Get
 			' When the software identifier is "I", code 0 maps to one fixed label and every other
 			' code maps to the second label.
-			If Mai_Module.Mai_軟體識別 = "I" Then
+			If Vic.Mai_Module.Mai_軟體識別 = "I" Then
 				If _發包方式 = 0 Then
 					Return "发內"
 				Else

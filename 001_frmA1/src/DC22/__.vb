@@ -379,7 +379,7 @@ Namespace DC22
 
         <System.ComponentModel.Bindable(True), System.ComponentModel.RefreshProperties(System.ComponentModel.RefreshProperties.Repaint)> Public ReadOnly Property 姓名() As String
             Get
-                Return Dim_Module.TOP_DC常駐.Take_員工_姓名(Me._使用者)
+                Return Dim_Module.TOP_DC常駐.Take_員工_姓名(CInt(Me._使用者))
             End Get
         End Property
 

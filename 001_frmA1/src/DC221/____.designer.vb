@@ -37,6 +37,13 @@ Public Class 異動紀錄
     
     Private _PKeyInt As System.Nullable(Of Integer)
     
+    ' The values of 動作, as Get_異動_建檔 / 修改 / 刪除 read them (0, 1, 2).
+    Public Enum E0_動作 As Byte
+        新增 = 0
+        修改 = 1
+        刪除 = 2
+    End Enum
+    
     Public Sub New()
         MyBase.New
     End Sub

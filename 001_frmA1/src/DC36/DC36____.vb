@@ -499,7 +499,7 @@ Namespace DC36
             Get
                 Dim X年資 As Decimal = 0
                 ' The Using block disposes the context even when Take_特休年資 throws.
-                Using dc As New frm.A1.DC36.DC36薪資刷卡DataContext(Vic.VFunction.ConnString)
+                Using dc As New DC36薪資刷卡DataContext(Vic.VFunction.ConnString)
 
                     ' 年度 is stored as text. Text that CInt cannot convert throws
                     ' InvalidCastException here, before the query runs.
@@ -621,7 +621,7 @@ Namespace DC36
         Public ReadOnly Property 年資() As Decimal
             Get
                 Dim X年資 As Decimal = 0
-                Using dc As New frm.A1.DC36.DC36薪資刷卡DataContext(Vic.VFunction.ConnString)
+                Using dc As New DC36薪資刷卡DataContext(Vic.VFunction.ConnString)
 
                     ' 年度 must convert with CInt, as in the monthly class, or the read throws
                     ' before any query.

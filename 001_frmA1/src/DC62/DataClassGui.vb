@@ -1082,7 +1082,7 @@ Namespace DC62
     ''' </summary>
     <ComponentModel.Bindable(True)> <ComponentModel.RefreshProperties(ComponentModel.RefreshProperties.Repaint)> Public ReadOnly Property 是否本圖 As Boolean
         Get
-            Using db00 As New frm.A1.DC611.DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
+            Using db00 As New DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
                 ' SingleOrDefault throws if more than one M1圖檔 row shares the same M1序號, so that
                 ' key must stay unique in the image table.
                 Dim q00 = (From r In db00.M1圖檔 Where r.M1序號 = _M1序號).SingleOrDefault
@@ -1102,7 +1102,7 @@ Namespace DC62
     ''' </summary>
     <ComponentModel.Bindable(True)> <ComponentModel.RefreshProperties(ComponentModel.RefreshProperties.Repaint)> Public Property 本圖() As Data.Linq.Binary
         Get
-            Using db00 As New frm.A1.DC611.DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
+            Using db00 As New DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
                 ' Same uniqueness rule as 是否本圖. The result is Nothing when there is no row, and
                 ' may also be Nothing when the row has no image.
                 Dim q00 = (From r In db00.M1圖檔 Where r.M1序號 = _M1序號).SingleOrDefault
@@ -1111,7 +1111,7 @@ Namespace DC62
             End Using
         End Get
         Set(ByVal value As Data.Linq.Binary)
-            Using db00 As New frm.A1.DC611.DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
+            Using db00 As New DC611組件圖檔DataContext(VFunction.ConnString_圖庫)
                 Dim q00 = (From r In db00.M1圖檔 Where r.M1序號 = _M1序號).SingleOrDefault
                 ' When no image row exists for this M1序號, one is inserted. Assigning Nothing in
                 ' that case still creates a row, with an empty image.

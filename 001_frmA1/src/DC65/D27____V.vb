@@ -1315,11 +1315,11 @@ Public Class D27採購明細V
             ' values 7, 8 and anything from 10 up fall through to Nothing, so callers must handle
             ' a missing drawing.
             If Me._計價公式 = 9 Then
-                Return Data_Module.Gra_東莞2_材料圖_ToArray(Me._X42序號B)
+                Return Gra_東莞.Gra_東莞2_材料圖_ToArray(Me._X42序號B)
             ElseIf Me._計價公式 = 6 Then
-                Return Data_Module.Gra_東莞2_本圖_ToArray(Me._X42序號B)
+                Return Gra_東莞.Gra_東莞2_本圖_ToArray(Me._X42序號B)
             ElseIf Me._計價公式 < 6 Then
-                Return Data_Module.Gra_東莞2_製程圖_ToArray(Me._D39序號)
+                Return Gra_東莞.Gra_東莞2_製程圖_ToArray(Me._D39序號)
             End If
             Return Nothing
         End Get
@@ -1332,11 +1332,11 @@ Public Class D27採購明細V
             ' same row will show different drawings. This getter keeps no copy and calls
             ' Data_Module again on every read, so any caching is left to that module.
             If Me._計價公式 = 9 Then
-                Return Data_Module.Gra_東莞2_材料圖_ToImage(Me._X42序號B)
+                Return Gra_東莞.Gra_東莞2_材料圖_ToImage(Me._X42序號B)
             ElseIf Me._計價公式 = 6 Then
-                Return Data_Module.Gra_東莞2_本圖_ToImage(Me._X42序號B)
+                Return Gra_東莞.Gra_東莞2_本圖_ToImage(Me._X42序號B)
             ElseIf Me._計價公式 < 6 Then
-                Return Data_Module.Gra_東莞2_製程圖_ToImage(Me._D39序號)
+                Return Gra_東莞.Gra_東莞2_製程圖_ToImage(Me._D39序號)
             End If
             Return Nothing
         End Get

@@ -47,10 +47,150 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=10.1.1.253;Initial Catalog=melvoza;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=melvoza;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property 華山彩印ConnectionString() As String
             Get
                 Return CType(Me("華山彩印ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=alvavo;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 仕任印刷ConnectionString() As String
+            Get
+                Return CType(Me("仕任印刷ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=garvovex;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 和康印刷ConnectionString() As String
+            Get
+                Return CType(Me("和康印刷ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=seltetra;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 建明美術ConnectionString1() As String
+            Get
+                Return CType(Me("建明美術ConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=建明薪資;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 建明薪資ConnectionString1() As String
+            Get
+                Return CType(Me("建明薪資ConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=calrafen;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 承興印刷ConnectionString() As String
+            Get
+                Return CType(Me("承興印刷ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=valdetec;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 旭利印刷ConnectionString1() As String
+            Get
+                Return CType(Me("旭利印刷ConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=taltaria;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 普林彩藝ConnectionString() As String
+            Get
+                Return CType(Me("普林彩藝ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=東莞利羽;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 東莞利羽ConnectionString() As String
+            Get
+                Return CType(Me("東莞利羽ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=東莞利羽圖;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 東莞利羽圖ConnectionString() As String
+            Get
+                Return CType(Me("東莞利羽圖ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=ixmelix;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 欣興印刷ConnectionString() As String
+            Get
+                Return CType(Me("欣興印刷ConnectionString"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=ixmelix;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 欣興印刷ConnectionString1() As String
+            Get
+                Return CType(Me("欣興印刷ConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=ixmelix;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 欣興印刷ConnectionString2() As String
+            Get
+                Return CType(Me("欣興印刷ConnectionString2"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=欣興發票;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 欣興發票ConnectionString1() As String
+            Get
+                Return CType(Me("欣興發票ConnectionString1"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=velvovik;User ID=sa;Password=YOUR_PASSWORD")>  _
+        Public ReadOnly Property 歐樂印刷ConnectionString() As String
+            Get
+                Return CType(Me("歐樂印刷ConnectionString"),String)
             End Get
         End Property
     End Class

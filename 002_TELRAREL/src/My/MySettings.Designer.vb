@@ -123,5 +123,39 @@ Namespace My
                 Return CType(Me("利羽彩藝ConnectionString"),String)
             End Get
         End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property vv資料庫伺服器() As String
+            Get
+                Return CType(Me("vv資料庫伺服器"),String)
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1")>  _
+        Public ReadOnly Property vv連線測試位址() As String
+            Get
+                Return CType(Me("vv連線測試位址"),String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+    
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+    Friend Module MySettingsProperty
+        
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+        Friend ReadOnly Property Settings() As Global.TELRAREL.My.MySettings
+            Get
+                Return Global.TELRAREL.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

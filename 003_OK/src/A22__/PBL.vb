@@ -270,7 +270,10 @@ Namespace A22價目
 		''' values 0 to 255 fit. Change notices go out as "計價方式o", never under this name.
 		''' </summary>
 		<Global.System.ComponentModel.Bindable(True)> _
-		Public WriteOnly Property 計價方式() As frm.A1.E3_計價方式
+		Public Property 計價方式() As frm.A1.E3_計價方式
+			Get
+				Return CType(Me.計價方式o, frm.A1.E3_計價方式)
+			End Get
 			Set
 				Me.計價方式o = value
 			End Set

@@ -1,5 +1,6 @@
 Namespace Ds人事TableAdapters
     
+#If False Then ' second, older copy of ta人事: the complete one is Ds__TableAdapters/Ds__.17.Designer.vb
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.
     '''</summary>
@@ -367,6 +368,7 @@ Namespace Ds人事TableAdapters
             End If
         End Function
     End Class
+#End If
     
     '''<summary>
     '''Represents the connection and commands used to retrieve and save data.

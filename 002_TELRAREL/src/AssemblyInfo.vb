@@ -1,0 +1,7 @@
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+
+<Assembly: AssemblyTitle("TELRAREL")>
+<Assembly: AssemblyProduct("TELRAREL")>
+<Assembly: ComVisible(False)>
+<Assembly: AssemblyVersion("1.0.0.0")>

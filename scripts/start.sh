@@ -1,0 +1,33 @@
+#!/usr/bin/env bash
+# Starts the program (002_TELRAREL) with every host it reaches on this machine:
+#   1. the database: scripts/db-up.sh (PostgreSQL + the SQL Server stand-in on 127.0.0.1:1433 + db/schema.sql),
+#      then the demo rows of scripts/demo-data.sql (a customer who can log in, the settings rows, delivery methods);
+#   2. the FTP host the uploads go to: Debian's pyftpdlib on 127.0.0.1:21 (the port is fixed in the program),
+#      user demo / demo, writing into $FTP_DIR;
+#   3. the HTTP host of the template pictures: python3 -m http.server on 127.0.0.1:$HTTP_PORT serving $PIC_DIR;
+#   4. the program: mono 002_TELRAREL/src/bin/Debug/TELRAREL.exe (arguments passed on: /簡體, /崇源).
+# Login with customer code DEMO01, password 1234 (the settings dialog opens on the first start).
+set -euo pipefail
+ROOT="$(cd "$(dirname "$0")/.." && pwd)"
+STATE_DIR="${STATE_DIR:-/tmp/telrarel-hosts}"
+FTP_DIR="${FTP_DIR:-$STATE_DIR/ftp}"
+PIC_DIR="${PIC_DIR:-$STATE_DIR/pictures}"
+HTTP_PORT="${HTTP_PORT:-8000}"
+mkdir -p "$STATE_DIR" "$FTP_DIR" "$PIC_DIR"
+cd "$ROOT"
+
+[ -f 002_TELRAREL/src/bin/Debug/TELRAREL.exe ] || dotnet build TELRAREL.slnx -nologo -v q
+scripts/db-up.sh scripts/demo-data.sql
+
+running() { [ -f "$1" ] && kill -0 "$(cat "$1")" 2>/dev/null; }
+if ! running "$STATE_DIR/ftp.pid"; then
+  /usr/bin/python3 -m pyftpdlib -i 127.0.0.1 -p 21 -w -d "$FTP_DIR" -u demo -P demo >"$STATE_DIR/ftp.log" 2>&1 &
+  echo $! >"$STATE_DIR/ftp.pid"
+fi
+if ! running "$STATE_DIR/http.pid"; then
+  python3 -m http.server "$HTTP_PORT" --bind 127.0.0.1 --directory "$PIC_DIR" >"$STATE_DIR/http.log" 2>&1 &
+  echo $! >"$STATE_DIR/http.pid"
+fi
+
+export MONO_IOMAP=all
+exec mono 002_TELRAREL/src/bin/Debug/TELRAREL.exe "$@"
