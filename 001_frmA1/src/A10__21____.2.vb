@@ -67,7 +67,7 @@ Public Module App錯誤訊息
 
         ' The mail step runs only when the network is up and a ping to a fixed host answers.
         ' Otherwise v31 stays empty.
-        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("168.95.1.1") Then
+        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.網際網路測試主機) Then
             ' stru錯誤訊息 is a value type, so the filled-in copy must be assigned back.
             oErr = Sub_Send電子郵件(oErr)
         End If
@@ -111,7 +111,7 @@ Public Module App錯誤訊息
         oErr.v23堆疊追蹤 = E_StackTrace
         oErr.v31發送郵件 = ""
 
-        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping("168.95.1.1") Then
+        If My.Computer.Network.IsAvailable AndAlso My.Computer.Network.Ping(My.Settings.網際網路測試主機) Then
             oErr = Sub_Send電子郵件(oErr)
         End If
 

@@ -434,7 +434,7 @@ ex:
     Private Sub vLal狀態2_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles vLal狀態2.DoubleClick
         Select Case Mai_軟體識別
             Case "I"
-                Me.vComboBox1伺服器.Text = "203.0.113.10,8005"
+                Me.vComboBox1伺服器.Text = My.Settings.固定伺服器
                 vIn_saPassWord = "YOUR_SA_PASSWORD"
                 Dim_Module.TOP_In資料庫PassWord = "YOUR_SA_PASSWORD"
                 Me.vButton2測試連線.PerformClick()

@@ -457,7 +457,7 @@ Public Module Mai_Module
     Public Function Mai_是否暢通_網際網路() As Boolean
         Dim ok As Boolean = False
         If My.Computer.Network.IsAvailable Then
-            ok = My.Computer.Network.Ping("168.95.1.1")
+            ok = My.Computer.Network.Ping(My.Settings.網際網路測試主機)
         End If
         Return ok
     End Function

@@ -280,7 +280,7 @@ Partial Public Class SYS_Class
         東莞_中心匯率2_HKD = 0.79
         東莞_中心匯率3_TWD = 0.21
         東莞_中心匯率4_VND = 0.0002986
-        東莞_FTP圖庫_1FTP = "ftp://203.0.113.10"
+        東莞_FTP圖庫_1FTP = My.Settings.東莞FTP圖庫主機
         東莞_FTP圖庫_2Acc = "<FTP_USER>"
         東莞_FTP圖庫_Pass = "<FTP_PASSWORD>"
         東莞_FTP圖庫_Port = "21"

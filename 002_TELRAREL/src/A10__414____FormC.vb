@@ -36,15 +36,15 @@ Public Class A10系統414送貨選單FormC
         With vvDgvA
             .vSetDataSource(m_BsA, False)
             .vSetColumn(0, 送貨欄位.簡稱.ToString, 130)
-            .vSetColumn(1, 送貨欄位.收貨電話1.ToString, 150)
-            .vSetColumn(2, 送貨欄位.地址1.ToString, 140)
-            .vSetColumn(3, 送貨欄位.地址2.ToString, -1)            'Fill
+            .vSetColumn(1, 送貨欄位.電話.ToString, 150)
+            .vSetColumn(2, 送貨欄位.縣市鄉鎮.ToString, 140)
+            .vSetColumn(3, 送貨欄位.送貨地址.ToString, -1)            'Fill
             '==============================================
             .DefaultCellStyle.BackColor = Color.MediumSpringGreen
         End With
         '------------------------------------------
-        m_DsA.BindingTo送貨(Me.VicLabel寶號, 送貨欄位.收貨人)
-        m_DsA.BindingTo送貨(Me.VicLabel序, 送貨欄位.序號)
+        m_DsA.BindingTo送貨(Me.VicLabel寶號, 送貨欄位.稱呼)
+        m_DsA.BindingTo送貨(Me.VicLabel序, 送貨欄位.序)
         '==============================================
         vIs暫停動作 = False
         Me.Cursor = Cursors.Default
@@ -61,7 +61,7 @@ Public Class A10系統414送貨選單FormC
         If vIn_序號 > 0 Then
             Dim Rpos As Int32 = -1 '非負數才有效
             For I As Int32 = 0 To m_BsA.Count - 1
-                If vIn_序號 = Rep_A1VB.Tak1_欄位值(m_BsA, I, 送貨欄位.序號.ToString, 0) Then
+                If vIn_序號 = Rep_A1VB.Tak1_欄位值(m_BsA, I, 送貨欄位.序.ToString, 0) Then
                     Rpos = I
                     m_BsA.Position = I
                     Exit For
@@ -79,7 +79,7 @@ Public Class A10系統414送貨選單FormC
 
     Private Sub subp筆數()
         ' The header shows the visible row count, e.g. 3 rows gives "送貨地址    共 3 筆".
-        vvDgvA.Columns(送貨欄位.地址2.ToString).HeaderText = "送貨地址    共 " & m_BsA.Count.ToString & " 筆"
+        vvDgvA.Columns(送貨欄位.送貨地址.ToString).HeaderText = "送貨地址    共 " & m_BsA.Count.ToString & " 筆"
     End Sub
 
     ''' <summary>

@@ -798,12 +798,12 @@ Public Class A11華山主程式Form
 
           If chk1.Checked Then
             iPF序 = Frm1.Ret_Lst序(i1)
-            iPosition = Frm1.Ret_Bs加工對應.Find(PAB欄位.序號.ToString, iPF序)
+            iPosition = Frm1.Ret_Bs加工對應.Find(PAB欄位.序.ToString, iPF序)
             If iPosition > -1 Then
               O2另計 = New OT另計()
-              O2另計.PB序號 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.對應PB序號.ToString, 0)
-              O2另計.項目 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.名稱.ToString, "")
-              If O2另計.項目.Length = 0 Then O2另計.項目 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.說明.ToString, "")
+              O2另計.PB序號 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.PB序號.ToString, 0)
+              O2另計.項目 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.項目.ToString, "")
+              If O2另計.項目.Length = 0 Then O2另計.項目 = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.品名.ToString, "")
               O2另計.對應PB = Rep_A1VB.Tak1_欄位值(Frm1.Ret_Bs加工對應, iPosition, PAB欄位.對應PB.ToString, False)
               P1.Add另計(O2另計)
             End If

@@ -320,23 +320,23 @@ Label_Nxet:
 
 		With Me.vvListBox群組
 			.DataSource = Me.m_bs分類(0)
-			.DisplayMember = A22價目.PP欄位.名稱.ToString
+			.DisplayMember = A22價目.PP欄位.項目.ToString
 			.ValueMember = A22價目.PP欄位.序號.ToString
 		End With ' Me.vvListBox群組
 
 		With Me.vvListBox大分類
 			.DataSource = Me.m_bs分類(A22價目.E_分類.大分類)
-			.DisplayMember = A22價目.PP欄位.名稱.ToString
+			.DisplayMember = A22價目.PP欄位.項目.ToString
 			.ValueMember = A22價目.PP欄位.序號.ToString
 		End With ' Me.vvListBox大分類
 		With Me.vvListBox1
 			.DataSource = Me.m_bs分類(A22價目.E_分類.分類1)
-			.DisplayMember = A22價目.PP欄位.名稱.ToString
+			.DisplayMember = A22價目.PP欄位.項目.ToString
 			.ValueMember = A22價目.PP欄位.序號.ToString
 		End With ' Me.vvListBox1
 		With Me.vvListBox2
 			.DataSource = Me.m_bs分類(A22價目.E_分類.分類2)
-			.DisplayMember = A22價目.PP欄位.名稱.ToString
+			.DisplayMember = A22價目.PP欄位.項目.ToString
 			.ValueMember = A22價目.PP欄位.序號.ToString
 		End With ' Me.vvListBox2
 		Me.m_bs分類(A22價目.E_分類.大分類).Filter = " 大圖 = 0 " ' 大分類不含大圖 

@@ -346,8 +346,8 @@ Partial Public Class A12華山傳檔更名Form
 
             With vvListBox3
                 .DataSource = m_bs分類(4)
-                .DisplayMember = PP欄位.PP項目.ToString
-                .ValueMember = PP欄位.PP序號.ToString
+                .DisplayMember = PP欄位.項目.ToString
+                .ValueMember = PP欄位.序號.ToString
                 If .Items.Count > 0 Then
                     ' The selection is left alone while the user is working in the list.
                     If Not vvListBox3.Focused Then .SelectedIndex = 0

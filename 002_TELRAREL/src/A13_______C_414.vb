@@ -25,15 +25,15 @@ Public Class A10系統414送貨選單增修FormC
         Me.Cursor = Cursors.WaitCursor
         m_City.Set地址選單(送貨郵遞區號TextBox, 送貨縣市ComboBox, 送貨鄉鎮ComboBox)
 
-        m_DsA.BindingTo送貨(簡稱TextBox, OK.A12客戶.送貨欄位.送貨簡稱)
-        m_DsA.BindingTo送貨(送貨稱呼TextBox, OK.A12客戶.送貨欄位.送貨寶號)
+        m_DsA.BindingTo送貨(簡稱TextBox, OK.A12客戶.送貨欄位.簡稱)
+        m_DsA.BindingTo送貨(送貨稱呼TextBox, OK.A12客戶.送貨欄位.稱呼)
 
-        m_DsA.BindingTo送貨(送貨電話TextBox, OK.A12客戶.送貨欄位.送貨電話)
-        m_DsA.BindingTo送貨(送貨接洽人TextBox, OK.A12客戶.送貨欄位.送貨接洽)
-        m_DsA.BindingTo送貨(送貨郵遞區號TextBox, OK.A12客戶.送貨欄位.送貨郵遞區號)
-        m_DsA.BindingTo送貨(縣市鄉鎮TextBox, OK.A12客戶.送貨欄位.送貨縣市鄉鎮)
+        m_DsA.BindingTo送貨(送貨電話TextBox, OK.A12客戶.送貨欄位.電話)
+        m_DsA.BindingTo送貨(送貨接洽人TextBox, OK.A12客戶.送貨欄位.接洽人)
+        m_DsA.BindingTo送貨(送貨郵遞區號TextBox, OK.A12客戶.送貨欄位.郵遞區號)
+        m_DsA.BindingTo送貨(縣市鄉鎮TextBox, OK.A12客戶.送貨欄位.縣市鄉鎮)
         m_DsA.BindingTo送貨(送貨地址TextBox, OK.A12客戶.送貨欄位.送貨地址)
-        m_DsA.BindingTo送貨(送貨備註TextBox, OK.A12客戶.送貨欄位.送貨備註)
+        m_DsA.BindingTo送貨(送貨備註TextBox, OK.A12客戶.送貨欄位.備註)
 
         Me.Show()
         If Me.v1操作模式 = EE_操作模式.新增 Then

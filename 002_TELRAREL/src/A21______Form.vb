@@ -271,7 +271,7 @@ Public Class A21採購商品材料Form
             .入單來源 = Rep_SYTAREX.TOP_本機_公司序號
             .服務業務 = T_Module.T_X11客戶傳檔.服務業務
             .助理業務 = T_Module.T_X11客戶傳檔.助理業務
-            .訂單類別E = OK.E1_訂單類別.商品傳檔
+            .訂單類別E = OK.A3訂單.E1_訂單類別.商品傳檔
             .訂單日期 = m_現在時間
             .會員等級 = T_Module.T_價格序號
             .稅別 = T_Module.T_X11客戶傳檔.營業稅別

@@ -50,7 +50,7 @@ Public Class C10傳檔11選加工項目Form
         vIs暫停動作 = True
 
         For I As Integer = 0 To m_bs對應.Count - 1
-            ss群組 = Tak1_欄位值(m_bs對應, I, PAB欄位.A群組.ToString, "")
+            ss群組 = Tak1_欄位值(m_bs對應, I, PAB欄位.加工群組.ToString, "")
             ' Groups appear in order of first appearance, and an empty group value forms its own
             ' group.
             If m_Lst群組.FindIndex(Function(r) r = ss群組) < 0 Then
@@ -83,7 +83,7 @@ Public Class C10傳檔11選加工項目Form
 
         ' Single quotes are doubled so a group name containing one does not break the filter
         ' expression.
-        ss篩選 = PAB欄位.A群組.ToString & " = '" & Replace(ssTit, "'", "''") & "'"
+        ss篩選 = PAB欄位.加工群組.ToString & " = '" & Replace(ssTit, "'", "''") & "'"
         m_bs對應.Filter = ss篩選
 
         Dim oPan群 As Panel = new群組vvPanel()
@@ -98,9 +98,9 @@ Public Class C10傳檔11選加工項目Form
 
         For I As Integer = 0 To m_bs對應.Count - 1
 
-            ssX = Tak1_欄位值(m_bs對應, I, PAB欄位.A加工項目.ToString, "")
-            nnX = Tak1_欄位值(m_bs對應, I, PAB欄位.A加工Tag.ToString, 0)
-            nn序 = Tak1_欄位值(m_bs對應, I, PAB欄位.A序.ToString, 0)
+            ssX = Tak1_欄位值(m_bs對應, I, PAB欄位.加工項目.ToString, "")
+            nnX = Tak1_欄位值(m_bs對應, I, PAB欄位.分組.ToString, 0)
+            nn序 = Tak1_欄位值(m_bs對應, I, PAB欄位.序.ToString, 0)
 
             Dim oChk As CheckBox = new群組vvChk(ssX, nnX)
             oChk.Checked = m_Lst已選加工的序.Contains(nn序)

@@ -591,7 +591,7 @@ Module Module合版更名
                         Dim n數量 As Integer = 0
                         Dim s單價數量 As String = ""
                         For ii = 0 To mDs合版.BindingSource價格.Count - 1
-                            n數量 = Tak1_欄位值(mDs合版.BindingSource價格, ii, PA3欄位.A7_數量.ToString, 0)
+                            n數量 = Tak1_欄位值(mDs合版.BindingSource價格, ii, PA3欄位.數量.ToString, 0)
                             ' Each entry shows the approximate price for a single design and a
                             ' single mould.
                             s單價數量 = subp單價大約元(mDs合版, mDc訂單, _

@@ -546,3 +546,12 @@ Namespace A91人事
         跨區
     End Enum
 End Namespace
+Namespace L01
+    ''' <summary>columns of L01_Ds規格尺寸.規格尺寸</summary>
+    Public Enum 規格欄位
+        規格
+        尺寸
+        順序
+        備註
+    End Enum
+End Namespace

@@ -117,3 +117,8 @@ Namespace A3訂單
         未定義 = 0
     End Enum
 End Namespace
+
+''' <summary>OK's name for the maker's barcode-font encoder (TELRAREL creates it as OK.FontEncoder).</summary>
+Public Class FontEncoder
+    Inherits VicComponent.FontEncoder
+End Class

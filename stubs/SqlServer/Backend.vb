@@ -48,7 +48,7 @@ Public Class ExecResult
 End Class
 
 Public Class Backend
-    Public Shared PgConnection As String = "Host=127.0.0.1;Port=5432;Username=postgres"
+    Public Shared PgConnection As String = "Host=127.0.0.1;Port=5433;Username=postgres"
     Private Shared ReadOnly Metas As New Dictionary(Of String, DbMeta)
     Private Shared ReadOnly CreateLock As New Object()
 
@@ -58,7 +58,7 @@ Public Class Backend
     Public Meta As DbMeta
 
     ''' <summary>The helpers every database gets: schema dbo, T-SQL's tinyint, SCOPE_IDENTITY, string +, bit = int …</summary>
-    Private Const Prelude As String = "
+    Public Const Prelude As String = "
 CREATE SCHEMA IF NOT EXISTS dbo;
 CREATE TABLE public.__names (lower_name text PRIMARY KEY, name text NOT NULL);
 CREATE TABLE public.__procs (name text PRIMARY KEY, source text NOT NULL);
@@ -79,9 +79,21 @@ CREATE OPERATOR public.<> (LEFTARG = boolean, RIGHTARG = integer, FUNCTION = pub
 CREATE OPERATOR public.= (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = public.int_eq_bool);
 CREATE OPERATOR public.<> (LEFTARG = integer, RIGHTARG = boolean, FUNCTION = public.int_ne_bool);
 CREATE AGGREGATE public.sum(integer) (SFUNC = int4pl, STYPE = integer);
-CREATE AGGREGATE public.sum(smallint) (SFUNC = int42pl, STYPE = integer);
+CREATE FUNCTION public.sum_int2(integer, smallint) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $2 IS NULL THEN $1 ELSE COALESCE($1, 0) + $2 END';
+CREATE AGGREGATE public.sum(smallint) (SFUNC = public.sum_int2, STYPE = integer);
 CREATE AGGREGATE public.max(boolean) (SFUNC = boolor_statefunc, STYPE = boolean);
 CREATE AGGREGATE public.min(boolean) (SFUNC = booland_statefunc, STYPE = boolean);
+CREATE FUNCTION public.tsql_trunc(integer) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT $1';
+CREATE FUNCTION public.tsql_trunc(bigint) RETURNS bigint LANGUAGE sql IMMUTABLE AS 'SELECT $1';
+CREATE FUNCTION public.tsql_trunc(smallint) RETURNS smallint LANGUAGE sql IMMUTABLE AS 'SELECT $1';
+CREATE FUNCTION public.tsql_trunc(numeric) RETURNS numeric LANGUAGE sql IMMUTABLE AS 'SELECT trunc($1)';
+CREATE FUNCTION public.tsql_trunc(double precision) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT trunc($1)';
+CREATE FUNCTION public.tsql_trunc(real) RETURNS double precision LANGUAGE sql IMMUTABLE AS 'SELECT trunc($1)';
+CREATE FUNCTION public.tsql_trunc(boolean) RETURNS integer LANGUAGE sql IMMUTABLE AS 'SELECT CASE WHEN $1 THEN 1 ELSE 0 END';
+CREATE FUNCTION public.tsql_trunc(text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT trim($1)';
+CREATE FUNCTION public.tsql_isnull(anycompatible, anycompatible) RETURNS anycompatible LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
+CREATE FUNCTION public.tsql_isnull(text, text) RETURNS text LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2)';
+CREATE FUNCTION public.tsql_isnull(boolean, integer) RETURNS boolean LANGUAGE sql IMMUTABLE AS 'SELECT COALESCE($1, $2 <> 0)';
 UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND casttarget = 'boolean'::regtype;
 "
 
@@ -95,6 +107,7 @@ UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND c
         b.SearchPath = "dbo,public,pg_catalog"
         b.IncludeErrorDetail = True
         b.Enlist = False
+        b.Pooling = False      ' SqlClient pools on its side; a database rebuilt by the loader leaves no stale connections here
         Return b.ConnectionString
     End Function
 
@@ -112,12 +125,17 @@ UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND c
                     cmd.ExecuteNonQuery()
                 End Using
             End Using
-            Using c As New NpgsqlConnection(ConnString(name))
-                c.Open()
-                Using cmd As New NpgsqlCommand(Prelude, c)
-                    cmd.ExecuteNonQuery()
+            Try
+                Using c As New NpgsqlConnection(ConnString(name))
+                    c.Open()
+                    Using cmd As New NpgsqlCommand(Prelude, c)
+                        cmd.ExecuteNonQuery()
+                    End Using
                 End Using
-            End Using
+            Catch
+                DropDatabase(db)
+                Throw
+            End Try
         End SyncLock
     End Sub
 
@@ -149,7 +167,7 @@ UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND c
         SyncLock Metas
             If Not Metas.TryGetValue(PgName(db), Meta) Then Meta = New DbMeta() : Metas(PgName(db)) = Meta
         End SyncLock
-        If Not Meta.Loaded Then Meta.Load(Conn)
+        Meta.Load(Conn)        ' the loader may have rebuilt the database since
     End Sub
 
     Public Sub Close()
@@ -237,8 +255,8 @@ UPDATE pg_cast SET castcontext = 'a' WHERE castsource = 'integer'::regtype AND c
                 name = spelled
             End If
             If name = "?column?" Then name = ""
-            Dim tiny = col.TableOID.HasValue AndAlso col.ColumnAttributeNumber.HasValue AndAlso col.TableOID.Value <> 0 AndAlso
-                Meta.TinyCols.Contains(col.TableOID.Value.ToString() & ":" & col.ColumnAttributeNumber.Value.ToString())
+            Dim tiny = col.ColumnAttributeNumber.HasValue AndAlso col.TableOID <> 0 AndAlso
+                Meta.TinyCols.Contains(col.TableOID.ToString() & ":" & col.ColumnAttributeNumber.Value.ToString())
             rs.Columns.Add(New ResultColumn With {.Name = name, .Type = TypeOf_(r.GetDataTypeName(i), col, rs.Rows, i, tiny)})
         Next
         Return rs

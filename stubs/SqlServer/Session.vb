@@ -88,7 +88,7 @@ Public Class Session
 
     Public Sub New(client As TcpClient)
         _client = client
-        _io = New TdsPackets(client.GetStream())
+        If client IsNot Nothing Then _io = New TdsPackets(client.GetStream())
     End Sub
 
     Public Sub Run()
@@ -138,6 +138,7 @@ Public Class Session
         Catch
         End Try
         _txId = 0
+        TranCount = 0
         NoCount = False
     End Sub
 
@@ -203,7 +204,7 @@ Public Class Session
     Private Shared Function SkipAllHeaders(msg As Byte()) As Integer
         If msg.Length >= 4 Then
             Dim total = BitConverter.ToInt32(msg, 0)
-            If total >= 4 AndAlso total <= msg.Length AndAlso total < 1000 Then Return total
+            If total >= 4 AndAlso total <= msg.Length AndAlso total < 65536 Then Return total
         End If
         Return 0
     End Function
@@ -261,7 +262,7 @@ Public Class Session
                 Case 7, 8
                     r.BVarchar()
                     Dim flags = If(r.AtEnd, 0, r.U8())
-                    If kind = 7 Then CommitTran(res) Else RollbackTran(res)
+                    If kind = 7 Then CommitTran(res, True) Else RollbackTran(res)
                     If (flags And 1) <> 0 Then BeginTran(res)
                 Case 0
                     res.EnvChangeBytes(16, New Byte() {}, New Byte() {})
@@ -274,15 +275,23 @@ Public Class Session
         Return res.Finish(&HFD)
     End Function
 
+    ''' <summary>@@TRANCOUNT: BEGIN TRAN nests, COMMIT ends the transaction only at the outermost level, ROLLBACK ends it at once.</summary>
+    Public TranCount As Integer
+
     Public Sub BeginTran(res As Response)
+        TranCount += 1
         If Db.InTransaction Then Return
+        TranCount = 1
         Db.Begin()
         _txId = Threading.Interlocked.Increment(_nextTx)
         res.EnvChangeBytes(8, BitConverter.GetBytes(_txId), New Byte() {})
     End Sub
 
-    Public Sub CommitTran(res As Response)
+    Public Sub CommitTran(res As Response, Optional outermost As Boolean = False)
         If Not Db.InTransaction Then Return
+        TranCount -= 1
+        If TranCount > 0 AndAlso Not outermost Then Return
+        TranCount = 0
         Db.Commit()
         res.EnvChangeBytes(9, New Byte() {}, BitConverter.GetBytes(_txId))
         _txId = 0
@@ -290,6 +299,7 @@ Public Class Session
 
     Public Sub RollbackTran(res As Response)
         If Not Db.InTransaction Then Return
+        TranCount = 0
         Db.Rollback()
         res.EnvChangeBytes(10, New Byte() {}, BitConverter.GetBytes(_txId))
         _txId = 0

@@ -156,7 +156,7 @@ End Class
 Public Class TdsType
     ' type codes
     Public Const NULLTYPE As Byte = &H1F, INT1 As Byte = &H30, BIT As Byte = &H32, INT2 As Byte = &H34, INT4 As Byte = &H38
-    Public Const DATETIM4 As Byte = &H3A, FLT4 As Byte = &H3B, MONEY As Byte = &H3C, DATETIME As Byte = &H3D, FLT8 As Byte = &H3E
+    Public Const DATETIM4 As Byte = &H3A, FLT4 As Byte = &H3B, MONEY As Byte = &H3C, DATETIM8 As Byte = &H3D, FLT8 As Byte = &H3E
     Public Const MONEY4 As Byte = &H7A, INT8 As Byte = &H7F
     Public Const GUIDTYPE As Byte = &H24, INTN As Byte = &H26, BITN As Byte = &H68, DECIMALN As Byte = &H6A, NUMERICN As Byte = &H6C
     Public Const FLTN As Byte = &H6D, MONEYN As Byte = &H6E, DATETIMN As Byte = &H6F, DATEN As Byte = &H28, TIMEN As Byte = &H29
@@ -192,7 +192,7 @@ Public Class TdsType
             Case INT1, BIT : Return 1
             Case INT2 : Return 2
             Case INT4, DATETIM4, FLT4, MONEY4 : Return 4
-            Case MONEY, DATETIME, FLT8, INT8 : Return 8
+            Case MONEY, DATETIM8, FLT8, INT8 : Return 8
         End Select
         Return -1
     End Function
@@ -200,7 +200,7 @@ Public Class TdsType
     Public Shared Function Read(r As TdsReader) As TdsType
         Dim t As New TdsType(CByte(r.U8()))
         Select Case t.Code
-            Case NULLTYPE, INT1, BIT, INT2, INT4, DATETIM4, FLT4, MONEY, DATETIME, FLT8, MONEY4, INT8
+            Case NULLTYPE, INT1, BIT, INT2, INT4, DATETIM4, FLT4, MONEY, DATETIM8, FLT8, MONEY4, INT8
                 t.Len = FixedSize(t.Code)
             Case GUIDTYPE, INTN, BITN, FLTN, MONEYN, DATETIMN, CHARTYPE, VARCHARTYPE, BINARYTYPE, VARBINARYTYPE
                 t.Len = r.U8()
@@ -261,7 +261,7 @@ Public Class TdsType
         Dim n As Integer
         Select Case Code
             Case NULLTYPE : Return DBNull.Value
-            Case INT1, BIT, INT2, INT4, DATETIM4, FLT4, MONEY, DATETIME, FLT8, MONEY4, INT8
+            Case INT1, BIT, INT2, INT4, DATETIM4, FLT4, MONEY, DATETIM8, FLT8, MONEY4, INT8
                 n = Len
             Case BIGVARBIN, BIGBINARY, BIGVARCHR, BIGCHAR, NVARCHAR, NCHAR, XML
                 If IsPlp Then
@@ -307,7 +307,7 @@ Public Class TdsType
                 If n = 4 Then Return BitConverter.ToInt32(b, 0) / 10000D
                 Dim v = (CLng(BitConverter.ToInt32(b, 0)) << 32) Or BitConverter.ToUInt32(b, 4)
                 Return v / 10000D
-            Case DATETIME, DATETIM4, DATETIMN
+            Case DATETIM8, DATETIM4, DATETIMN
                 If n = 4 Then Return Base1900.AddDays(BitConverter.ToUInt16(b, 0)).AddMinutes(BitConverter.ToUInt16(b, 2))
                 Dim days = BitConverter.ToInt32(b, 0)
                 Dim ticks300 = BitConverter.ToUInt32(b, 4)
@@ -416,7 +416,7 @@ Public Class TdsType
                 Dim days = CInt((AsDate(v).Date - New DateTime(1, 1, 1)).TotalDays)
                 w.U8(3) : w.U8(days) : w.U8(days >> 8) : w.U8(days >> 16)
             Case TIMEN
-                Dim ts = If(TypeOf v Is TimeSpan, DirectCast(v, TimeSpan), AsDate(v).TimeOfDay)
+                Dim ts = If(TypeOf v Is TimeSpan, DirectCast(v, TimeSpan), If(TypeOf v Is TimeOnly, DirectCast(v, TimeOnly).ToTimeSpan(), AsDate(v).TimeOfDay))
                 w.U8(5) : WriteTime(w, ts.Ticks)
             Case DATETIME2N
                 Dim dt = AsDate(v)
@@ -474,7 +474,7 @@ Public Class TdsType
             Case FLT8 : Return "double precision"
             Case FLTN : Return If(Len = 4, "real", "double precision")
             Case MONEY, MONEY4, MONEYN, DECIMALN, NUMERICN : Return "numeric"
-            Case DATETIME, DATETIM4, DATETIMN, DATETIME2N : Return "timestamp"
+            Case DATETIM8, DATETIM4, DATETIMN, DATETIME2N : Return "timestamp"
             Case DATETIMEOFFSETN : Return "timestamptz"
             Case DATEN : Return "date"
             Case TIMEN : Return "time"

@@ -154,6 +154,71 @@ Public Module Lexer
             If t.Value Is Nothing Then t.Value = t.Text
             res.Add(t)
         End While
+        If res.Any(Function(x) x.Kind = TokKind.Op AndAlso (x.Text = "&" OrElse x.Text = "|" OrElse x.Text = "^")) Then Return BitPrecedence(res)
+        Return res
+    End Function
+
+    Private ReadOnly Separators As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+        "AND", "OR", "NOT", "WHERE", "FROM", "SELECT", "SET", "THEN", "ELSE", "WHEN", "END", "AS", "ON", "IS", "IN", "LIKE", "BETWEEN",
+        "ORDER", "GROUP", "BY", "HAVING", "UNION", "ASC", "DESC", "JOIN", "INNER", "LEFT", "RIGHT", "OUTER", "CROSS", "FULL", "CASE",
+        "VALUES", "INTO", "UPDATE", "DELETE", "INSERT", "ESCAPE", "EXISTS", "RETURN", "IF", "WHILE", "BEGIN", "DECLARE", "EXEC", "EXECUTE", "TOP", "DISTINCT"}
+
+    ''' <summary>T-SQL gives + - &amp; | ^ one precedence, left to right; PostgreSQL binds + - tighter.
+    ''' Runs mixing them get explicit parentheses: a | b ^ c + d → ((a | b) ^ c) + d.</summary>
+    Private Function BitPrecedence(t As List(Of Tok)) As List(Of Tok)
+        Dim res As New List(Of Tok)
+        Dim i = 0
+        Dim lp = Function() New Tok With {.Kind = TokKind.LParen, .Text = "(", .Value = "("}
+        Dim rp = Function() New Tok With {.Kind = TokKind.RParen, .Text = ")", .Value = ")"}
+        Dim isAddOp = Function(k As Tok) k.Kind = TokKind.Op AndAlso (k.Text = "+" OrElse k.Text = "-" OrElse k.Text = "&" OrElse k.Text = "|" OrElse k.Text = "^")
+        While i < t.Count
+            ' read a run: operand (op operand)*
+            Dim operands As New List(Of List(Of Tok))
+            Dim ops As New List(Of Tok)
+            Do
+                Dim opnd As New List(Of Tok)
+                Dim j = i
+                While j < t.Count
+                    Dim k = t(j)
+                    If k.Kind = TokKind.LParen Then
+                        Dim d = 0, e = j
+                        For e = j To t.Count - 1
+                            If t(e).Kind = TokKind.LParen Then d += 1
+                            If t(e).Kind = TokKind.RParen Then d -= 1 : If d = 0 Then Exit For
+                        Next
+                        If e >= t.Count Then e = t.Count - 1
+                        opnd.Add(k)
+                        opnd.AddRange(BitPrecedence(t.GetRange(j + 1, e - j - 1)))
+                        If t(e).Kind = TokKind.RParen Then opnd.Add(t(e))
+                        j = e + 1 : Continue While
+                    End If
+                    If k.Kind = TokKind.RParen OrElse k.Kind = TokKind.Comma OrElse k.Kind = TokKind.Semi Then Exit While
+                    If k.Kind = TokKind.Op AndAlso Not (k.Text = "*" OrElse k.Text = "/" OrElse k.Text = "%" OrElse k.Text = "~") Then
+                        If Not (isAddOp(k) AndAlso opnd.Count = 0) Then Exit While    ' a leading sign belongs to the operand
+                    End If
+                    If k.Kind = TokKind.Word AndAlso Separators.Contains(k.Text) AndAlso Not (j + 1 < t.Count AndAlso t(j + 1).Kind = TokKind.LParen AndAlso (k.IsWord("LEFT", "RIGHT"))) Then Exit While
+                    opnd.Add(k) : j += 1
+                End While
+                i = j
+                operands.Add(opnd)
+                If opnd.Count > 0 AndAlso i < t.Count AndAlso isAddOp(t(i)) Then ops.Add(t(i)) : i += 1 Else Exit Do
+            Loop
+            If ops.Count >= 2 AndAlso ops.Any(Function(o) o.Text <> "+" AndAlso o.Text <> "-") Then
+                For n = 1 To ops.Count - 1 : res.Add(lp()) : Next
+                res.AddRange(operands(0))
+                For n = 0 To ops.Count - 1
+                    res.Add(ops(n)) : res.AddRange(operands(n + 1))
+                    If n < ops.Count - 1 Then res.Add(rp())
+                Next
+            Else
+                For n = 0 To operands.Count - 1
+                    res.AddRange(operands(n))
+                    If n < ops.Count Then res.Add(ops(n))
+                Next
+            End If
+            ' the token that ended the run (a comparison, a comma, a keyword …)
+            If i < t.Count Then res.Add(t(i)) : i += 1
+        End While
         Return res
     End Function
 End Module
@@ -261,6 +326,26 @@ Public Class Translator
                         End If
                     End If
                     If u = "COLLATE" AndAlso nxt IsNot Nothing Then i += 2 : Continue While
+                    ' CROSS APPLY → CROSS JOIN LATERAL; OUTER APPLY (…) AS x → LEFT JOIN LATERAL (…) AS x ON true
+                    If (u = "CROSS" OrElse u = "OUTER") AndAlso nxt IsNot Nothing AndAlso nxt.IsWord("APPLY") Then
+                        sb.Append(If(u = "CROSS", " CROSS JOIN LATERAL", " LEFT JOIN LATERAL"))
+                        i += 2
+                        If u = "OUTER" Then
+                            Dim j = i
+                            If j < b AndAlso t(j).Kind = TokKind.LParen Then
+                                j = Closing(t, j) + 1
+                            Else
+                                While j + 1 < b AndAlso t(j + 1).Kind = TokKind.Dot : j += 2 : End While
+                                j += 1
+                                If j < b AndAlso t(j).Kind = TokKind.LParen Then j = Closing(t, j) + 1
+                            End If
+                            If j < b AndAlso t(j).IsWord("AS") Then j += 1
+                            If j < b AndAlso (t(j).Kind = TokKind.QuotedId OrElse (t(j).Kind = TokKind.Word AndAlso Not Keywords.Contains(t(j).Text))) Then j += 1
+                            sb.Append(" ").Append(Translate(t, i, j).Trim()).Append(" ON true")
+                            i = j
+                        End If
+                        Continue While
+                    End If
                     If PgReserved.Contains(k.Text) AndAlso Not (nxt IsNot Nothing AndAlso nxt.Kind = TokKind.LParen) Then
                         Remember(k.Text)
                         sb.Append(" "c).Append(Quote(k.Text))
@@ -274,7 +359,10 @@ Public Class Translator
                 Case TokKind.Str
                     sb.Append(" "c).Append(Lit(k.Value))
                 Case TokKind.Number
-                    If k.Text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then
+                    If k.Text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) AndAlso k.Text.Length <= 10 AndAlso k.Text.Length > 2 Then
+                        ' short binary constants are used as numbers (flags & 0x10)
+                        sb.Append(" "c).Append(Convert.ToInt64(k.Text.Substring(2), 16).ToString())
+                    ElseIf k.Text.StartsWith("0x", StringComparison.OrdinalIgnoreCase) Then
                         sb.Append(" '\x").Append(k.Text.Substring(2)).Append("'::bytea")
                     Else
                         sb.Append(" "c).Append(k.Text)
@@ -435,6 +523,8 @@ Public Class Translator
             Return "CAST(regexp_replace(CAST(" & x & " AS text), '^(\d{4})[./](\d{1,2})[./](\d{1,2})', '\1-\2-\3') AS " & pgType & ")"
         End If
         If pgType = "boolean" Then Return "CAST(CAST(" & x & " AS text) AS boolean)"
+        ' SQL Server truncates towards zero where PostgreSQL rounds
+        If pgType = "integer" OrElse pgType = "bigint" OrElse pgType = "smallint" OrElse pgType = "public.tinyint" Then Return "CAST(public.tsql_trunc(" & x & ") AS " & pgType & ")"
         Return "CAST(" & x & " AS " & pgType & ")"
     End Function
 
@@ -444,7 +534,7 @@ Public Class Translator
         Dim A1 = Function() Arg(t, args(1))
         Dim A2 = Function() Arg(t, args(2))
         Select Case u
-            Case "ISNULL" : Return "COALESCE(" & A0() & ", " & A1() & ")"
+            Case "ISNULL" : Return "public.tsql_isnull(" & A0() & ", " & A1() & ")"
             Case "GETDATE", "SYSDATETIME", "CURRENT_TIMESTAMP" : Return "LOCALTIMESTAMP"
             Case "GETUTCDATE", "SYSUTCDATETIME" : Return "(now() AT TIME ZONE 'UTC')"
             Case "LEN" : Return "length(rtrim(CAST(" & A0() & " AS text)))"
@@ -464,6 +554,13 @@ Public Class Translator
             Case "NEWID" : Return "gen_random_uuid()"
             Case "SCOPE_IDENTITY" : Return "public.scope_identity()"
             Case "IDENT_CURRENT" : Return "public.scope_identity()"
+            Case "OBJECT_ID"
+                If t(args(0).Item1).Kind <> TokKind.Str Then Return Nothing
+                Dim parts = t(args(0).Item1).Value.Split("."c).Select(Function(x) x.Trim("["c, "]"c, """"c).ToLowerInvariant()).ToList()
+                If parts.Count = 1 Then parts.Insert(0, "dbo")
+                While parts.Count > 2 : parts.RemoveAt(0) : End While
+                Dim rel = Lit(String.Join(".", parts.Select(Function(x) """" & x.Replace("""", """""") & """")))
+                Return "COALESCE(CAST(CAST(to_regclass(" & rel & ") AS oid) AS integer), (SELECT 1 FROM public.__procs WHERE name = " & Lit(String.Join(".", parts)) & "))"
             Case "DB_NAME" : Return "current_database()"
             Case "USER_NAME", "SUSER_SNAME", "SUSER_NAME", "CURRENT_USER" : Return "'dbo'"
             Case "HOST_NAME", "APP_NAME" : Return "''"

@@ -70,7 +70,8 @@ Namespace Vic
                                         End If
                                     End Sub
             End If
-            control.DataBindings.Remove(control.DataBindings(prop))
+            Dim old = control.DataBindings(prop)
+            If old IsNot Nothing Then control.DataBindings.Remove(old)
             control.DataBindings.Add(b)
             Return b
         End Function

@@ -159,14 +159,13 @@ Namespace Vic
             End Set
         End Property
 
+        ''' <summary>ReadOnly shows the value in the mask label over the editor; the other modes edit.</summary>
         Protected Overridable Sub ApplyMaskMode()
-            Dim isMask = (m_maskMode = EE_Vic遮罩模式.Mask)
+            Dim isMask = (m_maskMode = EE_Vic遮罩模式.ReadOnly)
+            UpdateMask()
             m_mask.Visible = isMask
             m_editor.Visible = Not isMask
-            SetEditorReadOnly(m_maskMode = EE_Vic遮罩模式.ReadOnly)
-            UpdateMask()
-        End Sub
-        Protected Overridable Sub SetEditorReadOnly(ByVal value As Boolean)
+            If isMask Then m_mask.BringToFront()
         End Sub
 
         ''' <summary>Text shown by the mask label.</summary>
@@ -203,7 +202,7 @@ Namespace Vic
 
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
-            ApplyDefault()
+            If DataBindings.Count = 0 Then ApplyDefault()
         End Sub
         Protected Overridable Sub ApplyDefault()
             If vvDefault IsNot Nothing AndAlso Not TypeOf vvDefault Is DBNull AndAlso m_editor.Text = "" Then
@@ -234,8 +233,7 @@ Namespace Vic
                 edW = Math.Max(w - noteW - capW, 0)
             End If
             m_caption.SetBounds(0, 0, capW, h)
-            Dim edH = If(EditorFillsHeight(), h, Math.Min(m_editor.PreferredSize.Height, h))
-            If edH <= 0 Then edH = h
+            Dim edH = If(EditorFillsHeight(), h, Math.Min(m_editor.Font.Height + 8, h))
             m_editor.SetBounds(capW, Math.Max((h - edH) \ 2, 0), edW, edH)
             m_mask.SetBounds(capW, 0, edW, h)
             m_note.SetBounds(capW + edW, 0, noteW, h)
@@ -312,9 +310,6 @@ Namespace Vic
         Protected Overrides Function EditorFillsHeight() As Boolean
             Return Box.Multiline
         End Function
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            Box.ReadOnly = value
-        End Sub
         Public Sub SelectAll()
             Box.SelectAll()
         End Sub
@@ -389,9 +384,6 @@ Namespace Vic
                 Return DirectCast(m_editor, ComboBox)
             End Get
         End Property
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            Box.Enabled = Not value
-        End Sub
 
         Public Property DataSource As Object
             Get
@@ -523,9 +515,6 @@ Namespace Vic
                 Return DirectCast(m_editor, NumericUpDown)
             End Get
         End Property
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            Box.ReadOnly = value
-        End Sub
         Protected Overrides Function MaskText() As String
             If vvFormatString <> "" Then Return Box.Value.ToString(vvFormatString)
             Return Box.Value.ToString("N" & Box.DecimalPlaces)
@@ -627,9 +616,6 @@ Namespace Vic
                 Return DirectCast(m_editor, DateTimePicker)
             End Get
         End Property
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            Box.Enabled = Not value
-        End Sub
         Protected Overrides Sub ApplyDefault()
             If TypeOf vvDefault Is Date Then Value = CDate(vvDefault)
         End Sub
@@ -733,9 +719,6 @@ Namespace Vic
         Protected Overrides Function EditorFillsHeight() As Boolean
             Return True
         End Function
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            Box.ReadOnly = value
-        End Sub
         Public Property MaxLength As Integer
             Get
                 Return Box.MaxLength
@@ -765,9 +748,6 @@ Namespace Vic
 
         Public Sub New()
             MyBase.New(New TextBox())
-        End Sub
-        Protected Overrides Sub SetEditorReadOnly(ByVal value As Boolean)
-            DirectCast(m_editor, TextBox).ReadOnly = value
         End Sub
 
         ''' <summary>Round to the near standard size (kept; the text is taken as typed).</summary>

@@ -1,10 +1,13 @@
 ' Stand-in for the maker's library (Vic): its enums, written from their callers in this repository.
 ' Member values are not known from the callers; members that several eras of callers spell
-' differently are aliases with one value (e.g. 內含 / 內含稅 / 稅內含).
+' differently are aliases with one value (e.g. 內含 / 內含稅 / 稅內含). Within such a group the
+' members are ordered so that the runtime's name lookup (a binary search over the values in
+' declaration order) returns the usual spelling: ToString / GetName give 外加, 內含, 新增 ….
 
 Namespace Vic
     Public Enum E0_操作模式
         無作用 = 0
+        預設 = 0
         新增 = 1
         New1新增資料 = 1
         新增模式 = 1
@@ -13,23 +16,22 @@ Namespace Vic
         刪除 = 3
         瀏覽 = 4
         Read1瀏覽資料 = 4
-        檢視 = 5
         檢視模式 = 5
         RO = 5
+        檢視 = 5
         顯示 = 6
         Show顯示 = 6
         查詢瀏覽 = 7
         Read3搜尋資料 = 7
-        刪除瀏覽 = 8
+        查詢 = 7
         Read2刪除資料 = 8
+        刪除瀏覽 = 8
         複製 = 9
         移動至 = 10
         急速新增 = 11
         Add跳行新增 = 11
         儲存結束 = 12
         更改密碼 = 13
-        預設 = 0
-        查詢 = 7
     End Enum
 
     Public Enum E0_印刷方式
@@ -52,17 +54,17 @@ Namespace Vic
     End Enum
 
     Public Enum E0_進位取捨
-        四捨五入 = 1
         X1_四捨五入 = 1
+        四捨五入 = 1
         無條件進位 = 2
         無條件捨 = 3
     End Enum
 
     Public Enum E0_營業稅別
         免稅 = 0
-        外加 = 1
         應稅 = 1
         加稅 = 1
+        外加 = 1
         加成稅 = 1
         內含 = 2
         內含稅 = 2
@@ -81,8 +83,8 @@ Namespace Vic
 
     Public Enum E1_工單進度
         未排入 = 0
-        處理中 = 1
         進行中 = 1
+        處理中 = 1
         完成 = 2
         暫停 = 3
         部份完工 = 4
@@ -134,12 +136,12 @@ Namespace Vic
         _02面積牌價 = 2
         面積 = 2
         _03份數累計 = 3
-        印刷牌價 = 4
         _04印刷牌價 = 4
         印刷 = 4
-        裝訂牌價 = 5
+        印刷牌價 = 4
         _05裝訂牌價 = 5
         裝訂 = 5
+        裝訂牌價 = 5
         紙張牌價 = 6
         紙張 = 6
         印刷製程 = 7
@@ -169,8 +171,8 @@ Namespace Vic
     End Enum
 
     Public Enum EE_Vic遮罩模式
-        可編輯 = 0
         開啟 = 0
+        可編輯 = 0
         El = 0
         [ReadOnly] = 1
         只唯讀 = 1
@@ -186,8 +188,8 @@ Namespace Vic
     End Enum
 
     Public Enum E_DataAction
-        新增 = 0
         Add = 0
+        新增 = 0
         修改 = 1
         刪除 = 2
     End Enum
@@ -205,9 +207,9 @@ End Namespace
 Namespace Vic.DataV
     Public Enum E_登入驗證模式
         Windows驗證 = 0
-        Win驗證 = 0
         預設_整合 = 0
         WIN = 0
+        Win驗證 = 0
         SQL = 1
         SQL驗證 = 1
         SQL_Mode = 1

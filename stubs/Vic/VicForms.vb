@@ -104,8 +104,7 @@ Namespace Vic
         Private Sub KeyDown處理(ByVal sender As Object, ByVal e As KeyEventArgs)
             If e.KeyCode = Keys.Enter Then
                 If TypeOf sender Is RichTextBox OrElse TypeOf sender Is TabControl _
-                   OrElse TypeOf sender Is VicRich OrElse TypeOf sender Is VDataGridView _
-                   OrElse (TypeOf sender Is TextBox AndAlso CType(sender, TextBox).Multiline) Then
+                   OrElse TypeOf sender Is VicRich OrElse TypeOf sender Is VDataGridView Then
                     e.Handled = False
                 ElseIf TypeOf sender Is VicCombo Then
                     If CType(sender, VicCombo).TabStop Then SelectNext(CType(sender, Control))
@@ -240,8 +239,8 @@ Namespace Vic
             vBas按鈕Panel.Name = "vBas按鈕Panel"
             vBas按鈕Panel.TabIndex = 1
             InitButton(vBas儲存繼續Button, "儲存繼續", New Point(10, 8), 0)
-            InitButton(vBas儲存Button, "儲  存", New Point(136, 8), 1)
-            InitButton(vBas取消Button, "取  消", New Point(262, 8), 2)
+            InitButton(vBas儲存Button, "儲 存", New Point(136, 8), 1)
+            InitButton(vBas取消Button, "取 消", New Point(262, 8), 2)
             vBas儲存Button.DialogResult = DialogResult.OK
             vBas取消Button.DialogResult = DialogResult.Cancel
             vBas儲存繼續Button.Visible = False
@@ -265,15 +264,29 @@ Namespace Vic
             b.UseVisualStyleBackColor = True
         End Sub
 
-        ''' <summary>Dialog mode (add, modify, view …); view modes hide the Save buttons.</summary>
+        ''' <summary>
+        ''' Dialog mode. View modes hide Save and turn Cancel into Close; browse / delete modes label
+        ''' Save "確 定"; the others "儲 存".
+        ''' </summary>
         Public Property v1操作模式 As E0_操作模式
             Get
                 Return m_操作模式
             End Get
             Set(ByVal value As E0_操作模式)
                 m_操作模式 = value
-                Dim canSave = Not (value = E0_操作模式.檢視 OrElse value = E0_操作模式.顯示 OrElse value = E0_操作模式.瀏覽)
-                vBas儲存Button.Enabled = canSave
+                Select Case value
+                    Case E0_操作模式.檢視, E0_操作模式.顯示
+                        vBas儲存Button.Visible = False
+                        vBas取消Button.Text = "關 閉"
+                    Case E0_操作模式.瀏覽, E0_操作模式.刪除, E0_操作模式.刪除瀏覽, E0_操作模式.查詢瀏覽, E0_操作模式.移動至
+                        vBas儲存Button.Visible = True
+                        vBas儲存Button.Text = "確 定"
+                        vBas取消Button.Text = "取 消"
+                    Case Else
+                        vBas儲存Button.Visible = True
+                        vBas儲存Button.Text = "儲 存"
+                        vBas取消Button.Text = "取 消"
+                End Select
             End Set
         End Property
 

@@ -229,8 +229,26 @@ Namespace Vic
         Public Property Mai_操作姓名 As String = ""
         ''' <summary>Running instances of this program (set at start).</summary>
         Public Property Mai_啟動次數 As Integer = 1
-        ''' <summary>Seconds server time − local time.</summary>
+        Private m_秒差 As Long?
+        ''' <summary>
+        ''' Seconds server time − local time. Read once from the server (SQLGetDate) the first time
+        ''' it is needed after ConnString is set; 0 when the server cannot be reached then.
+        ''' </summary>
         Public Property Mai_啟動秒差 As Long
+            Get
+                If Not m_秒差.HasValue AndAlso Not String.IsNullOrEmpty(VFunction.ConnString) Then
+                    Try
+                        m_秒差 = CLng(VFunction.SQLGetDate().Subtract(Now).TotalSeconds)
+                    Catch ex As Exception
+                        m_秒差 = 0
+                    End Try
+                End If
+                Return m_秒差.GetValueOrDefault()
+            End Get
+            Set(ByVal value As Long)
+                m_秒差 = value
+            End Set
+        End Property
         ''' <summary>Now, corrected to the server's clock.</summary>
         Public Function Mai_現在時間() As Date
             Return Now.AddSeconds(Mai_啟動秒差)

@@ -77,7 +77,7 @@ Partial Public Class 合版DataTier
         bs價格.Sort = "數量"
 
         ' The list index equals the E_分類 level, so bsPP(level) maps directly.
-        bsPP = New List(Of BindingSource)
+        bsPP = New List(Of System.Windows.Forms.BindingSource)
         With bsPP
             .Add(bs0)
             .Add(bs1)

@@ -12,7 +12,7 @@ Namespace Ds加工TableAdapters
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class ta對應
+    Partial Public Class ta對應
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -42,7 +42,7 @@ Namespace Ds加工TableAdapters
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -180,7 +180,7 @@ SELECT 序, PP序號, PB序號, 項目, 對應PB, 順序, 分組 FROM [dbo].[PAB
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT A.序, A.PP序號, A.PB序號, A.項目, A.對應PB, A.順序, P.項目 AS 品名, H.階層數, B1.項目 AS 加工群組, B2.項目 AS 加工項目, B1.規格限制, B1.磅數限制, B1.計價方式, A.分組 FROM dbo.PAB加工對應 AS A INNER JOIN dbo.PP印品分類 AS P ON P.序號 = A.PP序號 INNER JOIN dbo.VPP階層 AS H ON H.序號 = A.PP序號 LEFT OUTER JOIN dbo.PB2一般計價 AS B2 ON A.對應PB = 1 AND B2.序號 = A.PB序號 LEFT OUTER JOIN dbo.PB1加工群組 AS B1 ON B1.序號 = CASE WHEN A.對應PB = 1 THEN B2.PB1序號 ELSE A.PB序號 END WHERE A.PP序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS Y ON Y.階層 LIKE X.階層 + N'%' WHERE Y.序號 = @PP序號) ORDER BY H.階層數, A.順序"
+            Me._commandCollection(0).CommandText = "SELECT A.序, A.PP序號, A.PB序號, A.項目, A.對應PB, A.順序, P.項目 AS 品名, H.階層數, B1.規格限制, B1.磅數限制, B1.計價方式, A.分組 FROM dbo.PAB加工對應 AS A INNER JOIN dbo.PP印品分類 AS P ON P.序號 = A.PP序號 INNER JOIN dbo.VPP階層 AS H ON H.序號 = A.PP序號 LEFT OUTER JOIN dbo.PB2一般計價 AS B2 ON A.對應PB = 1 AND B2.序號 = A.PB序號 LEFT OUTER JOIN dbo.PB1加工群組 AS B1 ON B1.序號 = CASE WHEN A.對應PB = 1 THEN B2.PB1序號 ELSE A.PB序號 END WHERE A.PP序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS Y ON Y.階層 LIKE X.階層 + N'%' WHERE Y.序號 = @PP序號) ORDER BY H.階層數, A.順序"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@PP序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
@@ -243,7 +243,7 @@ SELECT 序, PP序號, PB序號, 項目, 對應PB, 順序, 分組 FROM [dbo].[PAB
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class taPB1
+    Partial Public Class taPB1
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -273,7 +273,7 @@ SELECT 序, PP序號, PB序號, 項目, 對應PB, 順序, 分組 FROM [dbo].[PAB
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -414,7 +414,7 @@ SELECT 序, PP序號, PB序號, 項目, 對應PB, 順序, 分組 FROM [dbo].[PAB
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class taPB2
+    Partial Public Class taPB2
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -444,7 +444,7 @@ SELECT 序, PP序號, PB序號, 項目, 對應PB, 順序, 分組 FROM [dbo].[PAB
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection

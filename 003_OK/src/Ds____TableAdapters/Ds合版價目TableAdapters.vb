@@ -12,7 +12,7 @@ Namespace Ds合版價目TableAdapters
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class ta印品
+    Partial Public Class ta印品
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -42,7 +42,7 @@ Namespace Ds合版價目TableAdapters
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -143,23 +143,22 @@ Namespace Ds合版價目TableAdapters
             Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "序號", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
-            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PP印品分類] ([序號], [項目], [資料型態], [Order]) VALUES (@序號, @項目, @資料型態, @Order);
-SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (序號 = @序號)"
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [Order]) VALUES (@項目, @資料型態, @Order);
+SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (序號 = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "序號", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@項目", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "項目", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@資料型態", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "資料型態", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Order", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Order", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
-            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[PP印品分類] SET [序號] = @序號, [項目] = @項目, [資料型態] = @資料型態, [Order] = @Order WHERE ([序號] = @Original_序號);
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[PP印品分類] SET [項目] = @項目, [資料型態] = @資料型態, [Order] = @Order WHERE ([序號] = @Original_序號);
 SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (序號 = @序號)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
-            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "序號", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@項目", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "項目", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@資料型態", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "資料型態", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Order", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Order", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "序號", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "序號", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
         End Sub
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -173,18 +172,18 @@ SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (�
             Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(6) {}
             Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, ISNULL(A1.公版, 0) AS 公版, ISNULL(A1.大圖, 0) AS 大圖, H.順序, (SELECT COUNT(*) FROM dbo.PP印品分類 AS C WHERE C.父階層 = H.階層) AS 筆數 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 LEFT OUTER JOIN dbo.PA1主分類 AS A1 ON A1.PP序號 = H.序號 WHERE H.序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS R ON X.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號) AND (@停用 = 1 OR H.停用 = 0) ORDER BY H.階層"
+            Me._commandCollection(0).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, H.順序 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 WHERE H.序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS R ON X.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號) AND (@停用 = 1 OR H.停用 = 0) ORDER BY H.階層"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(0).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@停用", Global.System.Data.SqlDbType.Bit, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
-            Me._commandCollection(1).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, ISNULL(A1.公版, 0) AS 公版, ISNULL(A1.大圖, 0) AS 大圖, H.順序, (SELECT COUNT(*) FROM dbo.PP印品分類 AS C WHERE C.父階層 = H.階層) AS 筆數 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 LEFT OUTER JOIN dbo.PA1主分類 AS A1 ON A1.PP序號 = H.序號 WHERE H.序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS R ON X.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號) AND NOT EXISTS (SELECT * FROM dbo.PP印品分類 AS U INNER JOIN dbo.PP印品分類 AS R ON U.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號 AND H.階層 LIKE U.階層 + N'%' AND U.停用 = 1) ORDER BY H.階層"
+            Me._commandCollection(1).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, H.順序 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 WHERE H.序號 IN (SELECT X.序號 FROM dbo.PP印品分類 AS X INNER JOIN dbo.PP印品分類 AS R ON X.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號) AND NOT EXISTS (SELECT * FROM dbo.PP印品分類 AS U INNER JOIN dbo.PP印品分類 AS R ON U.階層 LIKE R.階層 + N'%' WHERE R.序號 = @序號 AND H.階層 LIKE U.階層 + N'%' AND U.停用 = 1) ORDER BY H.階層"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(2) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, ISNULL(A1.公版, 0) AS 公版, ISNULL(A1.大圖, 0) AS 大圖, H.順序, (SELECT COUNT(*) FROM dbo.PP印品分類 AS C WHERE C.父階層 = H.階層) AS 筆數 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 LEFT OUTER JOIN dbo.PA1主分類 AS A1 ON A1.PP序號 = H.序號 WHERE (H.序號 = @序號)"
+            Me._commandCollection(2).CommandText = "SELECT H.序號, H.項目, H.資料型態, H.階層S, H.父階層S, H.階層數, P.[Order], A2.檔名代號, H.順序 FROM dbo.VPP階層 AS H INNER JOIN dbo.PP印品分類 AS P ON P.序號 = H.序號 LEFT OUTER JOIN dbo.PA2合版產品 AS A2 ON A2.PP序號 = H.序號 WHERE (H.序號 = @序號)"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@序號", Global.System.Data.SqlDbType.Int, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(3) = New Global.System.Data.SqlClient.SqlCommand()
@@ -403,7 +402,7 @@ SELECT CAST(SCOPE_IDENTITY() AS int)"
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class ta尾階
+    Partial Public Class ta尾階
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -433,7 +432,7 @@ SELECT CAST(SCOPE_IDENTITY() AS int)"
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -609,7 +608,7 @@ SELECT CAST(SCOPE_IDENTITY() AS int)"
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class ta價格
+    Partial Public Class ta價格
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -639,7 +638,7 @@ SELECT CAST(SCOPE_IDENTITY() AS int)"
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection
@@ -983,7 +982,7 @@ SELECT PP序號, 數量, Pa1, Pa2, Pa3, Pa4, Pa5, Pa6, Pa7, Pa8, Pa9, Pa10, Pa11
      Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
         ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
      Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-    Partial Friend Class ta價格1
+    Partial Public Class ta價格1
         Inherits Global.System.ComponentModel.Component
 
         Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
@@ -1013,7 +1012,7 @@ SELECT PP序號, 數量, Pa1, Pa2, Pa3, Pa4, Pa5, Pa6, Pa7, Pa8, Pa9, Pa10, Pa11
         End Property
 
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+        Public Property Connection() As Global.System.Data.SqlClient.SqlConnection
             Get
                 If (Me._connection Is Nothing) Then
                     Me.InitConnection

@@ -47,7 +47,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=melvoza;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=華山彩印;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property ConnString() As String
             Get
                 Return CType(Me("ConnString"),String)
@@ -57,7 +57,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=melvoza;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=華山彩印;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property 華山彩印ConnectionString() As String
             Get
                 Return CType(Me("華山彩印ConnectionString"),String)
@@ -67,7 +67,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=melvoza;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=華山彩印;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property 華山彩印ConnectionString1() As String
             Get
                 Return CType(Me("華山彩印ConnectionString1"),String)
@@ -77,7 +77,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=welnotra;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=旭利印刷;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property 旭利印刷ConnectionString() As String
             Get
                 Return CType(Me("旭利印刷ConnectionString"),String)
@@ -97,7 +97,7 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=garvovex;User ID=sa;Password=YOUR_PASSWORD")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1;Initial Catalog=和康印刷;User ID=sa;Password=YOUR_PASSWORD")>  _
         Public ReadOnly Property 和康印刷ConnectionString() As String
             Get
                 Return CType(Me("和康印刷ConnectionString"),String)

@@ -1,0 +1,43 @@
+-- Demo rows for a run on this machine (scripts/start.sh loads them into 華山彩印 through the SQL Server stand-in).
+-- Each INSERT adds its row only when it is not there yet, so the file can be loaded at every start.
+-- Customer DEMO01 / password 1234; uploads go to ftp://127.0.0.1 (pyftpdlib user demo / demo);
+-- template pictures come from http://127.0.0.1:8000/ (python3 -m http.server).
+
+INSERT INTO [dbo].[XL1客戶等級] ([價格序號], [等級代碼], [等級名稱], [是否會員], [加工免費], [啟用等級], [啟用超額], [超額提醒], [超額鎖定], [提醒文字], [出貨備註], [順序])
+SELECT 1, N'DM', N'一般客戶', 0, 0, 1, 0, 0, 0, N'', N'', 1
+WHERE NOT EXISTS (SELECT 1 FROM [dbo].[XL1客戶等級] WHERE [等級代碼] = N'DM')
+GO
+INSERT INTO [POrder].[SS送貨方式] ([名稱], [送貨地點], [收款], [單獨打包], [運費到付], [順序], [停用])
+SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM [POrder].[SS送貨方式] WHERE [名稱] = N'宅配')
+GO
+INSERT INTO [POrder].[SS送貨方式] ([名稱], [送貨地點], [收款], [單獨打包], [運費到付], [順序], [停用])
+SELECT N'自取', 1, 0, 0, 0, 2, 0 WHERE NOT EXISTS (SELECT 1 FROM [POrder].[SS送貨方式] WHERE [名稱] = N'自取')
+GO
+INSERT INTO [POrder].[SS送貨方式] ([名稱], [送貨地點], [收款], [單獨打包], [運費到付], [順序], [停用])
+SELECT N'代寄', 0, 0, 0, 0, 3, 0 WHERE NOT EXISTS (SELECT 1 FROM [POrder].[SS送貨方式] WHERE [名稱] = N'代寄')
+GO
+INSERT INTO [dbo].[X11客戶資料] ([客戶代號], [客戶簡稱], [客戶寶號], [電話], [接洽人員], [郵遞區號], [縣市鄉鎮], [公司地址],
+    [營業稅別], [帳款幣別], [結帳方式], [營業稅率], [客戶等級], [送貨方式], [檔名前導], [查貨密碼], [傳檔網址], [傳檔帳號], [傳檔密碼])
+SELECT 'DEMO01', N'示範客戶', N'示範客戶有限公司', '02-1234-5678', N'王小明', '100', N'台北市中正區', N'重慶南路一段1號',
+    1, 2, 2, 0.05, (SELECT MIN([序]) FROM [dbo].[XL1客戶等級] WHERE [等級代碼] = N'DM'),
+    (SELECT MIN([序號]) FROM [POrder].[SS送貨方式] WHERE [名稱] = N'宅配'), N'D', '1234', N'ftp://127.0.0.1', 'demo', 'demo'
+WHERE NOT EXISTS (SELECT 1 FROM [dbo].[X11客戶資料] WHERE [客戶代號] = 'DEMO01')
+GO
+INSERT INTO [dbo].[X12送貨地點] ([客戶代號], [稱呼], [簡稱], [電話], [接洽人], [郵遞區號], [縣市鄉鎮], [送貨地址], [順序])
+SELECT 'DEMO01', N'示範客戶門市', N'門市', '02-8765-4321', N'李小華', '100', N'台北市中正區', N'博愛路2號', 1
+WHERE NOT EXISTS (SELECT 1 FROM [dbo].[X12送貨地點] WHERE [客戶代號] = 'DEMO01' AND [簡稱] = N'門市')
+GO
+INSERT INTO [Account].[收款明細] ([客戶代號], [收款日期], [金額], [備註])
+SELECT N'DEMO01', GETDATE(), 5000, N'示範預收' WHERE NOT EXISTS (SELECT 1 FROM [Account].[收款明細] WHERE [客戶代號] = N'DEMO01')
+GO
+INSERT INTO [dbo].[X31郵遞區號縣市] ([縣市]) SELECT N'台北市' WHERE NOT EXISTS (SELECT 1 FROM [dbo].[X31郵遞區號縣市] WHERE [縣市] = N'台北市')
+GO
+INSERT INTO [dbo].[X32郵遞區號鄉鎮] ([郵遞區號], [縣市], [鄉鎮]) SELECT N'100', N'台北市', N'中正區' WHERE NOT EXISTS (SELECT 1 FROM [dbo].[X32郵遞區號鄉鎮] WHERE [郵遞區號] = N'100')
+GO
+-- 2158: base URL of the template pictures; 1094: their extension; 2132: currency of the gang-run prices (2 = 台幣)
+INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2158, N'http://127.0.0.1:8000/' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 2158)
+GO
+INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 1094, N'jpg' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 1094)
+GO
+INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2132, N'2' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 2132)
+GO

@@ -1,0 +1,68 @@
+' Stand-in for two behaviours of the .NET Framework's BindingSource that Mono's Windows Forms lacks.
+' 1. A source bound to another BindingSource through a relation follows the parent's current row:
+'    Mono resolves the related list once, when the source is made, and never again; while the parent
+'    has no row it gives a list that can't be sorted, and setting Sort then throws ArgumentException.
+' 2. .NET applies the Sort string to every list the source is given; Mono keeps it but applies it once.
+' The data tiers make such sources and set their Sort before they are filled. Linked into a part's
+' build, this class stands before System.Windows.Forms.BindingSource in the part's own namespace, so
+' the part's code keeps its lines.
+Imports System.ComponentModel
+Imports System.Reflection
+
+Public Class BindingSource
+    Inherits System.Windows.Forms.BindingSource
+
+    Private Shared ReadOnly s_ResetList As MethodInfo = GetType(System.Windows.Forms.BindingSource).GetMethod("ResetList", BindingFlags.Instance Or BindingFlags.NonPublic)
+    Private Shared ReadOnly s_SetList As MethodInfo = GetType(System.Windows.Forms.BindingSource).GetMethod("SetList", BindingFlags.Instance Or BindingFlags.NonPublic)
+    Private m_Parent As System.Windows.Forms.BindingSource
+    Private m_Applying As Boolean
+
+    Public Sub New()
+        MyBase.New()
+    End Sub
+
+    Public Sub New(container As IContainer)
+        MyBase.New(container)
+    End Sub
+
+    Public Sub New(dataSource As Object, dataMember As String)
+        MyBase.New(dataSource, dataMember)
+        m_Parent = TryCast(dataSource, System.Windows.Forms.BindingSource)
+        If m_Parent Is Nothing OrElse String.IsNullOrEmpty(dataMember) OrElse s_ResetList Is Nothing OrElse s_SetList Is Nothing Then Return
+        AddHandler m_Parent.CurrentChanged, AddressOf Parent_Changed
+        AddHandler m_Parent.ListChanged, AddressOf Parent_Changed
+        UseEmptyChildView()
+    End Sub
+
+    ' Resolves the related list again for the parent's current row.
+    Private Sub Parent_Changed(sender As Object, e As EventArgs)
+        s_ResetList.Invoke(Me, Nothing)
+        UseEmptyChildView()
+    End Sub
+
+    ' No parent row: an empty view of the child table, as .NET gives.
+    Private Sub UseEmptyChildView()
+        Dim parentView = If(m_Parent Is Nothing, Nothing, TryCast(m_Parent.List, DataView))
+        If m_Parent Is Nothing OrElse TypeOf List Is DataView OrElse parentView Is Nothing OrElse Not parentView.Table.ChildRelations.Contains(DataMember) Then Return
+        Dim childTable = parentView.Table.ChildRelations(DataMember).ChildTable
+        s_SetList.Invoke(Me, New Object() {New DataView(childTable, "", "", DataViewRowState.None)})
+    End Sub
+
+    Protected Overrides Sub OnListChanged(e As ListChangedEventArgs)
+        If m_Parent IsNot Nothing AndAlso Not TypeOf List Is DataView Then UseEmptyChildView() : Return
+        Dim sortText = MyBase.Sort
+        If e.ListChangedType <> ListChangedType.Reset OrElse m_Applying OrElse m_Parent Is Nothing OrElse String.IsNullOrEmpty(sortText) OrElse Not SupportsSorting Then
+            MyBase.OnListChanged(e)
+            Return
+        End If
+        m_Applying = True
+        Try
+            MyBase.Sort = sortText
+        Finally
+            m_Applying = False
+        End Try
+        MyBase.OnListChanged(e)
+        ' the current row may be another one now: the sources below follow it
+        OnCurrentChanged(EventArgs.Empty)
+    End Sub
+End Class
