@@ -41,7 +41,7 @@ if running && [ "$(cat "$STATE_DIR/sqlserver.stamp" 2>/dev/null)" != "$STAMP" ];
   for _ in $(seq 1 50); do kill -0 "$old" 2>/dev/null || break; sleep 0.1; done
 fi
 if ! running; then
-  nohup dotnet "$OUT/SqlServer.dll" --port 1433 --pg "$PGCS" >"$STATE_DIR/sqlserver.log" 2>&1 &
+  nohup dotnet "$OUT/SqlServer.dll" --port 1433 --pg "$PGCS" >"$STATE_DIR/sqlserver.log" 2>&1 9>&- &
   echo $! >"$STATE_DIR/sqlserver.pid"
   echo "$STAMP" >"$STATE_DIR/sqlserver.stamp"
 fi

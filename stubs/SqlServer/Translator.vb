@@ -288,10 +288,28 @@ Public Class Translator
         Dim sb As New StringBuilder()
         Dim limit As String = Nothing
         Dim i = a
+        Dim inSelect = False
         While i < b
             Dim k = t(i)
             Dim nxt = If(i + 1 < b, t(i + 1), Nothing)
             Dim prev = If(i > a, t(i - 1), Nothing)
+            If k.IsWord("SELECT") Then inSelect = True
+            If k.IsWord("FROM", "INTO", "WHERE", "UNION", "EXCEPT", "INTERSECT", "ORDER", "GROUP") Then inSelect = False
+            ' SELECT name = expr, … (T-SQL's alias form) → expr AS name
+            If inSelect AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Comma OrElse prev.IsWord("SELECT", "DISTINCT") OrElse (prev.Kind = TokKind.RParen AndAlso i - 3 >= a AndAlso t(i - 3).IsWord("TOP"))) AndAlso
+               (k.Kind = TokKind.QuotedId OrElse (k.Kind = TokKind.Word AndAlso Not Keywords.Contains(k.Text))) AndAlso
+               nxt IsNot Nothing AndAlso nxt.Kind = TokKind.Op AndAlso nxt.Text = "=" Then
+                Dim e = i + 2, d = 0
+                While e < b
+                    If t(e).Kind = TokKind.LParen Then d += 1
+                    If t(e).Kind = TokKind.RParen Then d -= 1
+                    If d = 0 AndAlso (t(e).Kind = TokKind.Comma OrElse t(e).IsWord("FROM", "INTO", "WHERE", "UNION", "ORDER", "GROUP")) Then Exit While
+                    e += 1
+                End While
+                Remember(k.Value)
+                sb.Append(" "c).Append(Translate(t, i + 2, e).Trim()).Append(" AS ").Append(Quote(k.Value))
+                i = e : Continue While
+            End If
             Select Case k.Kind
                 Case TokKind.Word
                     Dim u = k.Upper

@@ -310,9 +310,6 @@ Namespace Vic
         Protected Overrides Function EditorFillsHeight() As Boolean
             Return Box.Multiline
         End Function
-        Public Sub SelectAll()
-            Box.SelectAll()
-        End Sub
 
         ''' <summary>False: only digits (and vv允許符號) may be typed.</summary>
         Public Property vv允許英文 As Boolean = True
@@ -372,6 +369,7 @@ Namespace Vic
     Public Class VicCombo
         Inherits VicCaptionBase
         Public Event SelectedIndexChanged As EventHandler
+        ''' <summary>Lets a Binding on SelectedValue see changes.</summary>
         Public Event SelectedValueChanged As EventHandler
 
         Public Sub New()
@@ -474,14 +472,6 @@ Namespace Vic
                 Box.MaxDropDownItems = value
             End Set
         End Property
-        Public Property MaxLength As Integer
-            Get
-                Return Box.MaxLength
-            End Get
-            Set(ByVal value As Integer)
-                Box.MaxLength = value
-            End Set
-        End Property
         Public Property vv允許符號 As String = ""
 
         ''' <summary>Selects the item whose text equals text, searching after startIndex; False when there is none.</summary>
@@ -495,9 +485,6 @@ Namespace Vic
             If i < 0 Then Return False
             Box.SelectedIndex = i
             Return True
-        End Function
-        Public Function FindStringExact(ByVal text As String) As Integer
-            Return Box.FindStringExact(text)
         End Function
     End Class
 
@@ -582,14 +569,6 @@ Namespace Vic
             End Get
             Set(ByVal value As HorizontalAlignment)
                 Box.TextAlign = value
-            End Set
-        End Property
-        Public Property ThousandsSeparator As Boolean
-            Get
-                Return Box.ThousandsSeparator
-            End Get
-            Set(ByVal value As Boolean)
-                Box.ThousandsSeparator = value
             End Set
         End Property
     End Class
