@@ -1789,8 +1789,8 @@ CREATE TABLE [dbo].[PAB加工對應] (
     [項目] nvarchar(50) NULL,
     [對應PB] bit NOT NULL,
     [順序] int NULL,
-    [點數] decimal(5,1) NOT NULL,
-    [係數] decimal(5,2) NOT NULL,
+    [點數] decimal(5,1) NOT NULL DEFAULT ((0)),
+    [係數] decimal(5,2) NOT NULL DEFAULT ((1)),
     [分組] int NULL,
     CONSTRAINT [PK_PAB加工對應] PRIMARY KEY ([序])
 )
@@ -2634,66 +2634,6 @@ CREATE TABLE [dbo].[VPB前期未付] (
     [廠商代號] nvarchar(4000) NOT NULL,
     [前期未付] decimal(18,4) NOT NULL,
     [預付餘額] decimal(18,4) NOT NULL
-)
-GO
-
--- view in the real database; its definition is not in the code, so it stands here as a table with the mapped columns
-CREATE TABLE [dbo].[VPW施工] (
-    [序號] int IDENTITY(1,1) NOT NULL,
-    [分類] nvarchar(20) NOT NULL,
-    [項目] nvarchar(40) NOT NULL,
-    [CB序號] int NULL,
-    [製程] nvarchar(8) NULL,
-    [價格分級] bit NOT NULL,
-    [加工類型] tinyint NOT NULL,
-    [計價方式] tinyint NOT NULL,
-    [單位] nvarchar(4) NULL,
-    [單價] smallmoney NULL,
-    [基本價] int NULL,
-    [單價A] nvarchar(4000) NULL,
-    [單價B] nvarchar(4000) NULL,
-    [基本價A] nvarchar(4000) NULL,
-    [基本價B] nvarchar(4000) NULL,
-    [備註] nvarchar(60) NULL,
-    [P1] money NULL,
-    [P2] money NULL,
-    [P3] money NULL,
-    [P4] money NULL,
-    [P5] money NULL,
-    [P6] money NULL,
-    [P7] money NULL,
-    [P8] money NULL,
-    [P9] money NULL,
-    [P10] money NULL,
-    [P11] money NULL,
-    [P12] money NULL,
-    [P13] money NULL,
-    [P14] money NULL,
-    [P15] money NULL,
-    [P16] money NULL,
-    [B1] money NULL,
-    [B2] money NULL,
-    [B3] money NULL,
-    [B4] money NULL,
-    [B5] money NULL,
-    [B6] money NULL,
-    [B7] money NULL,
-    [B8] money NULL,
-    [B9] money NULL,
-    [B10] money NULL,
-    [B11] money NULL,
-    [B12] money NULL,
-    [B13] money NULL,
-    [B14] money NULL,
-    [B15] money NULL,
-    [B16] money NULL,
-    [裁切小張] bit NOT NULL,
-    [前置加工] int NULL,
-    [免費低才數] int NULL,
-    [免費高才數] int NULL,
-    [材料費] smallmoney NULL,
-    [耗材費] int NULL,
-    [順序] int NULL
 )
 GO
 
@@ -13651,32 +13591,6 @@ CREATE TABLE [Tax].[To銷項月單全] (
 GO
 
 -- view in the real database; its definition is not in the code, so it stands here as a table with the mapped columns
-CREATE TABLE [VPublic].[V異動ByChar] (
-    [時間] smalldatetime NOT NULL,
-    [使用者] int NULL,
-    [電腦] nvarchar(20) NULL,
-    [摘要] xml NULL,
-    [備註] nvarchar(30) NULL,
-    [資料表] int NULL,
-    [PkeyChar] nvarchar(16) NULL,
-    [動作] tinyint NOT NULL
-)
-GO
-
--- view in the real database; its definition is not in the code, so it stands here as a table with the mapped columns
-CREATE TABLE [VPublic].[V異動ByInt] (
-    [時間] smalldatetime NOT NULL,
-    [使用者] int NULL,
-    [電腦] nvarchar(20) NULL,
-    [摘要] xml NULL,
-    [備註] nvarchar(30) NULL,
-    [資料表] int NULL,
-    [PkeyInt] int NULL,
-    [動作] tinyint NOT NULL
-)
-GO
-
--- view in the real database; its definition is not in the code, so it stands here as a table with the mapped columns
 CREATE TABLE [VPublic].[V異動明細C] (
     [建檔日期] smalldatetime NULL,
     [建檔人員] nvarchar(12) NOT NULL,
@@ -14775,12 +14689,12 @@ CREATE TABLE [dbo].[PA3合版價格] (
     [Pc14] money NULL,
     [Pc15] money NULL,
     [Pc16] money NULL,
-    [P1] nvarchar(50) NULL,
-    [P1A] nvarchar(50) NULL,
-    [P2] nvarchar(50) NULL,
-    [P2A] nvarchar(50) NULL,
-    [P3] nvarchar(50) NULL,
-    [P3A] nvarchar(50) NULL,
+    [P1] nvarchar(400) NULL,
+    [P1A] nvarchar(400) NULL,
+    [P2] nvarchar(400) NULL,
+    [P2A] nvarchar(400) NULL,
+    [P3] nvarchar(400) NULL,
+    [P3A] nvarchar(400) NULL,
     CONSTRAINT [PK_PA3合版價格] PRIMARY KEY ([PP序號], [數量])
 )
 GO
@@ -14837,13 +14751,99 @@ CREATE TABLE [dbo].[PA4面積價格] (
     [Pc14] money NULL,
     [Pc15] money NULL,
     [Pc16] money NULL,
-    [P1] nvarchar(50) NULL,
-    [P1A] nvarchar(50) NULL,
-    [P2] nvarchar(50) NULL,
-    [P2A] nvarchar(50) NULL,
-    [P3] nvarchar(50) NULL,
-    [P3A] nvarchar(50) NULL,
+    [P1] nvarchar(400) NULL,
+    [P1A] nvarchar(400) NULL,
+    [P2] nvarchar(400) NULL,
+    [P2A] nvarchar(400) NULL,
+    [P3] nvarchar(400) NULL,
+    [P3A] nvarchar(400) NULL,
     CONSTRAINT [PK_PA4面積價格] PRIMARY KEY ([PP序號], [數量])
+)
+GO
+
+
+-- step discounts per cost item and list-price grade (OK Ds價目 ta科目折數)
+CREATE TABLE [dbo].[BYB科目折數] (
+    [製程序號] int NOT NULL,
+    [牌價等級] nvarchar(8) NOT NULL,
+    [起始數量] decimal(14,4) NOT NULL,
+    [折數] decimal(5,2) NOT NULL DEFAULT ((10)),
+    CONSTRAINT [PK_BYB科目折數] PRIMARY KEY ([製程序號], [牌價等級], [起始數量])
+)
+GO
+
+-- deleted work orders / estimates (OK Ds系統 ta作廢工單 / ta作廢估價, read only by the program; in the real
+-- database they are filled when a row of B0C工單編號 / B0B估價編號 is deleted, which the code does not show)
+CREATE TABLE [dbo].[作廢工單] (
+    [序] int IDENTITY(1,1) NOT NULL,
+    [工單編號] varchar(12) NOT NULL,
+    [品名] nvarchar(60) NULL,
+    [刪除者] int NULL,
+    [刪除時間] smalldatetime NULL DEFAULT (getdate()),
+    [使用電腦] nvarchar(20) NULL,
+    [客戶代號] varchar(8) NULL,
+    CONSTRAINT [PK_作廢工單] PRIMARY KEY ([序])
+)
+GO
+
+CREATE TABLE [dbo].[作廢估價] (
+    [序] int IDENTITY(1,1) NOT NULL,
+    [估價編號] varchar(12) NOT NULL,
+    [刪除時間] smalldatetime NULL DEFAULT (getdate()),
+    [刪除者] int NULL,
+    [使用電腦] nvarchar(20) NULL,
+    [客戶代號] varchar(8) NOT NULL,
+    [客戶] nvarchar(12) NULL,
+    [品名] nvarchar(60) NULL,
+    CONSTRAINT [PK_作廢估價] PRIMARY KEY ([序])
+)
+GO
+
+-- view in the real database, mapped by OK's DC訂單 without any column (read by nobody); stands here as a
+-- table shaped like its counterpart Account.VAN付款月結餘額
+CREATE TABLE [Account].[VAM收款月結餘額] (
+    [序號] int NOT NULL,
+    [收款日期] date NOT NULL,
+    [客戶代號] varchar(8) NOT NULL,
+    [客戶簡稱] nvarchar(12) NOT NULL,
+    [餘額] money NOT NULL,
+    [沖銷筆數] int NOT NULL
+)
+GO
+
+-- view in the real database, mapped by OK's DC訂單 without any column (read by nobody); stands here as a table
+CREATE TABLE [POrder].[VOX產品訂單] (
+    [序號] int NOT NULL,
+    [訂單號碼] nvarchar(20) NULL
+)
+GO
+
+-- construction / finishing items (OK DC訂單.VPW施工 writes through dbo.vsp_Insert/Update/DeletePW施工;
+-- the change log knows the table as PW施工). The price tiers are kept packed as text ('p1,p2,…,p8').
+CREATE TABLE [dbo].[PW施工] (
+    [序號] int IDENTITY(1,1) NOT NULL,
+    [分類] nvarchar(20) NOT NULL,
+    [項目] nvarchar(40) NOT NULL,
+    [CB序號] int NULL,
+    [價格分級] bit NOT NULL DEFAULT ((0)),
+    [裁切小張] bit NOT NULL DEFAULT ((0)),
+    [加工類型] tinyint NOT NULL DEFAULT ((0)),
+    [計價方式] tinyint NOT NULL DEFAULT ((0)),
+    [單位] nvarchar(4) NULL,
+    [單價] smallmoney NULL,
+    [基本價] int NULL,
+    [備註] nvarchar(60) NULL,
+    [單價A] varchar(100) NULL,
+    [單價B] varchar(100) NULL,
+    [基本價A] varchar(100) NULL,
+    [基本價B] varchar(100) NULL,
+    [前置加工] int NULL,
+    [免費低才數] int NULL,
+    [免費高才數] int NULL,
+    [材料費] smallmoney NULL,
+    [耗材費] int NULL,
+    [順序] int NULL,
+    CONSTRAINT [PK_PW施工] PRIMARY KEY ([序號])
 )
 GO
 
@@ -15043,6 +15043,86 @@ FROM [Gra].[PP印品0全部] AS A3
 INNER JOIN [Gra].[PP印品0全部] AS A2 ON A2.[PP序號] = A3.[父PP序號]
 INNER JOIN [Gra].[PP印品0全部] AS A1 ON A1.[PP序號] = A2.[父PP序號]
 WHERE A3.[階層數] = 3
+GO
+
+
+-- n-th price (1..8) of a packed price list 'p1,p2,…,p8' (dbo.PW施工.單價A …), NULL when empty: each comma
+-- becomes 100 blanks, so the n-th value stands alone in characters (n-1)*100+1 .. n*100.
+CREATE FUNCTION [dbo].[vfn_GetPW價格] (@t varchar(100), @n int)
+RETURNS money
+AS
+BEGIN
+    RETURN CAST(NULLIF(LTRIM(RTRIM(SUBSTRING(REPLACE(@t, ',', SPACE(100)), (@n - 1) * 100 + 1, 100))), '') AS money)
+END
+GO
+
+-- OK's construction items (DC訂單.VPW施工): dbo.PW施工 with the cost item's name and the packed tiers unpacked
+CREATE VIEW [dbo].[VPW施工] AS
+SELECT W.[序號], W.[分類], W.[項目], W.[CB序號], CB.[製程], W.[價格分級], W.[加工類型], W.[計價方式], W.[單位],
+       W.[單價], W.[基本價], CAST(W.[單價A] AS nvarchar(4000)) AS [單價A], CAST(W.[單價B] AS nvarchar(4000)) AS [單價B],
+       CAST(W.[基本價A] AS nvarchar(4000)) AS [基本價A], CAST(W.[基本價B] AS nvarchar(4000)) AS [基本價B], W.[備註],
+       [dbo].[vfn_GetPW價格](W.[單價A], 1) AS [P1],
+       [dbo].[vfn_GetPW價格](W.[單價A], 2) AS [P2],
+       [dbo].[vfn_GetPW價格](W.[單價A], 3) AS [P3],
+       [dbo].[vfn_GetPW價格](W.[單價A], 4) AS [P4],
+       [dbo].[vfn_GetPW價格](W.[單價A], 5) AS [P5],
+       [dbo].[vfn_GetPW價格](W.[單價A], 6) AS [P6],
+       [dbo].[vfn_GetPW價格](W.[單價A], 7) AS [P7],
+       [dbo].[vfn_GetPW價格](W.[單價A], 8) AS [P8],
+       [dbo].[vfn_GetPW價格](W.[單價B], 1) AS [P9],
+       [dbo].[vfn_GetPW價格](W.[單價B], 2) AS [P10],
+       [dbo].[vfn_GetPW價格](W.[單價B], 3) AS [P11],
+       [dbo].[vfn_GetPW價格](W.[單價B], 4) AS [P12],
+       [dbo].[vfn_GetPW價格](W.[單價B], 5) AS [P13],
+       [dbo].[vfn_GetPW價格](W.[單價B], 6) AS [P14],
+       [dbo].[vfn_GetPW價格](W.[單價B], 7) AS [P15],
+       [dbo].[vfn_GetPW價格](W.[單價B], 8) AS [P16],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 1) AS [B1],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 2) AS [B2],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 3) AS [B3],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 4) AS [B4],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 5) AS [B5],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 6) AS [B6],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 7) AS [B7],
+       [dbo].[vfn_GetPW價格](W.[基本價A], 8) AS [B8],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 1) AS [B9],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 2) AS [B10],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 3) AS [B11],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 4) AS [B12],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 5) AS [B13],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 6) AS [B14],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 7) AS [B15],
+       [dbo].[vfn_GetPW價格](W.[基本價B], 8) AS [B16],
+       W.[裁切小張], W.[前置加工], W.[免費低才數], W.[免費高才數], W.[材料費], W.[耗材費], W.[順序]
+FROM [dbo].[PW施工] AS W
+LEFT OUTER JOIN [dbo].[CB製程科目] AS CB ON CB.[序號] = W.[CB序號]
+GO
+
+-- switched-off nodes of OK's product tree (DC價目.VPP階層停用)
+CREATE VIEW [dbo].[VPP階層停用] AS
+SELECT P.[序號], P.[項目], P.[停用]
+FROM [dbo].[PP印品分類] AS P
+WHERE P.[停用] = 1
+GO
+
+-- change log by key (frm.A1 DC221: Get_異動_建檔 / 修改 / 刪除): VPublic.異動紀錄 rows with a text key / an integer key
+CREATE VIEW [VPublic].[V異動ByChar] AS
+SELECT [時間], [使用者], [電腦], [摘要], [備註], [資料表], [PkeyChar], [動作]
+FROM [VPublic].[異動紀錄]
+WHERE [PkeyChar] IS NOT NULL
+GO
+
+CREATE VIEW [VPublic].[V異動ByInt] AS
+SELECT [時間], [使用者], [電腦], [摘要], [備註], [資料表], [PKeyInt] AS [PkeyInt], [動作]
+FROM [VPublic].[異動紀錄]
+WHERE [PKeyInt] IS NOT NULL
+GO
+
+-- shipments per day (mapped by OK's DC訂單 without any column; read by nobody)
+CREATE VIEW [POrder].[VS1日累計] AS
+SELECT S1.[出貨日期], COUNT(*) AS [筆數], SUM(S1.[合計]) AS [合計]
+FROM [POrder].[S1出貨單] AS S1
+GROUP BY S1.[出貨日期]
 GO
 
 
@@ -15495,7 +15575,7 @@ GO
 -- moves a node (with its subtree) among its siblings to just after @preNo (or to @nextNo's place when @preNo
 -- is not a sibling), shifting the later siblings down by one (OK Ds合版價目 ta印品.Update印品順序).
 -- Paths are text: the moving subtree is parked under segment 0 (never used) while the others shift.
-CREATE PROCEDURE [dbo].[vsp_Update印品順序] @preNo int, @nextNo int, @no int
+CREATE PROCEDURE [dbo].[vsp_Update印品順序] @preNo int = NULL, @nextNo int = NULL, @no int
 AS
 BEGIN
     SET NOCOUNT ON
@@ -15528,6 +15608,432 @@ BEGIN
     SET [階層] = @p + CAST(@t AS nvarchar(10)) + N'/' + SUBSTRING([階層], LEN(@tmp) + 1, 400),
         [父階層] = CASE WHEN [序號] = @no THEN [父階層] ELSE @p + CAST(@t AS nvarchar(10)) + N'/' + SUBSTRING([父階層], LEN(@tmp) + 1, 400) END
     WHERE [階層] LIKE @tmp + N'%'
+    RETURN 0
+END
+GO
+
+-- ----- East (東莞) order / work-order adjustments (frm.A1 DC63 / DC64 / DC612 / DC42 / DC65 / A1_05) -----
+-- Progress bytes follow Data_Module.Data_進度東莞: 0 = not started, 1 = partly (△), 2 = done (◎), 3 = none needed.
+
+-- recomputes a D12 line (to be shipped) from its shipment lines: shipped / billed totals and shipping progress
+-- (DC63.Take_寫入_調整D12應出 / D41出貨 / D42出貨, after shipment lines changed)
+CREATE PROCEDURE [East].[Lsp_調整D12應出] @nnD12序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [East].[D12應出]
+    SET [累計出貨量] = ISNULL((SELECT SUM(D42.[出貨數量]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[D12序號] = @nnD12序號), 0),
+        [累計請款量] = ISNULL((SELECT SUM(D42.[請款數量]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[D12序號] = @nnD12序號), 0)
+    WHERE [序] = @nnD12序號
+    UPDATE [East].[D12應出]
+    SET [進度出貨] = CASE WHEN [累計出貨量] <= 0 THEN 0 WHEN [累計出貨量] < [訂單量] THEN 1 ELSE 2 END
+    WHERE [序] = @nnD12序號
+    RETURN 0
+END
+GO
+
+-- recomputes a D13 component line from the work-order rows (D22工單製作) of its order and group:
+-- made quantity and production progress (DC63.Take_寫入_調整D11訂單 / D13配方)
+CREATE PROCEDURE [East].[Lsp_調整D13生產] @nnD13序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [East].[D13配方]
+    SET [累計製作量] = ISNULL((SELECT SUM(D22.[製作量]) FROM [East].[D22工單製作] AS D22
+                               WHERE D22.[D11序號] = [East].[D13配方].[D11序號] AND D22.[工單組別] = [East].[D13配方].[工單組別]), 0)
+    WHERE [序] = @nnD13序號
+    UPDATE [East].[D13配方]
+    SET [已製數量] = [累計製作量],
+        [進度製作] = CASE WHEN [累計製作量] <= 0 THEN 0 WHEN [累計製作量] < [訂單量] THEN 1 ELSE 2 END
+    WHERE [序] = @nnD13序號
+    RETURN 0
+END
+GO
+
+-- shares the order's unit price out over its component lines in proportion to their cost price
+-- (DC63.Take_寫入_調整D11訂單 then scales the lines whose quantity reads '1/n' by n)
+CREATE PROCEDURE [East].[Lsp_UpdateD13持分單價] @nnD11序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @單價 real
+    DECLARE @成本 real
+    SELECT @單價 = [單價] FROM [East].[D11訂單] WHERE [序] = @nnD11序號
+    SELECT @成本 = SUM([成本單價]) FROM [East].[D13配方] WHERE [D11序號] = @nnD11序號
+    IF @單價 IS NULL OR @成本 IS NULL OR @成本 = 0 RETURN 0
+    UPDATE [East].[D13配方]
+    SET [持分單價] = ROUND(@單價 * [成本單價] / @成本, 4)
+    WHERE [D11序號] = @nnD11序號
+    RETURN 0
+END
+GO
+
+-- recomputes an order's amounts: 金額 = 數量 × 單價 (at least 基本價, as DC63.Take_調整D42另計_傳出_請款金額),
+-- 另計 = its extra charges (D14另計), 小計 = 金額 + 另計, 退款金額 = its approved refunds (D37退款審核)
+CREATE PROCEDURE [East].[Lsp_調整D11訂單] @nnD11序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [East].[D11訂單]
+    SET [金額] = CASE WHEN [數量] * [單價] < [基本價] THEN [基本價] ELSE CAST(ROUND([數量] * [單價], 2) AS money) END,
+        [另計] = ISNULL((SELECT SUM(D14.[金額]) FROM [East].[D14另計] AS D14 WHERE D14.[D11序號] = @nnD11序號), 0),
+        [退款金額] = ISNULL((SELECT SUM(D37.[退款金額]) FROM [East].[D37退款審核] AS D37 WHERE D37.[D11序號] = @nnD11序號), 0)
+    WHERE [序] = @nnD11序號
+    UPDATE [East].[D11訂單] SET [小計] = [金額] + [另計] WHERE [序] = @nnD11序號
+    RETURN 0
+END
+GO
+
+-- recomputes a shipment's totals from its lines: weight and number of lines (DC63.Take_寫入_調整D41出貨 / D42出貨)
+CREATE PROCEDURE [East].[Lsp_調整D41出貨] @nn出貨單號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [East].[D41出貨單號]
+    SET [公斤] = ISNULL((SELECT SUM(D42.[公斤]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[出貨單號] = @nn出貨單號), 0),
+        [筆數] = (SELECT COUNT(*) FROM [East].[D42出貨明細] AS D42 WHERE D42.[出貨單號] = @nn出貨單號)
+    WHERE [出貨單號] = @nn出貨單號
+    RETURN 0
+END
+GO
+
+-- recomputes a work order's totals: sales = subtotals of the orders it makes (D22工單製作), cost = its steps'
+-- cost amounts (D39工單明細 not 不列帳), margin and margin rate in percent (DC64.Take_寫入_調整D21工單 / D39採購)
+CREATE PROCEDURE [East].[Lsp_調整D21工單] @ss工單 varchar(12)
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @總額 money
+    DECLARE @成本 money
+    SELECT @總額 = ISNULL(SUM(D11.[小計]), 0) FROM [East].[D11訂單] AS D11
+    WHERE D11.[序] IN (SELECT D22.[D11序號] FROM [East].[D22工單製作] AS D22 WHERE D22.[工單編號] = @ss工單)
+    SELECT @成本 = ISNULL(SUM(D39.[成本金額]), 0) FROM [East].[D39工單明細] AS D39
+    WHERE D39.[工單編號] = @ss工單 AND D39.[不列帳] = 0
+    UPDATE [East].[D21工單編號]
+    SET [未稅總額] = @總額, [未稅成本] = @成本, [未稅毛利] = @總額 - @成本,
+        [未稅利率] = CASE WHEN @總額 = 0 THEN 0 ELSE ROUND((@總額 - @成本) * 100 / @總額, 2) END,
+        [金額總額] = @總額, [金額成本] = @成本, [金額毛利] = @總額 - @成本,
+        [金額利率] = CASE WHEN @總額 = 0 THEN 0 ELSE ROUND((@總額 - @成本) * 100 / @總額, 2) END
+    WHERE [工單編號] = @ss工單
+    RETURN 0
+END
+GO
+
+-- The following East routines rebuild scheduling / purchasing flags and the progress text columns (D23 A01..C10)
+-- by rules the code does not show (DC64 Code_TOOLS only calls them and re-reads the tables); they are kept in
+-- their plainest working form: they change nothing and return 0.
+CREATE PROCEDURE [East].[Lsp_調整D23組別] @ss工單 nvarchar(12), @nn組別 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [East].[Lsp_調整D23組別秀出] @ss工單 nvarchar(12), @nn組別 int, @nnD39 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [East].[Lsp_調整D39採購_旗標] @nnD39 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [East].[Lsp_調整D39採購_267] @nnD39 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [East].[Lsp_調整D39採購_0134] @nnD39 int, @ss工單 nvarchar(12), @nn組別 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+-- called only by DC612.Take_寫入_調整產品, which nothing calls; what it adjusts is not in the code: plainest form
+CREATE PROCEDURE [East].[Lsp_調整X42產品] @nnX42序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+-- paper purchase / material purchase adjustments (DC42.Take_寫入_調整B1紙張, DC62.Take_寫入_調整MO採購): the code
+-- only calls them and discards the result; what they recompute is not shown: plainest working form
+CREATE PROCEDURE [East].[Lsp_調整B1紙張] @nnB1 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [East].[Lsp_調整MO採購] @nnMO int
+AS
+BEGIN
+    SET NOCOUNT ON
+    RETURN 0
+END
+GO
+
+-- modules (模數) of a work-order group: the sum over its D22工單製作 rows (DC64.Take_工單_組別_模數)
+CREATE FUNCTION [East].[Lfn_Get工單流程組別模數] (@ss工單 nvarchar(12), @nn組別 int)
+RETURNS decimal(18,4)
+AS
+BEGIN
+    RETURN (SELECT SUM(D22.[模數]) FROM [East].[D22工單製作] AS D22
+            WHERE D22.[工單編號] = @ss工單 AND D22.[工單組別] = @nn組別)
+END
+GO
+
+-- modules of one order within a work-order group (DC64.Take_工單_組別_項目_模數); @ssID項目 does not narrow it
+-- further, since no table of the code links an item name to D22工單製作
+CREATE FUNCTION [East].[Lfn_Get工單流程ID模數] (@ss工單 varchar(12), @nn組別 int, @ssID項目 nvarchar(10), @nnD11序號 int)
+RETURNS decimal(18,4)
+AS
+BEGIN
+    RETURN (SELECT SUM(D22.[模數]) FROM [East].[D22工單製作] AS D22
+            WHERE D22.[工單編號] = @ss工單 AND D22.[工單組別] = @nn組別 AND D22.[D11序號] = @nnD11序號)
+END
+GO
+
+-- called only by DC64 wrappers nothing calls (Take_工單_流程_類別 / Take_工單_組別_項目_D39序號); their rules are
+-- not in the code: plainest working form (NULL, which the wrappers turn into "" / 0)
+CREATE FUNCTION [East].[Lfn_Get工單流程類別] (@nn計價公式 int, @nnD39序號 int, @ss工單 varchar(12), @nn組別 int, @ss摘要 varchar(160))
+RETURNS nvarchar(200)
+AS
+BEGIN
+    RETURN CAST(NULL AS nvarchar(200))
+END
+GO
+
+CREATE FUNCTION [East].[Lfn_GetD39印刷序號] (@ss工單 nvarchar(12), @nn組別 int, @ss面別 nvarchar(2))
+RETURNS int
+AS
+BEGIN
+    RETURN CAST(NULL AS int)
+END
+GO
+
+-- ----- Gra (gang-run) order / shipment adjustments (frm.A1 DC52 / DC54) -----
+
+-- recomputes a gang-run order's amounts and progress from its extra charges (D12另計), finishing steps (D13製程)
+-- and accessories (D16配件): 小計 = 金額 + 另計 + 配件 + 製程 (as DC52 D11訂單V.金額進度S shows them);
+-- 進度加工 / 進度配件 from the steps' / accessories' 完工日期, 進度出貨 = 2 once the order is on a shipment
+CREATE PROCEDURE [Gra].[Lsp_調整D11訂單] @D11序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [Gra].[D11訂單]
+    SET [另計金額] = ISNULL((SELECT SUM(D12.[金額]) FROM [Gra].[D12另計] AS D12 WHERE D12.[D11序號] = @D11序號), 0),
+        [配件金額] = ISNULL((SELECT SUM(D16.[金額]) FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號), 0),
+        [製程金額] = ISNULL((SELECT SUM(D13.[金額]) FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號), 0),
+        [進度加工] = CASE WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號) THEN 0
+                          WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號 AND D13.[完工日期] IS NULL) THEN 2
+                          WHEN EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號 AND D13.[完工日期] IS NOT NULL) THEN 1
+                          ELSE 0 END,
+        [進度配件] = CASE WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號) THEN 0
+                          WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號 AND D16.[完工日期] IS NULL) THEN 2
+                          WHEN EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號 AND D16.[完工日期] IS NOT NULL) THEN 1
+                          ELSE 0 END,
+        [進度出貨] = CASE WHEN EXISTS (SELECT 1 FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[D11序號] = @D11序號) THEN 2 ELSE 0 END
+    WHERE [序] = @D11序號
+    UPDATE [Gra].[D11訂單]
+    SET [訂單金額] = [金額] + [另計金額],
+        [小計] = [金額] + [另計金額] + [配件金額] + [製程金額]
+    WHERE [序] = @D11序號
+    RETURN 0
+END
+GO
+
+-- recomputes a gang-run shipment from the orders on it (D22出貨明細 -> D11訂單, those not 不列帳), with the
+-- tax type / rate DC54.Take_寫入_調整D21出貨 passes (營業稅別: 0 tax-free, 1 added on top, 2 included; rate in %):
+-- 稅前 / 稅額 / 稅後, 成本 = purchase + step + accessory cost of those orders, 毛利 = 稅前 - 成本, 筆數 = lines
+CREATE PROCEDURE [Gra].[Lsp_調整D21出貨] @nn出貨單號 int, @稅別 int, @稅率 decimal(5,2)
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @合計 money
+    DECLARE @稅前 money
+    DECLARE @稅額 money
+    DECLARE @成本 money
+    SELECT @合計 = ISNULL(SUM(D11.[小計]), 0), @成本 = ISNULL(SUM(D11.[採購金額]), 0)
+    FROM [Gra].[D11訂單] AS D11
+    WHERE D11.[不列帳] = 0 AND D11.[序] IN (SELECT D22.[D11序號] FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
+    SELECT @成本 = @成本 + ISNULL(SUM(D13.[成本金額]), 0) FROM [Gra].[D13製程] AS D13
+    WHERE D13.[D11序號] IN (SELECT D22.[D11序號] FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
+    SELECT @成本 = @成本 + ISNULL(SUM(D16.[成本金額]), 0) FROM [Gra].[D16配件] AS D16
+    WHERE D16.[D11序號] IN (SELECT D22.[D11序號] FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
+    SET @稅前 = ROUND(@合計, 0)
+    SET @稅額 = 0
+    IF @稅別 = 1 SET @稅額 = ROUND(@合計 * ISNULL(@稅率, 0) / 100, 0)
+    IF @稅別 = 2
+    BEGIN
+        SET @稅前 = ROUND(@合計 * 100 / (100 + ISNULL(@稅率, 0)), 0)
+        SET @稅額 = ROUND(@合計, 0) - @稅前
+    END
+    UPDATE [Gra].[D21出貨單號]
+    SET [稅前] = CAST(@稅前 AS int), [稅額] = CAST(@稅額 AS int), [稅後] = CAST(@稅前 + @稅額 AS int),
+        [成本] = CAST(ROUND(@成本, 0) AS int), [毛利] = CAST(@稅前 - ROUND(@成本, 0) AS int),
+        [筆數] = (SELECT COUNT(*) FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
+    WHERE [出貨單號] = @nn出貨單號
+    RETURN 0
+END
+GO
+
+-- recomputes a packing's number of shipments (DC54.Take_寫入_調整D23裝箱); its other figures (金額, 件數, 運費)
+-- are the carrier's and are not derivable from the code
+CREATE PROCEDURE [Gra].[Lsp_調整D23裝箱] @nn裝箱號碼 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [Gra].[D23裝箱號碼]
+    SET [筆數] = (SELECT COUNT(*) FROM [Gra].[D21出貨單號] AS D21 WHERE D21.[裝箱號碼] = @nn裝箱號碼)
+    WHERE [裝箱號碼] = @nn裝箱號碼
+    RETURN 0
+END
+GO
+
+-- moves a node of the gang-run tree (with its subtree) under another node, as its last child
+-- (DC17.Take_階層_寫入_移動子樹); nothing happens when the target lies inside the moved subtree
+CREATE PROCEDURE [Gra].[vsp_Update移動子樹] @old序號 int, @new序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @old nvarchar(400)
+    DECLARE @new nvarchar(400)
+    DECLARE @dest nvarchar(400)
+    DECLARE @n int
+    SELECT @old = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @old序號
+    SELECT @new = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @new序號
+    IF @old IS NULL OR @new IS NULL RETURN 0
+    IF @new LIKE @old + N'%' RETURN 0
+    SELECT @n = MAX(CAST(SUBSTRING(C.[階層], LEN(@new) + 1, LEN(C.[階層]) - LEN(@new) - 1) AS int))
+    FROM [Gra].[PP印品分類] AS C
+    WHERE C.[階層] LIKE @new + N'%' AND LEN(C.[階層]) > LEN(@new)
+      AND CHARINDEX(N'/', SUBSTRING(C.[階層], LEN(@new) + 1, 400)) = LEN(C.[階層]) - LEN(@new)
+    SET @dest = @new + CAST(ISNULL(@n, 0) + 1 AS nvarchar(10)) + N'/'
+    UPDATE [Gra].[PP印品分類]
+    SET [階層] = @dest + SUBSTRING([階層], LEN(@old) + 1, 400)
+    WHERE [階層] LIKE @old + N'%'
+    RETURN 0
+END
+GO
+
+-- moves a node (with its subtree) among its siblings to just after @序前 (or to @序後's place when @序前 is not
+-- a sibling), shifting the later siblings by one (DC17.Take_階層_寫入_印品順序). Same steps as
+-- dbo.vsp_Update印品順序; the parent's path is found by prefix (Gra.PP印品分類 keeps no 父階層).
+CREATE PROCEDURE [Gra].[vsp_Update印品順序] @序前 int, @序後 int, @序現在 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @old nvarchar(400)
+    DECLARE @p nvarchar(400)
+    DECLARE @tmp nvarchar(400)
+    DECLARE @lv int
+    DECLARE @t int
+    SELECT @old = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @序現在
+    IF @old IS NULL RETURN 0
+    SET @lv = LEN(@old) - LEN(REPLACE(@old, N'/', N''))
+    SELECT @p = [階層] FROM [Gra].[PP印品分類]
+    WHERE @old LIKE [階層] + N'%' AND LEN([階層]) - LEN(REPLACE([階層], N'/', N'')) = @lv - 1
+    IF @p IS NULL RETURN 0
+    SELECT @t = CAST(SUBSTRING([階層], LEN(@p) + 1, LEN([階層]) - LEN(@p) - 1) AS int) + 1
+    FROM [Gra].[PP印品分類]
+    WHERE [序號] = @序前 AND [階層] LIKE @p + N'%' AND LEN([階層]) - LEN(REPLACE([階層], N'/', N'')) = @lv
+    IF @t IS NULL
+        SELECT @t = CAST(SUBSTRING([階層], LEN(@p) + 1, LEN([階層]) - LEN(@p) - 1) AS int)
+        FROM [Gra].[PP印品分類]
+        WHERE [序號] = @序後 AND [階層] LIKE @p + N'%' AND LEN([階層]) - LEN(REPLACE([階層], N'/', N'')) = @lv
+    IF @t IS NULL SET @t = 1
+    SET @tmp = @p + N'0/'
+    UPDATE [Gra].[PP印品分類]
+    SET [階層] = @tmp + SUBSTRING([階層], LEN(@old) + 1, 400)
+    WHERE [階層] LIKE @old + N'%'
+    UPDATE [Gra].[PP印品分類]
+    SET [階層] = @p + CAST(CAST(SUBSTRING([階層], LEN(@p) + 1, CHARINDEX(N'/', [階層], LEN(@p) + 1) - LEN(@p) - 1) AS int) + 1 AS nvarchar(10))
+                 + SUBSTRING([階層], CHARINDEX(N'/', [階層], LEN(@p) + 1), 400)
+    WHERE [階層] LIKE @p + N'%' AND LEN([階層]) > LEN(@p) AND [階層] NOT LIKE @tmp + N'%'
+      AND CAST(SUBSTRING([階層], LEN(@p) + 1, CHARINDEX(N'/', [階層], LEN(@p) + 1) - LEN(@p) - 1) AS int) >= @t
+    UPDATE [Gra].[PP印品分類]
+    SET [階層] = @p + CAST(@t AS nvarchar(10)) + N'/' + SUBSTRING([階層], LEN(@tmp) + 1, 400)
+    WHERE [階層] LIKE @tmp + N'%'
+    RETURN 0
+END
+GO
+
+-- ----- dbo -----
+
+-- OK DC訂單 writes VPW施工 (a view) through these three (InsertVPW施工 / UpdateVPW施工 / DeleteVPW施工)
+CREATE PROCEDURE [dbo].[vsp_InsertPW施工] @分類 nvarchar(20), @項目 nvarchar(40), @CB序號 int, @價格分級 bit, @裁切小張 bit,
+    @加工類型 tinyint, @計價方式 tinyint, @單位 nvarchar(4), @單價 smallmoney, @基本價 int, @備註 nvarchar(60),
+    @單價A varchar(100), @單價B varchar(100), @基本價A varchar(100), @基本價B varchar(100), @前置加工 int,
+    @免費低才數 int, @免費高才數 int, @材料費 smallmoney, @耗材費 int, @順序 int, @序號 int OUTPUT
+AS
+BEGIN
+    SET NOCOUNT ON
+    INSERT INTO [dbo].[PW施工] ([分類], [項目], [CB序號], [價格分級], [裁切小張], [加工類型], [計價方式], [單位], [單價], [基本價],
+        [備註], [單價A], [單價B], [基本價A], [基本價B], [前置加工], [免費低才數], [免費高才數], [材料費], [耗材費], [順序])
+    VALUES (@分類, @項目, @CB序號, @價格分級, @裁切小張, @加工類型, @計價方式, @單位, @單價, @基本價,
+        @備註, @單價A, @單價B, @基本價A, @基本價B, @前置加工, @免費低才數, @免費高才數, @材料費, @耗材費, @順序)
+    SET @序號 = SCOPE_IDENTITY()
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [dbo].[vsp_UpdatePW施工] @序號 int, @分類 nvarchar(20), @項目 nvarchar(40), @CB序號 int, @價格分級 bit, @裁切小張 bit,
+    @加工類型 tinyint, @計價方式 tinyint, @單位 nvarchar(4), @單價 smallmoney, @基本價 int, @備註 nvarchar(60),
+    @單價A varchar(100), @單價B varchar(100), @基本價A varchar(100), @基本價B varchar(100), @前置加工 int,
+    @免費低才數 int, @免費高才數 int, @材料費 smallmoney, @順序 int, @耗材費 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    UPDATE [dbo].[PW施工]
+    SET [分類] = @分類, [項目] = @項目, [CB序號] = @CB序號, [價格分級] = @價格分級, [裁切小張] = @裁切小張,
+        [加工類型] = @加工類型, [計價方式] = @計價方式, [單位] = @單位, [單價] = @單價, [基本價] = @基本價, [備註] = @備註,
+        [單價A] = @單價A, [單價B] = @單價B, [基本價A] = @基本價A, [基本價B] = @基本價B, [前置加工] = @前置加工,
+        [免費低才數] = @免費低才數, [免費高才數] = @免費高才數, [材料費] = @材料費, [耗材費] = @耗材費, [順序] = @順序
+    WHERE [序號] = @序號
+    RETURN 0
+END
+GO
+
+CREATE PROCEDURE [dbo].[vsp_DeletePW施工] @序號 int
+AS
+BEGIN
+    SET NOCOUNT ON
+    DELETE FROM [dbo].[PW施工] WHERE [序號] = @序號
+    RETURN 0
+END
+GO
+
+-- work orders to print, filtered (OK DsPrint ta付印.FillBy條件 from 付印DataTier.FillBy付印(filter, count)): the
+-- columns of ta付印.Fill over all work orders; @SQLWhere is the program's own filter text on alias C
+-- (VC1工單狀態), @SQLCount > 0 limits the rows
+CREATE PROCEDURE [dbo].[vsp_Select工單付印] @SQLCount int, @SQLWhere nvarchar(1000)
+AS
+BEGIN
+    SET NOCOUNT ON
+    DECLARE @sql nvarchar(2000)
+    SET @sql = N'SELECT ' + CASE WHEN @SQLCount > 0 THEN N'TOP (' + CAST(@SQLCount AS nvarchar(10)) + N') ' ELSE N'' END
+        + N'C.[工單編號], C.[客戶代號], C.[客戶簡稱], C.[業務姓名], C.[工單名稱], C.[付印時間], C.[印版來源], C.[狀態], V.[版總組數], V.[版到組數]'
+        + N' FROM [dbo].[VC1工單狀態] AS C INNER JOIN [dbo].[V0E工單明細統計] AS V ON C.[工單編號] = V.[工單編號]'
+        + CASE WHEN ISNULL(@SQLWhere, N'') <> N'' THEN N' WHERE ' + @SQLWhere ELSE N'' END
+        + N' ORDER BY C.[工單編號] DESC'
+    EXEC (@sql)
     RETURN 0
 END
 GO

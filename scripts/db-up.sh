@@ -2,7 +2,8 @@
 # Starts the database side of the program, idempotently:
 #   1. a PostgreSQL 15 cluster of its own (data dir $PGDATA_DIR, port $PGPORT, trust auth on 127.0.0.1),
 #   2. the SQL Server stand-in (stubs/SqlServer) on 127.0.0.1:1433, in the background (pid/log under $STATE_DIR),
-#   3. db/schema.sql, loaded through the stand-in into the databases the program uses.
+#   3. db/schema.sql, loaded through the stand-in into the databases the program uses ($DATABASES);
+#      a database is rebuilt only when schema.sql changed, or always with DB_RESET=1.
 set -euo pipefail
 ROOT="$(cd "$(dirname "$0")/.." && pwd)"
 PGDATA_DIR="${PGDATA_DIR:-/tmp/telrarel-pg}"
@@ -25,7 +26,7 @@ if ! as_pg "$PGBIN/pg_isready" -q -h 127.0.0.1 -p "$PGPORT"; then
     as_pg "$PGBIN/initdb" -D "$PGDATA_DIR" -U postgres -A trust -E UTF8 --locale=C.UTF-8 >"$STATE_DIR/initdb.log"
   fi
   as_pg "$PGBIN/pg_ctl" -D "$PGDATA_DIR" -l "$PGDATA_DIR/server.log" -w \
-    -o "-p $PGPORT -c listen_addresses=127.0.0.1 -c unix_socket_directories=$PGDATA_DIR -c fsync=off" start >/dev/null
+    -o "-p $PGPORT -c listen_addresses=127.0.0.1 -c unix_socket_directories=$PGDATA_DIR -c fsync=off" start >/dev/null 9>&-
 fi
 
 # 2. the SQL Server stand-in
@@ -56,6 +57,8 @@ listening || { cat "$STATE_DIR/sqlserver.log"; echo "SQL Server stand-in does no
 if [ -f "$ROOT/db/schema.sql" ]; then
   args=()
   for d in $DATABASES; do args+=(--database "$d"); done
+  # DB_RESET=1 rebuilds the databases even when the schema is unchanged (an empty, known state, e.g. for CI)
+  [ "${DB_RESET:-0}" = 1 ] && args+=(--reset)
   dotnet "$OUT/SqlServer.dll" --pg "$PGCS" --load "$ROOT/db/schema.sql" "${args[@]}"
 fi
 echo "SQL Server stand-in ready on 127.0.0.1:1433 (log: $STATE_DIR/sqlserver.log)"

@@ -9,26 +9,28 @@ Public Class DbMeta
     Public Procs As New Dictionary(Of String, String)          ' "schema.name" (lower) → CREATE PROCEDURE text
     Public Loaded As Boolean
 
+    ''' <summary>Reads the catalogue anew; the collections are swapped whole, so sessions reading them meanwhile see old or new, never half.</summary>
     Public Sub Load(conn As NpgsqlConnection)
-        SyncLock Me
-            TinyCols.Clear() : Names.Clear() : Procs.Clear()
-            Using cmd As New NpgsqlCommand("SELECT a.attrelid, a.attnum FROM pg_attribute a JOIN pg_type t ON t.oid = a.atttypid JOIN pg_namespace n ON n.oid = t.typnamespace WHERE t.typname = 'tinyint' AND n.nspname = 'public'", conn)
-                Using r = cmd.ExecuteReader()
-                    While r.Read() : TinyCols.Add(CUInt(r.GetValue(0)).ToString() & ":" & r.GetInt16(1).ToString()) : End While
-                End Using
+        Dim tiny As New HashSet(Of String)
+        Dim nm As New Dictionary(Of String, String)
+        Dim pr As New Dictionary(Of String, String)
+        Using cmd As New NpgsqlCommand("SELECT a.attrelid, a.attnum FROM pg_attribute a JOIN pg_type t ON t.oid = a.atttypid JOIN pg_namespace n ON n.oid = t.typnamespace WHERE t.typname = 'tinyint' AND n.nspname = 'public'", conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read() : tiny.Add(CUInt(r.GetValue(0)).ToString() & ":" & r.GetInt16(1).ToString()) : End While
             End Using
-            Using cmd As New NpgsqlCommand("SELECT lower_name, name FROM public.__names", conn)
-                Using r = cmd.ExecuteReader()
-                    While r.Read() : Names(r.GetString(0)) = r.GetString(1) : End While
-                End Using
+        End Using
+        Using cmd As New NpgsqlCommand("SELECT lower_name, name FROM public.__names", conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read() : nm(r.GetString(0)) = r.GetString(1) : End While
             End Using
-            Using cmd As New NpgsqlCommand("SELECT name, source FROM public.__procs", conn)
-                Using r = cmd.ExecuteReader()
-                    While r.Read() : Procs(r.GetString(0)) = r.GetString(1) : End While
-                End Using
+        End Using
+        Using cmd As New NpgsqlCommand("SELECT name, source FROM public.__procs", conn)
+            Using r = cmd.ExecuteReader()
+                While r.Read() : pr(r.GetString(0)) = r.GetString(1) : End While
             End Using
-            Loaded = True
-        End SyncLock
+        End Using
+        TinyCols = tiny : Names = nm : Procs = pr
+        Loaded = True
     End Sub
 End Class
 

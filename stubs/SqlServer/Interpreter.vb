@@ -882,10 +882,6 @@ Public Class ExecContext
 
     Private Sub Remember(names As Dictionary(Of String, String))
         For Each kv In names
-            If Not kv.Key.StartsWith("__") Then Db.Meta.Names(kv.Key) = kv.Value
-        Next
-        Dim ps As New List(Of NpgsqlParameter) From {Backend.Param("text", Nothing), Backend.Param("text", Nothing)}
-        For Each kv In names
             Using cmd As New NpgsqlCommand("INSERT INTO public.__names VALUES ($1, $2) ON CONFLICT (lower_name) DO UPDATE SET name = EXCLUDED.name", Db.Conn, Db.Tx)
                 cmd.Parameters.Add(New NpgsqlParameter With {.Value = kv.Key})
                 cmd.Parameters.Add(New NpgsqlParameter With {.Value = kv.Value})

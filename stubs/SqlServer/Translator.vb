@@ -289,6 +289,7 @@ Public Class Translator
         Dim limit As String = Nothing
         Dim i = a
         Dim inSelect = False
+        Dim afterTop = -1
         While i < b
             Dim k = t(i)
             Dim nxt = If(i + 1 < b, t(i + 1), Nothing)
@@ -296,7 +297,7 @@ Public Class Translator
             If k.IsWord("SELECT") Then inSelect = True
             If k.IsWord("FROM", "INTO", "WHERE", "UNION", "EXCEPT", "INTERSECT", "ORDER", "GROUP") Then inSelect = False
             ' SELECT name = expr, … (T-SQL's alias form) → expr AS name
-            If inSelect AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Comma OrElse prev.IsWord("SELECT", "DISTINCT") OrElse (prev.Kind = TokKind.RParen AndAlso i - 3 >= a AndAlso t(i - 3).IsWord("TOP"))) AndAlso
+            If inSelect AndAlso prev IsNot Nothing AndAlso (prev.Kind = TokKind.Comma OrElse prev.IsWord("SELECT", "DISTINCT") OrElse i = afterTop) AndAlso
                (k.Kind = TokKind.QuotedId OrElse (k.Kind = TokKind.Word AndAlso Not Keywords.Contains(k.Text))) AndAlso
                nxt IsNot Nothing AndAlso nxt.Kind = TokKind.Op AndAlso nxt.Text = "=" Then
                 Dim e = i + 2, d = 0
@@ -330,6 +331,7 @@ Public Class Translator
                             limit = cnt
                         End If
                         If i + 1 < b AndAlso t(i).IsWord("WITH") AndAlso t(i + 1).IsWord("TIES") Then i += 2
+                        afterTop = i
                         Continue While
                     End If
                     If u = "WITH" AndAlso nxt IsNot Nothing AndAlso nxt.Kind = TokKind.LParen AndAlso i + 2 < b AndAlso t(i + 2).Kind = TokKind.Word AndAlso TableHints.Contains(t(i + 2).Text) Then
