@@ -14847,8 +14847,41 @@ CREATE TABLE [dbo].[PW施工] (
 )
 GO
 
+-- print groups of a press schedule marked finished (OK A42 DC: PW1排程.dbPW3印刷組別, 付印DataTier.AddP2Row)
+CREATE TABLE [PWork].[PW3印刷組別] (
+    [序] int IDENTITY(1,1) NOT NULL,
+    [排班序號] int NOT NULL,
+    [印刷序號] int NOT NULL,
+    [組別] nvarchar(10) NULL,
+    [完工] bit NOT NULL DEFAULT ((0)),
+    CONSTRAINT [PK_PW3印刷組別] PRIMARY KEY ([序])
+)
+GO
+
+-- view in the real database, mapped by OK's A4 DataClasses without any column (read by nobody); stands here as a table
+CREATE TABLE [dbo].[VCC工單現況] (
+    [工單編號] varchar(12) NOT NULL
+)
+GO
+
 
 -- ===== Views =====
+
+-- sort key of a tree path ('/1/10/3/' -> '000010001000003…'): each of the first six levels as five digits, so
+-- siblings sort by number (as hierarchyid does) and not as text ('/10/' after '/9/'). Each '/' becomes 50 blanks,
+-- so level n stands alone in characters n*50+1 .. n*50+50.
+CREATE FUNCTION [dbo].[vfn_Get階層排序] (@h nvarchar(400))
+RETURNS nvarchar(30)
+AS
+BEGIN
+    RETURN RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 51, 50))), 5)
+         + RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 101, 50))), 5)
+         + RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 151, 50))), 5)
+         + RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 201, 50))), 5)
+         + RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 251, 50))), 5)
+         + RIGHT(N'00000' + LTRIM(RTRIM(SUBSTRING(REPLACE(@h, N'/', SPACE(50)), 301, 50))), 5)
+END
+GO
 
 -- OK's product tree (DC價目.PP階層, A3訂單.VPP階層) over dbo.PP印品分類; [階層]/[父階層] are the text forms
 -- of the hierarchyid, [階層數] its level, [順序] the depth-first position.
@@ -14857,7 +14890,7 @@ SELECT P.[序號], P.[項目], P.[資料型態], P.[停用],
        P.[階層], P.[父階層],
        P.[階層] AS [階層S], P.[父階層] AS [父階層S],
        CAST(LEN(P.[階層]) - LEN(REPLACE(P.[階層], N'/', N'')) - 1 AS smallint) AS [階層數],
-       CAST(ROW_NUMBER() OVER (ORDER BY P.[階層]) AS bigint) AS [順序]
+       CAST(ROW_NUMBER() OVER (ORDER BY [dbo].[vfn_Get階層排序](P.[階層])) AS bigint) AS [順序]
 FROM [dbo].[PP印品分類] AS P
 GO
 
@@ -15009,7 +15042,7 @@ SELECT P.[序號] AS [PP序號], P.[項目], P.[合圖雕], P.[階層] AS [階�
        (SELECT COUNT(*) FROM [Gra].[PP印品分類] AS C
         WHERE C.[階層] LIKE P.[階層] + N'%' AND C.[序號] <> P.[序號]
           AND LEN(C.[階層]) - LEN(REPLACE(C.[階層], N'/', N'')) = LEN(P.[階層]) - LEN(REPLACE(P.[階層], N'/', N'')) + 1) AS [子階數量],
-       CAST(ROW_NUMBER() OVER (ORDER BY P.[階層]) AS bigint) AS [順序], P.[停用]
+       CAST(ROW_NUMBER() OVER (ORDER BY [dbo].[vfn_Get階層排序](P.[階層])) AS bigint) AS [順序], P.[停用]
 FROM [Gra].[PP印品分類] AS P
 LEFT OUTER JOIN [Gra].[PP印品分類] AS F
   ON P.[階層] LIKE F.[階層] + N'%' AND F.[序號] <> P.[序號]
@@ -15196,7 +15229,7 @@ GO
 CREATE PROCEDURE [POrder].[vsp_UpdateO3A送貨地址] @O2序 int, @X12序 int, @數量 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [POrder].[O3A送貨地址] SET [數量] = @數量 WHERE [O2序號] = @O2序 AND [X12序號] = @X12序
     RETURN 0
 END
@@ -15206,7 +15239,7 @@ GO
 CREATE PROCEDURE [POrder].[vsp_DeleteO3A送貨地址] @O2序 int, @X12序 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [POrder].[O3A送貨地址] WHERE [O2序號] = @O2序 AND [X12序號] = @X12序
     RETURN 0
 END
@@ -15216,7 +15249,7 @@ GO
 CREATE PROCEDURE [POrder].[vsp_UpdateO2訂單進度] @序號 int, @進度 tinyint
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [POrder].[O2訂單明細] SET [進度] = @進度 WHERE [序號] = @序號
     RETURN 0
 END
@@ -15227,12 +15260,12 @@ GO
 CREATE PROCEDURE [POrder].[Lsp_調整S1出貨單] @nn出貨單號 int
 AS
 BEGIN
-    SET NOCOUNT ON
-    UPDATE [POrder].[S1出貨單]
-    SET [合計] = ISNULL((SELECT SUM(ISNULL(S2.[金額], 0) + ISNULL(S2.[O3金額], 0))
-                         FROM [POrder].[S2出貨明細] AS S2 WHERE S2.[出貨單號] = @nn出貨單號), 0),
-        [訂單筆數] = (SELECT COUNT(DISTINCT S2.[O2序號]) FROM [POrder].[S2出貨明細] AS S2 WHERE S2.[出貨單號] = @nn出貨單號)
-    WHERE [出貨單號] = @nn出貨單號
+    SET NOCOUNT ON;
+    DECLARE @合計 money
+    DECLARE @筆數 int
+    SELECT @合計 = ISNULL(SUM(ISNULL(S2.[金額], 0) + ISNULL(S2.[O3金額], 0)), 0), @筆數 = COUNT(DISTINCT S2.[O2序號])
+    FROM [POrder].[S2出貨明細] AS S2 WHERE S2.[出貨單號] = @nn出貨單號
+    UPDATE [POrder].[S1出貨單] SET [合計] = @合計, [訂單筆數] = @筆數 WHERE [出貨單號] = @nn出貨單號
     RETURN 0
 END
 GO
@@ -15241,7 +15274,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Update印品上下架] @序 int, @下架 bit
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [dbo].[PP印品分類] SET [停用] = @下架 WHERE [序號] = @序
     RETURN 0
 END
@@ -15251,7 +15284,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Update印品上下架L] @序 int, @下架 bit
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @h nvarchar(400)
     SELECT @h = [階層] FROM [dbo].[PP印品分類] WHERE [序號] = @序
     UPDATE [dbo].[PP印品分類] SET [停用] = @下架 WHERE [階層] LIKE @h + N'%'
@@ -15263,7 +15296,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_CopyPB3項目] @PB2序S int, @PB2序D int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [dbo].[PB3規格計價] WHERE [PB2序號] = @PB2序D
     INSERT INTO [dbo].[PB3規格計價] ([PB2序號], [規格], [磅數], [數量], [單價], [基本價], [計價基數], [附加名稱], [附加費用], [順序])
     SELECT @PB2序D, [規格], [磅數], [數量], [單價], [基本價], [計價基數], [附加名稱], [附加費用], [順序]
@@ -15276,7 +15309,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_CopyPB3數量] @PB2序S int, @PB2序D int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [dbo].[PB3規格計價] WHERE [PB2序號] = @PB2序D
     INSERT INTO [dbo].[PB3規格計價] ([PB2序號], [規格], [磅數], [數量], [單價], [基本價], [計價基數], [附加名稱], [附加費用], [順序])
     SELECT @PB2序D, NULL, NULL, [數量], 0, 0, [計價基數], NULL, 0, [順序]
@@ -15289,7 +15322,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_CopyPB3磅數] @PB2序S int, @PB2序D int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [dbo].[PB3規格計價] WHERE [PB2序號] = @PB2序D
     INSERT INTO [dbo].[PB3規格計價] ([PB2序號], [規格], [磅數], [數量], [單價], [基本價], [計價基數], [附加名稱], [附加費用], [順序])
     SELECT @PB2序D, NULL, [磅數], [數量], 0, 0, [計價基數], NULL, 0, [順序]
@@ -15303,7 +15336,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_ComputePA3價格] @序 int, @p2 smallmoney, @p3 smallmoney, @p4 smallmoney, @p5 smallmoney, @p6 smallmoney, @p7 smallmoney, @p8 smallmoney, @p9 smallmoney, @p10 smallmoney, @p11 smallmoney, @p12 smallmoney, @p13 smallmoney, @p14 smallmoney, @p15 smallmoney, @p16 smallmoney
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [dbo].[PA3合版價格] SET
         [Pa2] = ROUND([Pa1] * @p2, 0),
         [Pa3] = ROUND([Pa1] * @p3, 0),
@@ -15360,7 +15393,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_ComputePA4價格] @序 int, @p2 smallmoney, @p3 smallmoney, @p4 smallmoney, @p5 smallmoney, @p6 smallmoney, @p7 smallmoney, @p8 smallmoney, @p9 smallmoney, @p10 smallmoney, @p11 smallmoney, @p12 smallmoney, @p13 smallmoney, @p14 smallmoney, @p15 smallmoney, @p16 smallmoney
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [dbo].[PA4面積價格] SET
         [Pa2] = ROUND([Pa1] * @p2, 0),
         [Pa3] = ROUND([Pa1] * @p3, 0),
@@ -15416,9 +15449,9 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Insert產品Item出庫] @X42序號 int, @日期 date, @數量 int, @序 int OUTPUT
 AS
 BEGIN
-    SET NOCOUNT ON
-    INSERT INTO [dbo].[X43產品異動] ([X42序號], [日期], [數量], [異動狀態])
-    VALUES (@X42序號, @日期, -@數量, 1)
+    SET NOCOUNT ON;
+    INSERT INTO [dbo].[X43產品異動] ([X42序號], [日期], [數量], [異動狀態], [關聯序號], [備註])
+    VALUES (@X42序號, @日期, -@數量, 1, 0, N'')
     SET @序 = SCOPE_IDENTITY()
     RETURN 0
 END
@@ -15429,9 +15462,9 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Insert工單Item入庫] @X42序號 int, @數量 int, @o2序 int, @工編 varchar(12), @序 int OUTPUT
 AS
 BEGIN
-    SET NOCOUNT ON
-    INSERT INTO [dbo].[X43產品異動] ([X42序號], [日期], [數量], [異動狀態], [關聯序號], [工單編號])
-    VALUES (@X42序號, CAST(GETDATE() AS date), @數量, 0, @o2序, @工編)
+    SET NOCOUNT ON;
+    INSERT INTO [dbo].[X43產品異動] ([X42序號], [日期], [數量], [異動狀態], [關聯序號], [工單編號], [備註])
+    VALUES (@X42序號, CAST(GETDATE() AS date), @數量, 0, @o2序, @工編, N'')
     SET @序 = SCOPE_IDENTITY()
     RETURN 0
 END
@@ -15442,7 +15475,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Select印品紙重磅數] @序 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     SELECT M.[PP序號], M.[品名], M.[計價參考], M.[參考序號], M.[倍率金額], M.[預設廠商],
            CAST(dbo.vfn_GetPP規格面積(M.[PP序號]) AS decimal(18,6)) / 1000000 AS [紙重],
            dbo.vfn_GetPP磅數(M.[PP序號]) AS [磅數]
@@ -15459,7 +15492,7 @@ GO
 CREATE PROCEDURE [dbo].[Lsp_SelectPA9轉發成本] @PP序號 int, @數量 decimal(14,4), @件數 int, @放數 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     SELECT P9.[序], P9.[PP序號], P9.[製程序號], P9.[廠商代號], P9.[計算數量], P9.[扣庫存料], P9.[牌價序號],
            B0.[製程名稱], B0.[計價公式], CAST(NULL AS nvarchar(100)) AS [工作類別], 0 AS [單價依據], P9.[基本價],
            B0.[製程順序],
@@ -15483,7 +15516,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Copy廠商成本L] @製程序號 int, @FromNo varchar(8), @ToNo varchar(8)
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [dbo].[BXC成本級數]
     WHERE [廠商代號] = @ToNo
       AND [價目序號] IN (SELECT C.[價目序號] FROM [dbo].[BXC成本級數] AS C WHERE C.[廠商代號] = @FromNo)
@@ -15510,7 +15543,7 @@ GO
 CREATE PROCEDURE [Gra].[vsp_Insert印品分類] @序 int, @項目 nvarchar(100), @合圖雕 tinyint
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @p nvarchar(400)
     DECLARE @n int
     SELECT @p = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @序
@@ -15528,7 +15561,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整M1品圖] @nnM1序號 int, @bb品圖 bit
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [Stock].[M1商品材料] SET [品圖] = @bb品圖 WHERE [序號] = @nnM1序號
     RETURN 0
 END
@@ -15559,10 +15592,10 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Delete印品階層] @序 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @h nvarchar(400)
     SELECT @h = [階層] FROM [dbo].[PP印品分類] WHERE [序號] = @序
-    IF @h IS NULL RETURN 0
+    IF ISNULL(@h, N'') = N'' RETURN 0
     DELETE FROM [dbo].[PA3合版價格] WHERE [PP序號] IN (SELECT [序號] FROM [dbo].[PP印品分類] WHERE [階層] LIKE @h + N'%')
     DELETE FROM [dbo].[PA4面積價格] WHERE [PP序號] IN (SELECT [序號] FROM [dbo].[PP印品分類] WHERE [階層] LIKE @h + N'%')
     DELETE FROM [dbo].[PA2合版產品] WHERE [PP序號] IN (SELECT [序號] FROM [dbo].[PP印品分類] WHERE [階層] LIKE @h + N'%')
@@ -15578,13 +15611,13 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Update印品順序] @preNo int = NULL, @nextNo int = NULL, @no int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @old nvarchar(400)
     DECLARE @p nvarchar(400)
     DECLARE @tmp nvarchar(400)
     DECLARE @t int
     SELECT @old = [階層], @p = [父階層] FROM [dbo].[PP印品分類] WHERE [序號] = @no
-    IF @p IS NULL RETURN 0
+    IF ISNULL(@p, N'') = N'' RETURN 0
     SELECT @t = CAST(SUBSTRING([階層], LEN(@p) + 1, LEN([階層]) - LEN(@p) - 1) AS int) + 1
     FROM [dbo].[PP印品分類] WHERE [序號] = @preNo AND [父階層] = @p
     IF @t IS NULL
@@ -15620,13 +15653,14 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D12應出] @nnD12序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
+    DECLARE @出貨 int
+    DECLARE @請款 int
+    SELECT @出貨 = ISNULL(SUM(D42.[出貨數量]), 0), @請款 = ISNULL(SUM(D42.[請款數量]), 0)
+    FROM [East].[D42出貨明細] AS D42 WHERE D42.[D12序號] = @nnD12序號
     UPDATE [East].[D12應出]
-    SET [累計出貨量] = ISNULL((SELECT SUM(D42.[出貨數量]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[D12序號] = @nnD12序號), 0),
-        [累計請款量] = ISNULL((SELECT SUM(D42.[請款數量]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[D12序號] = @nnD12序號), 0)
-    WHERE [序] = @nnD12序號
-    UPDATE [East].[D12應出]
-    SET [進度出貨] = CASE WHEN [累計出貨量] <= 0 THEN 0 WHEN [累計出貨量] < [訂單量] THEN 1 ELSE 2 END
+    SET [累計出貨量] = @出貨, [累計請款量] = @請款,
+        [進度出貨] = CASE WHEN @出貨 <= 0 THEN 0 WHEN @出貨 < [訂單量] THEN 1 ELSE 2 END
     WHERE [序] = @nnD12序號
     RETURN 0
 END
@@ -15637,14 +15671,16 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D13生產] @nnD13序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
+    DECLARE @D11序號 int
+    DECLARE @組別 int
+    DECLARE @製作 int
+    SELECT @D11序號 = [D11序號], @組別 = [工單組別] FROM [East].[D13配方] WHERE [序] = @nnD13序號
+    SELECT @製作 = ISNULL(SUM(D22.[製作量]), 0)
+    FROM [East].[D22工單製作] AS D22 WHERE D22.[D11序號] = @D11序號 AND D22.[工單組別] = @組別
     UPDATE [East].[D13配方]
-    SET [累計製作量] = ISNULL((SELECT SUM(D22.[製作量]) FROM [East].[D22工單製作] AS D22
-                               WHERE D22.[D11序號] = [East].[D13配方].[D11序號] AND D22.[工單組別] = [East].[D13配方].[工單組別]), 0)
-    WHERE [序] = @nnD13序號
-    UPDATE [East].[D13配方]
-    SET [已製數量] = [累計製作量],
-        [進度製作] = CASE WHEN [累計製作量] <= 0 THEN 0 WHEN [累計製作量] < [訂單量] THEN 1 ELSE 2 END
+    SET [累計製作量] = @製作, [已製數量] = @製作,
+        [進度製作] = CASE WHEN @製作 <= 0 THEN 0 WHEN @製作 < [訂單量] THEN 1 ELSE 2 END
     WHERE [序] = @nnD13序號
     RETURN 0
 END
@@ -15655,7 +15691,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_UpdateD13持分單價] @nnD11序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @單價 real
     DECLARE @成本 real
     SELECT @單價 = [單價] FROM [East].[D11訂單] WHERE [序] = @nnD11序號
@@ -15673,11 +15709,14 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D11訂單] @nnD11序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
+    DECLARE @另計 money
+    DECLARE @退款 money
+    SELECT @另計 = ISNULL(SUM(D14.[金額]), 0) FROM [East].[D14另計] AS D14 WHERE D14.[D11序號] = @nnD11序號
+    SELECT @退款 = ISNULL(SUM(D37.[退款金額]), 0) FROM [East].[D37退款審核] AS D37 WHERE D37.[D11序號] = @nnD11序號
     UPDATE [East].[D11訂單]
     SET [金額] = CASE WHEN [數量] * [單價] < [基本價] THEN [基本價] ELSE CAST(ROUND([數量] * [單價], 2) AS money) END,
-        [另計] = ISNULL((SELECT SUM(D14.[金額]) FROM [East].[D14另計] AS D14 WHERE D14.[D11序號] = @nnD11序號), 0),
-        [退款金額] = ISNULL((SELECT SUM(D37.[退款金額]) FROM [East].[D37退款審核] AS D37 WHERE D37.[D11序號] = @nnD11序號), 0)
+        [另計] = @另計, [退款金額] = @退款
     WHERE [序] = @nnD11序號
     UPDATE [East].[D11訂單] SET [小計] = [金額] + [另計] WHERE [序] = @nnD11序號
     RETURN 0
@@ -15688,11 +15727,12 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D41出貨] @nn出貨單號 int
 AS
 BEGIN
-    SET NOCOUNT ON
-    UPDATE [East].[D41出貨單號]
-    SET [公斤] = ISNULL((SELECT SUM(D42.[公斤]) FROM [East].[D42出貨明細] AS D42 WHERE D42.[出貨單號] = @nn出貨單號), 0),
-        [筆數] = (SELECT COUNT(*) FROM [East].[D42出貨明細] AS D42 WHERE D42.[出貨單號] = @nn出貨單號)
-    WHERE [出貨單號] = @nn出貨單號
+    SET NOCOUNT ON;
+    DECLARE @公斤 money
+    DECLARE @筆數 int
+    SELECT @公斤 = ISNULL(SUM(D42.[公斤]), 0), @筆數 = COUNT(*)
+    FROM [East].[D42出貨明細] AS D42 WHERE D42.[出貨單號] = @nn出貨單號
+    UPDATE [East].[D41出貨單號] SET [公斤] = @公斤, [筆數] = @筆數 WHERE [出貨單號] = @nn出貨單號
     RETURN 0
 END
 GO
@@ -15702,7 +15742,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D21工單] @ss工單 varchar(12)
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @總額 money
     DECLARE @成本 money
     SELECT @總額 = ISNULL(SUM(D11.[小計]), 0) FROM [East].[D11訂單] AS D11
@@ -15725,7 +15765,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D23組別] @ss工單 nvarchar(12), @nn組別 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15733,7 +15773,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D23組別秀出] @ss工單 nvarchar(12), @nn組別 int, @nnD39 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15741,7 +15781,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D39採購_旗標] @nnD39 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15749,7 +15789,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D39採購_267] @nnD39 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15757,7 +15797,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整D39採購_0134] @nnD39 int, @ss工單 nvarchar(12), @nn組別 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15766,7 +15806,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整X42產品] @nnX42序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15776,7 +15816,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整B1紙張] @nnB1 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15784,7 +15824,7 @@ GO
 CREATE PROCEDURE [East].[Lsp_調整MO採購] @nnMO int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     RETURN 0
 END
 GO
@@ -15836,24 +15876,27 @@ GO
 CREATE PROCEDURE [Gra].[Lsp_調整D11訂單] @D11序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
+    DECLARE @另計 money
+    DECLARE @配件 money
+    DECLARE @製程 money
+    DECLARE @n加工 int
+    DECLARE @完加工 int
+    DECLARE @n配件 int
+    DECLARE @完配件 int
+    DECLARE @n出貨 int
+    SELECT @另計 = ISNULL(SUM(D12.[金額]), 0) FROM [Gra].[D12另計] AS D12 WHERE D12.[D11序號] = @D11序號
+    SELECT @製程 = ISNULL(SUM(D13.[金額]), 0), @n加工 = COUNT(*), @完加工 = COUNT(D13.[完工日期])
+    FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號
+    SELECT @配件 = ISNULL(SUM(D16.[金額]), 0), @n配件 = COUNT(*), @完配件 = COUNT(D16.[完工日期])
+    FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號
+    SELECT @n出貨 = COUNT(*) FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[D11序號] = @D11序號
     UPDATE [Gra].[D11訂單]
-    SET [另計金額] = ISNULL((SELECT SUM(D12.[金額]) FROM [Gra].[D12另計] AS D12 WHERE D12.[D11序號] = @D11序號), 0),
-        [配件金額] = ISNULL((SELECT SUM(D16.[金額]) FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號), 0),
-        [製程金額] = ISNULL((SELECT SUM(D13.[金額]) FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號), 0),
-        [進度加工] = CASE WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號) THEN 0
-                          WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號 AND D13.[完工日期] IS NULL) THEN 2
-                          WHEN EXISTS (SELECT 1 FROM [Gra].[D13製程] AS D13 WHERE D13.[D11序號] = @D11序號 AND D13.[完工日期] IS NOT NULL) THEN 1
-                          ELSE 0 END,
-        [進度配件] = CASE WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號) THEN 0
-                          WHEN NOT EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號 AND D16.[完工日期] IS NULL) THEN 2
-                          WHEN EXISTS (SELECT 1 FROM [Gra].[D16配件] AS D16 WHERE D16.[D11序號] = @D11序號 AND D16.[完工日期] IS NOT NULL) THEN 1
-                          ELSE 0 END,
-        [進度出貨] = CASE WHEN EXISTS (SELECT 1 FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[D11序號] = @D11序號) THEN 2 ELSE 0 END
-    WHERE [序] = @D11序號
-    UPDATE [Gra].[D11訂單]
-    SET [訂單金額] = [金額] + [另計金額],
-        [小計] = [金額] + [另計金額] + [配件金額] + [製程金額]
+    SET [另計金額] = @另計, [配件金額] = @配件, [製程金額] = @製程,
+        [訂單金額] = [金額] + @另計, [小計] = [金額] + @另計 + @配件 + @製程,
+        [進度加工] = CASE WHEN @n加工 = 0 OR @完加工 = 0 THEN 0 WHEN @完加工 < @n加工 THEN 1 ELSE 2 END,
+        [進度配件] = CASE WHEN @n配件 = 0 OR @完配件 = 0 THEN 0 WHEN @完配件 < @n配件 THEN 1 ELSE 2 END,
+        [進度出貨] = CASE WHEN @n出貨 > 0 THEN 2 ELSE 0 END
     WHERE [序] = @D11序號
     RETURN 0
 END
@@ -15865,11 +15908,13 @@ GO
 CREATE PROCEDURE [Gra].[Lsp_調整D21出貨] @nn出貨單號 int, @稅別 int, @稅率 decimal(5,2)
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @合計 money
     DECLARE @稅前 money
     DECLARE @稅額 money
     DECLARE @成本 money
+    DECLARE @筆數 int
+    SELECT @筆數 = COUNT(*) FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號
     SELECT @合計 = ISNULL(SUM(D11.[小計]), 0), @成本 = ISNULL(SUM(D11.[採購金額]), 0)
     FROM [Gra].[D11訂單] AS D11
     WHERE D11.[不列帳] = 0 AND D11.[序] IN (SELECT D22.[D11序號] FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
@@ -15888,7 +15933,7 @@ BEGIN
     UPDATE [Gra].[D21出貨單號]
     SET [稅前] = CAST(@稅前 AS int), [稅額] = CAST(@稅額 AS int), [稅後] = CAST(@稅前 + @稅額 AS int),
         [成本] = CAST(ROUND(@成本, 0) AS int), [毛利] = CAST(@稅前 - ROUND(@成本, 0) AS int),
-        [筆數] = (SELECT COUNT(*) FROM [Gra].[D22出貨明細] AS D22 WHERE D22.[出貨單號] = @nn出貨單號)
+        [筆數] = @筆數
     WHERE [出貨單號] = @nn出貨單號
     RETURN 0
 END
@@ -15899,10 +15944,10 @@ GO
 CREATE PROCEDURE [Gra].[Lsp_調整D23裝箱] @nn裝箱號碼 int
 AS
 BEGIN
-    SET NOCOUNT ON
-    UPDATE [Gra].[D23裝箱號碼]
-    SET [筆數] = (SELECT COUNT(*) FROM [Gra].[D21出貨單號] AS D21 WHERE D21.[裝箱號碼] = @nn裝箱號碼)
-    WHERE [裝箱號碼] = @nn裝箱號碼
+    SET NOCOUNT ON;
+    DECLARE @筆數 int
+    SELECT @筆數 = COUNT(*) FROM [Gra].[D21出貨單號] AS D21 WHERE D21.[裝箱號碼] = @nn裝箱號碼
+    UPDATE [Gra].[D23裝箱號碼] SET [筆數] = @筆數 WHERE [裝箱號碼] = @nn裝箱號碼
     RETURN 0
 END
 GO
@@ -15912,14 +15957,14 @@ GO
 CREATE PROCEDURE [Gra].[vsp_Update移動子樹] @old序號 int, @new序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @old nvarchar(400)
     DECLARE @new nvarchar(400)
     DECLARE @dest nvarchar(400)
     DECLARE @n int
     SELECT @old = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @old序號
     SELECT @new = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @new序號
-    IF @old IS NULL OR @new IS NULL RETURN 0
+    IF ISNULL(@old, N'') = N'' OR ISNULL(@new, N'') = N'' RETURN 0
     IF @new LIKE @old + N'%' RETURN 0
     SELECT @n = MAX(CAST(SUBSTRING(C.[階層], LEN(@new) + 1, LEN(C.[階層]) - LEN(@new) - 1) AS int))
     FROM [Gra].[PP印品分類] AS C
@@ -15939,18 +15984,18 @@ GO
 CREATE PROCEDURE [Gra].[vsp_Update印品順序] @序前 int, @序後 int, @序現在 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @old nvarchar(400)
     DECLARE @p nvarchar(400)
     DECLARE @tmp nvarchar(400)
     DECLARE @lv int
     DECLARE @t int
     SELECT @old = [階層] FROM [Gra].[PP印品分類] WHERE [序號] = @序現在
-    IF @old IS NULL RETURN 0
+    IF ISNULL(@old, N'') = N'' RETURN 0
     SET @lv = LEN(@old) - LEN(REPLACE(@old, N'/', N''))
     SELECT @p = [階層] FROM [Gra].[PP印品分類]
     WHERE @old LIKE [階層] + N'%' AND LEN([階層]) - LEN(REPLACE([階層], N'/', N'')) = @lv - 1
-    IF @p IS NULL RETURN 0
+    IF ISNULL(@p, N'') = N'' RETURN 0
     SELECT @t = CAST(SUBSTRING([階層], LEN(@p) + 1, LEN([階層]) - LEN(@p) - 1) AS int) + 1
     FROM [Gra].[PP印品分類]
     WHERE [序號] = @序前 AND [階層] LIKE @p + N'%' AND LEN([階層]) - LEN(REPLACE([階層], N'/', N'')) = @lv
@@ -15984,7 +16029,7 @@ CREATE PROCEDURE [dbo].[vsp_InsertPW施工] @分類 nvarchar(20), @項目 nvarch
     @免費低才數 int, @免費高才數 int, @材料費 smallmoney, @耗材費 int, @順序 int, @序號 int OUTPUT
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     INSERT INTO [dbo].[PW施工] ([分類], [項目], [CB序號], [價格分級], [裁切小張], [加工類型], [計價方式], [單位], [單價], [基本價],
         [備註], [單價A], [單價B], [基本價A], [基本價B], [前置加工], [免費低才數], [免費高才數], [材料費], [耗材費], [順序])
     VALUES (@分類, @項目, @CB序號, @價格分級, @裁切小張, @加工類型, @計價方式, @單位, @單價, @基本價,
@@ -16000,7 +16045,7 @@ CREATE PROCEDURE [dbo].[vsp_UpdatePW施工] @序號 int, @分類 nvarchar(20), @
     @免費低才數 int, @免費高才數 int, @材料費 smallmoney, @順序 int, @耗材費 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     UPDATE [dbo].[PW施工]
     SET [分類] = @分類, [項目] = @項目, [CB序號] = @CB序號, [價格分級] = @價格分級, [裁切小張] = @裁切小張,
         [加工類型] = @加工類型, [計價方式] = @計價方式, [單位] = @單位, [單價] = @單價, [基本價] = @基本價, [備註] = @備註,
@@ -16014,7 +16059,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_DeletePW施工] @序號 int
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DELETE FROM [dbo].[PW施工] WHERE [序號] = @序號
     RETURN 0
 END
@@ -16026,7 +16071,7 @@ GO
 CREATE PROCEDURE [dbo].[vsp_Select工單付印] @SQLCount int, @SQLWhere nvarchar(1000)
 AS
 BEGIN
-    SET NOCOUNT ON
+    SET NOCOUNT ON;
     DECLARE @sql nvarchar(2000)
     SET @sql = N'SELECT ' + CASE WHEN @SQLCount > 0 THEN N'TOP (' + CAST(@SQLCount AS nvarchar(10)) + N') ' ELSE N'' END
         + N'C.[工單編號], C.[客戶代號], C.[客戶簡稱], C.[業務姓名], C.[工單名稱], C.[付印時間], C.[印版來源], C.[狀態], V.[版總組數], V.[版到組數]'

@@ -1060,7 +1060,7 @@ Public Class A11華山主程式Form
 
     vvLabel本地檔名.Text = vvLabel本地檔名.Tag
     mP1_經過秒數 = Mai_現在時間().Subtract(mD2_計時開始).TotalSeconds
-    mQ1_大小Bytes = e.TotalBytesToSend
+    mQ1_大小Bytes = If(e.TotalBytesToSend > 0, e.TotalBytesToSend, New System.IO.FileInfo(mA1_本地全名).Length) ' Mono reports no total (-1) for FTP uploads
     mQ2_已傳Bytes = e.BytesSent
     mQ3_剩餘Bytes = mQ1_大小Bytes - mQ2_已傳Bytes
     mQ4_已傳Percent = If(mQ1_大小Bytes > 0, CInt((mQ2_已傳Bytes * 100) / mQ1_大小Bytes), 0)

@@ -5,3 +5,5 @@ Imports System.Runtime.InteropServices
 <Assembly: AssemblyProduct("TELRAREL")>
 <Assembly: ComVisible(False)>
 <Assembly: AssemblyVersion("1.0.0.0")>
+' the tests (tests/Tests.vbproj) set My.Settings and read the forms' controls
+<Assembly: System.Runtime.CompilerServices.InternalsVisibleTo("Tests")>

@@ -3,6 +3,8 @@
 '    Mono resolves the related list once, when the source is made, and never again; while the parent
 '    has no row it gives a list that can't be sorted, and setting Sort then throws ArgumentException.
 ' 2. .NET applies the Sort string to every list the source is given; Mono keeps it but applies it once.
+' 3. .NET raises PositionChanged when the position moves; Mono also raises it at every change of an
+'    empty list (position -1 before and after), before the data tiers have made all their sources.
 ' The data tiers make such sources and set their Sort before they are filled. Linked into a part's
 ' build, this class stands before System.Windows.Forms.BindingSource in the part's own namespace, so
 ' the part's code keeps its lines.
@@ -16,6 +18,7 @@ Public Class BindingSource
     Private Shared ReadOnly s_SetList As MethodInfo = GetType(System.Windows.Forms.BindingSource).GetMethod("SetList", BindingFlags.Instance Or BindingFlags.NonPublic)
     Private m_Parent As System.Windows.Forms.BindingSource
     Private m_Applying As Boolean
+    Private m_LastPosition As Integer = -1
 
     Public Sub New()
         MyBase.New()
@@ -64,5 +67,11 @@ Public Class BindingSource
         MyBase.OnListChanged(e)
         ' the current row may be another one now: the sources below follow it
         OnCurrentChanged(EventArgs.Empty)
+    End Sub
+
+    Protected Overrides Sub OnPositionChanged(e As EventArgs)
+        If Position = -1 AndAlso m_LastPosition = -1 Then Return
+        m_LastPosition = Position
+        MyBase.OnPositionChanged(e)
     End Sub
 End Class

@@ -271,8 +271,8 @@ Namespace A42排班
             End Set
         End Property
 
-        <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_印刷序號", DbType:="Int NOT NULL", UpdateCheck:=Global.System.Data.Linq.Mapping.UpdateCheck.Never)>  _
-        Public Property 印刷序號() As Integer
+        <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="印刷序號", Storage:="_印刷序號", DbType:="Int NOT NULL", IsPrimaryKey:=true, UpdateCheck:=Global.System.Data.Linq.Mapping.UpdateCheck.Never)>  _
+        Public Property 序號() As Integer
             Get
                 Return Me._印刷序號
             End Get
@@ -280,7 +280,7 @@ Namespace A42排班
                 If (Me._印刷序號 = value) = False Then
                     Me.SendPropertyChanging
                     Me._印刷序號 = value
-                    Me.SendPropertyChanged("印刷序號")
+                    Me.SendPropertyChanged("序號")
                 End If
             End Set
         End Property
