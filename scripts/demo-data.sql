@@ -41,3 +41,7 @@ INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 1094, N'jpg' WH
 GO
 INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2132, N'2' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 2132)
 GO
+-- a finished good the customer can buy (A21採購商品材料Form): on sale, tier-1 price 120, base price 100
+INSERT INTO [Stock].[M1商品材料] ([料號], [品名規格], [單位], [備註], [上架], [可銷售], [單價1], [基本價1])
+SELECT N'P001', N'名片收納盒', N'個', N'示範商品', 1, 1, 120, 100 WHERE NOT EXISTS (SELECT 1 FROM [Stock].[M1商品材料] WHERE [料號] = N'P001')
+GO

@@ -119,10 +119,18 @@ Namespace Pridania.DataV
     End Enum
 
     Public Module DataV
-        ''' <summary>"server\instance" names of the SQL Server instances the LAN announces.</summary>
+        ''' <summary>
+        ''' "server\instance" names of the SQL Server instances the LAN announces. Mono has no SQL Browser
+        ''' scan (GetDataSources throws NotImplementedException): no server is found there.
+        ''' </summary>
         Public Function GetSQLServers() As String()
             Dim list As New List(Of String)
-            Dim dt = SqlDataSourceEnumerator.Instance.GetDataSources()
+            Dim dt As DataTable
+            Try
+                dt = SqlDataSourceEnumerator.Instance.GetDataSources()
+            Catch ex As NotImplementedException
+                Return list.ToArray()
+            End Try
             For Each r As DataRow In dt.Rows
                 Dim name = r("ServerName").ToString()
                 Dim inst = If(TypeOf r("InstanceName") Is DBNull, "", r("InstanceName").ToString())

@@ -7,6 +7,43 @@ Namespace Vic
     Public Class VDataGridView
         Inherits DataGridView
 
+        ' The forms' designers set DataMember against a design-time source (e.g. a DataContext type whose
+        ' property names a table); the code then gives the BindingSource rows instead. .NET's grid drops a
+        ' DataMember that names no property of the source's items and shows the list itself; Mono's grid
+        ' throws ArgumentException("dataMember"). These members do what .NET does.
+        Public Shadows Property DataMember As String
+            Get
+                Return MyBase.DataMember
+            End Get
+            Set(ByVal value As String)
+                MyBase.DataMember = If(MemberFits(MyBase.DataSource, value), value, "")
+            End Set
+        End Property
+        Public Shadows Property DataSource As Object
+            Get
+                Return MyBase.DataSource
+            End Get
+            Set(ByVal value As Object)
+                If Not MemberFits(value, MyBase.DataMember) Then MyBase.DataMember = ""
+                MyBase.DataSource = value
+                m_Bs = TryCast(value, BindingSource)
+            End Set
+        End Property
+        ' .NET maps the columns to the fields again when the BindingSource is given a new source (new
+        ' item type); Mono's grid keeps the mapping made at binding time and shows empty cells.
+        Private WithEvents m_Bs As BindingSource
+        Private Sub m_Bs_DataSourceChanged(ByVal sender As Object, ByVal e As EventArgs) Handles m_Bs.DataSourceChanged, m_Bs.DataMemberChanged
+            OnBindingContextChanged(EventArgs.Empty)
+        End Sub
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            If Not MemberFits(MyBase.DataSource, MyBase.DataMember) Then MyBase.DataMember = ""
+            MyBase.OnBindingContextChanged(e)
+        End Sub
+        Private Shared Function MemberFits(ByVal source As Object, ByVal member As String) As Boolean
+            If source Is Nothing OrElse String.IsNullOrEmpty(member) Then Return True
+            Return ListBindingHelper.GetListItemProperties(source).Find(member, True) IsNot Nothing
+        End Function
+
         ''' <summary>Binds to bs; autoGenerate False leaves the columns to vSetColumn.</summary>
         Public Sub vSetDataSource(ByVal bs As BindingSource, ByVal autoGenerate As Boolean)
             AutoGenerateColumns = autoGenerate
@@ -15,7 +52,8 @@ Namespace Vic
 
         ''' <summary>
         ''' Column index shows dataPropertyName; width -1 fills the rest. Columns are added as
-        ''' needed. header defaults to the property name.
+        ''' needed. The column is named after the property (callers look it up by that name);
+        ''' header defaults to the property name.
         ''' </summary>
         Public Sub vSetColumn(ByVal index As Integer, ByVal dataPropertyName As String, ByVal width As Integer,
                               Optional ByVal format As E_FormatString = E_FormatString.無, Optional ByVal header As String = Nothing)
@@ -25,7 +63,11 @@ Namespace Vic
                 Columns.Add(c)
             End While
             Dim col = Columns(index)
+            col.Name = dataPropertyName
             col.DataPropertyName = dataPropertyName
+            ' .NET maps a bound column to its new field at once; Mono's grid maps columns only when it
+            ' binds, so the grid binds again.
+            If DataSource IsNot Nothing Then OnBindingContextChanged(EventArgs.Empty)
             col.HeaderText = If(String.IsNullOrEmpty(header), dataPropertyName, header)
             If width < 0 Then
                 col.AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill

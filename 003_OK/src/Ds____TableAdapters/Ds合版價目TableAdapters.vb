@@ -144,7 +144,7 @@ Namespace Ds合版價目TableAdapters
             Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [Order]) VALUES (@項目, @資料型態, @Order);
-SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (序號 = SCOPE_IDENTITY())"
+SELECT 序號, 項目, 資料型態, [Order] FROM [dbo].[PP印品分類] WHERE (序號 = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@項目", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "項目", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@資料型態", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "資料型態", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -152,7 +152,7 @@ SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (�
             Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[PP印品分類] SET [項目] = @項目, [資料型態] = @資料型態, [Order] = @Order WHERE ([序號] = @Original_序號);
-SELECT 序號, 項目, 資料型態, Order FROM [dbo].[PP印品分類] WHERE (序號 = @序號)"
+SELECT 序號, 項目, 資料型態, [Order] FROM [dbo].[PP印品分類] WHERE (序號 = @序號)"
             Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@項目", Global.System.Data.SqlDbType.NVarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "項目", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@資料型態", Global.System.Data.SqlDbType.TinyInt, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "資料型態", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
