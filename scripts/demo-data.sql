@@ -45,3 +45,35 @@ GO
 INSERT INTO [Stock].[M1商品材料] ([料號], [品名規格], [單位], [備註], [上架], [可銷售], [單價1], [基本價1])
 SELECT N'P001', N'名片收納盒', N'個', N'示範商品', 1, 1, 120, 100 WHERE NOT EXISTS (SELECT 1 FROM [Stock].[M1商品材料] WHERE [料號] = N'P001')
 GO
+-- a small gang-run catalog for the rename/order dialog (A12華山傳檔更名Form): group 名片 > main level 一般名片
+-- (PA1主分類: sold by 盒, price table 單價, printed) > product 銅版紙300磅 (PA2合版產品, file code M) with prices for
+-- 1, 2 and 5 boxes (PA3合版價格, tier 1: one side Pa1, both sides Pb1, base price Pc1)
+INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [停用], [階層], [父階層], [Order])
+SELECT N'名片', 0, 0, N'/1/', N'/', 1 WHERE NOT EXISTS (SELECT 1 FROM [dbo].[PP印品分類] WHERE [階層] = N'/1/')
+GO
+INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [停用], [階層], [父階層], [Order])
+SELECT N'一般名片', 0, 0, N'/1/1/', N'/1/', 1 WHERE NOT EXISTS (SELECT 1 FROM [dbo].[PP印品分類] WHERE [階層] = N'/1/1/')
+GO
+INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [停用], [階層], [父階層], [Order])
+SELECT N'銅版紙300磅', 0, 0, N'/1/1/1/', N'/1/1/', 1 WHERE NOT EXISTS (SELECT 1 FROM [dbo].[PP印品分類] WHERE [階層] = N'/1/1/1/')
+GO
+INSERT INTO [dbo].[PA1主分類] ([PP序號], [單位], [任意數量], [價格表], [價格區分], [類型], [免運費], [說明], [點數], [價格位數], [價格取捨], [公版], [大圖])
+SELECT P.[序號], N'盒', 0, 0, 0, 0, 0, N'示範名片', 0, 0, 0, 0, 0 FROM [dbo].[PP印品分類] AS P
+WHERE P.[階層] = N'/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA1主分類] AS A WHERE A.[PP序號] = P.[序號])
+GO
+INSERT INTO [dbo].[PA2合版產品] ([PP序號], [檔名代號], [計價參考], [說明], [免運費金額])
+SELECT P.[序號], N'M', 0, N'銅版紙300磅', 0 FROM [dbo].[PP印品分類] AS P
+WHERE P.[階層] = N'/1/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA2合版產品] AS A WHERE A.[PP序號] = P.[序號])
+GO
+INSERT INTO [dbo].[PA3合版價格] ([PP序號], [數量], [Pa1], [Pb1], [Pc1])
+SELECT P.[序號], 1, 300, 500, 300 FROM [dbo].[PP印品分類] AS P
+WHERE P.[階層] = N'/1/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA3合版價格] AS A WHERE A.[PP序號] = P.[序號] AND A.[數量] = 1)
+GO
+INSERT INTO [dbo].[PA3合版價格] ([PP序號], [數量], [Pa1], [Pb1], [Pc1])
+SELECT P.[序號], 2, 550, 900, 300 FROM [dbo].[PP印品分類] AS P
+WHERE P.[階層] = N'/1/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA3合版價格] AS A WHERE A.[PP序號] = P.[序號] AND A.[數量] = 2)
+GO
+INSERT INTO [dbo].[PA3合版價格] ([PP序號], [數量], [Pa1], [Pb1], [Pc1])
+SELECT P.[序號], 5, 1200, 2000, 300 FROM [dbo].[PP印品分類] AS P
+WHERE P.[階層] = N'/1/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA3合版價格] AS A WHERE A.[PP序號] = P.[序號] AND A.[數量] = 5)
+GO

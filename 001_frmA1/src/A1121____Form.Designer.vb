@@ -25,7 +25,7 @@ Partial Class A1121地址選單Form
         Me.vvA簡稱Column = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.vvA電話Column = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.vvA市鎮地址Column = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.bsX12送貨地點 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsX12送貨地點 = New Mono.BindingSource(Me.components)
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.VicText簡稱 = New Vic.VicText()
         Me.Label2 = New System.Windows.Forms.Label()

@@ -28,7 +28,7 @@ Partial Class A1161客戶等級Form
         Me.啟用等級DataGridViewCheckBoxColumn = New System.Windows.Forms.DataGridViewCheckBoxColumn()
         Me.等級名稱DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.等級代碼DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.bsXL1客戶等級 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.bsXL1客戶等級 = New Mono.BindingSource(Me.components)
         Me.vvPanel移動 = New System.Windows.Forms.Panel()
         Me.vvLabel價格序號 = New System.Windows.Forms.Label()
         Me.vvLabel客戶等級 = New System.Windows.Forms.Label()

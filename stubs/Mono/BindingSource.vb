@@ -7,10 +7,14 @@
 '    empty list (position -1 before and after), before the data tiers have made all their sources.
 ' The data tiers make such sources and set their Sort before they are filled. Linked into a part's
 ' build, this class stands before System.Windows.Forms.BindingSource in the part's own namespace, so
-' the part's code keeps its lines.
+' the part's code keeps its lines. A part whose public members name the framework's BindingSource
+' unqualified (frm.A1) defines MonoShimNamespace and names this class Mono.BindingSource where it needs it.
 Imports System.ComponentModel
 Imports System.Reflection
 
+#If MonoShimNamespace Then
+Namespace Mono
+#End If
 Public Class BindingSource
     Inherits System.Windows.Forms.BindingSource
 
@@ -75,3 +79,6 @@ Public Class BindingSource
         MyBase.OnPositionChanged(e)
     End Sub
 End Class
+#If MonoShimNamespace Then
+End Namespace
+#End If
