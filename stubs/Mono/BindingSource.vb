@@ -41,16 +41,17 @@ Public Class BindingSource
         UseEmptyChildView()
     End Sub
 
-    ' Resolves the related list again for the parent's current row.
+    ' Resolves the related list again for the parent's current row; with no current row, the list is empty.
     Private Sub Parent_Changed(sender As Object, e As EventArgs)
-        s_ResetList.Invoke(Me, Nothing)
-        UseEmptyChildView()
+        Dim hasRow = m_Parent.Position >= 0 AndAlso m_Parent.Position < m_Parent.Count
+        If hasRow Then s_ResetList.Invoke(Me, Nothing)
+        UseEmptyChildView(Not hasRow)
     End Sub
 
     ' No parent row: an empty view of the child table, as .NET gives.
-    Private Sub UseEmptyChildView()
+    Private Sub UseEmptyChildView(Optional noParentRow As Boolean = False)
         Dim parentView = If(m_Parent Is Nothing, Nothing, TryCast(m_Parent.List, DataView))
-        If m_Parent Is Nothing OrElse TypeOf List Is DataView OrElse parentView Is Nothing OrElse Not parentView.Table.ChildRelations.Contains(DataMember) Then Return
+        If m_Parent Is Nothing OrElse (TypeOf List Is DataView AndAlso Not noParentRow) OrElse parentView Is Nothing OrElse Not parentView.Table.ChildRelations.Contains(DataMember) Then Return
         Dim childTable = parentView.Table.ChildRelations(DataMember).ChildTable
         s_SetList.Invoke(Me, New Object() {New DataView(childTable, "", "", DataViewRowState.None)})
     End Sub
