@@ -3,6 +3,8 @@
 '    Mono resolves the related list once, when the source is made, and never again; while the parent
 '    has no row it gives a list that can't be sorted, and setting Sort then throws ArgumentException.
 ' 2. .NET applies the Sort string to every list the source is given; Mono keeps it but applies it once.
+'    A Sort set while the list can't be sorted (a Type as DataSource, before the data is bound) is kept
+'    and applied to the first list that can; Mono throws ArgumentException.
 ' 3. .NET raises PositionChanged when the position moves; Mono also raises it at every change of an
 '    empty list (position -1 before and after), before the data tiers have made all their sources.
 ' The data tiers make such sources and set their Sort before they are filled. Linked into a part's
@@ -23,6 +25,7 @@ Public Class BindingSource
     Private m_Parent As System.Windows.Forms.BindingSource
     Private m_Applying As Boolean
     Private m_LastPosition As Integer = -1
+    Private m_PendingSort As String
 
     Public Sub New()
         MyBase.New()
@@ -56,14 +59,25 @@ Public Class BindingSource
         s_SetList.Invoke(Me, New Object() {New DataView(childTable, "", "", DataViewRowState.None)})
     End Sub
 
+    Public Shadows Property Sort As String
+        Get
+            Return If(m_PendingSort, MyBase.Sort)
+        End Get
+        Set(value As String)
+            m_PendingSort = Nothing
+            If String.IsNullOrEmpty(value) OrElse SupportsSorting Then MyBase.Sort = value Else m_PendingSort = value
+        End Set
+    End Property
+
     Protected Overrides Sub OnListChanged(e As ListChangedEventArgs)
         If m_Parent IsNot Nothing AndAlso Not TypeOf List Is DataView Then UseEmptyChildView() : Return
-        Dim sortText = MyBase.Sort
-        If e.ListChangedType <> ListChangedType.Reset OrElse m_Applying OrElse m_Parent Is Nothing OrElse String.IsNullOrEmpty(sortText) OrElse Not SupportsSorting Then
+        Dim sortText = If(m_PendingSort, MyBase.Sort)
+        If e.ListChangedType <> ListChangedType.Reset OrElse m_Applying OrElse (m_Parent Is Nothing AndAlso m_PendingSort Is Nothing) OrElse String.IsNullOrEmpty(sortText) OrElse Not SupportsSorting Then
             MyBase.OnListChanged(e)
             Return
         End If
         m_Applying = True
+        m_PendingSort = Nothing
         Try
             MyBase.Sort = sortText
         Finally
