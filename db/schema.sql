@@ -1712,7 +1712,7 @@ CREATE TABLE [dbo].[PA1主分類] (
     [類型] tinyint NOT NULL,
     [免運費] bit NOT NULL,
     [說明] nvarchar(MAX) NULL,
-    [點數] decimal(5,1) NULL,
+    [點數] decimal(5,1) NOT NULL DEFAULT ((0)),
     [價格位數] int NOT NULL,
     [價格取捨] tinyint NOT NULL,
     [公版] bit NOT NULL,
@@ -3209,7 +3209,7 @@ CREATE TABLE [dbo].[X11客戶資料] (
     [服務業務] int NOT NULL DEFAULT ((0)),
     [助理業務] int NOT NULL DEFAULT ((0)),
     [美工人員] int NOT NULL DEFAULT ((0)),
-    [大圖人員] int NULL,
+    [大圖人員] int NOT NULL DEFAULT ((0)),
     [不印單價] bit NOT NULL DEFAULT ((0)),
     [發票方式] tinyint NOT NULL DEFAULT ((0)),
     [支付方式] nvarchar(8) NOT NULL DEFAULT (N''),
@@ -16075,7 +16075,7 @@ BEGIN
     DECLARE @sql nvarchar(2000)
     SET @sql = N'SELECT ' + CASE WHEN @SQLCount > 0 THEN N'TOP (' + CAST(@SQLCount AS nvarchar(10)) + N') ' ELSE N'' END
         + N'C.[工單編號], C.[客戶代號], C.[客戶簡稱], C.[業務姓名], C.[工單名稱], C.[付印時間], C.[印版來源], C.[狀態], V.[版總組數], V.[版到組數]'
-        + N' FROM [dbo].[VC1工單狀態] AS C INNER JOIN [dbo].[V0E工單明細統計] AS V ON C.[工單編號] = V.[工單編號]'
+        + N' FROM [dbo].[VC1工單狀態] AS C INNER JOIN (SELECT [工單編號] AS [V工單編號], [版總組數], [版到組數] FROM [dbo].[V0E工單明細統計]) AS V ON C.[工單編號] = V.[V工單編號]'
         + CASE WHEN ISNULL(@SQLWhere, N'') <> N'' THEN N' WHERE ' + @SQLWhere ELSE N'' END
         + N' ORDER BY C.[工單編號] DESC'
     EXEC (@sql)

@@ -38,6 +38,9 @@ Public Class TelrarelTests
         Return code
     End Function
 
+    Private Shared Function Login(code As String, password As String) As Boolean
+        Return Lib_傳檔.Sub_取得_傳檔簡稱(New DC傳檔DataContext(Cs), code, password)
+    End Function
 
     ''' <summary>Shows a form without blocking and lets its Load and Shown run.</summary>
     Private Shared Sub ShowAndPump(f As Form)
@@ -48,6 +51,45 @@ Public Class TelrarelTests
     End Sub
 
     <Fact>
+    Public Sub 登入_代號密碼相符時取得客戶的傳檔資料()
+        Dim code = NewCustomer()
+        Assert.True(Login(code, "1234"))
+        Assert.Equal("測試客戶", T_Module.T_客戶簡稱)
+        Assert.Equal("ftp://127.0.0.1", T_Module.T_傳檔網址)
+        Assert.Equal(1, T_Module.T_價格序號)
+    End Sub
+
+    <Fact>
+    Public Sub 登入_密碼錯誤時不登入並清空客戶()
+        Dim code = NewCustomer()
+        Assert.False(Login(code, "9999"))
+        Assert.Equal("", T_Module.T_客戶代號)
+        Assert.Equal("", T_Module.T_傳檔帳號)
+    End Sub
+
+    <Fact>
+    Public Sub 設定參數_以儲存的代號密碼登入並顯示簡稱()
+        Dim code = NewCustomer()
+        Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
+        Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
+        Using f As New S01設定參數Form
+            ShowAndPump(f)
+            Assert.Equal("測試客戶", f.VicLabel傳檔簡稱.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 餘額_收款減出貨顯示在工具列()
+        Dim code = NewCustomer()
+        Sql("INSERT INTO Account.收款明細 (客戶代號, 收款日期, 金額) VALUES (@p0, GETDATE(), 1234.5)", code)
+        Assert.True(Login(code, "1234"))
+        Dim l1 As New ToolStripLabel(), l2 As New ToolStripLabel()
+        Lib_傳檔.Sub_客戶目前餘額(l1, l2)
+        Assert.True(l2.Available)
+        Assert.Equal("1,234.5", l2.Text)
+    End Sub
+
+    <Fact>
     Public Sub 送貨選單_列出客戶的收貨地址()
         Dim code = NewCustomer()
         Sql("INSERT INTO X12送貨地點 (客戶代號, 稱呼, 簡稱, 電話, 郵遞區號, 縣市鄉鎮, 送貨地址) VALUES (@p0, N'收貨人甲', N'門市', '02-1111', '100', N'台北市中正區', N'博愛路2號')", code)
@@ -55,6 +97,71 @@ Public Class TelrarelTests
             ShowAndPump(f)
             Assert.Equal("門市", f.vvDgvA.Rows(0).Cells(0).Value)
             Assert.Equal("博愛路2號", f.vvDgvA.Rows(0).Cells(3).Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 傳檔記錄_列出今天的上傳()
+        Dim code = NewCustomer()
+        Sql("INSERT INTO POrder.OT傳檔 (日期, 客戶代號, 檔名, 狀態, 備註) VALUES (GETDATE(), @p0, N'T-測試客戶-名片-1V500.cdr', 0, N'單面')", code)
+        Assert.True(Login(code, "1234"))
+        Using f As New S03傳檔記錄Form
+            ShowAndPump(f)
+            Assert.Equal(1, f.m_Bs傳檔.Count)
+            Assert.Equal("T-測試客戶-名片-1V500.cdr", f.vvDgv傳擋紀錄.Rows(0).Cells(1).Value)
+        End Using
+    End Sub
+
+    ''' <summary>Waits until cond holds, pumping the form's messages (WebClient raises its events through them).</summary>
+    Private Shared Function PumpUntil(cond As Func(Of Boolean), seconds As Integer) As Boolean
+        Dim until = Date.Now.AddSeconds(seconds)
+        While Date.Now < until
+            Application.DoEvents()
+            If cond() Then Return True
+            Threading.Thread.Sleep(50)
+        End While
+        Return cond()
+    End Function
+
+    <Fact>
+    Public Sub 傳檔佇列_檔案上傳到FTP並寫入OT傳檔()
+        Dim code = NewCustomer()
+        Dim dir = Path.Combine(Path.GetTempPath(), "tel-" & code)
+        Directory.CreateDirectory(Path.Combine(dir, "ftp"))
+        Dim local = Path.Combine(dir, "design.cdr")
+        File.WriteAllText(local, "design")
+        Dim remote = "T-測試客戶-名片-1V500.cdr"
+        ' the customer's FTP host (傳檔網址 ftp://127.0.0.1, port 21 as the program fixes it)
+        Using ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u demo -P demo -d " & Path.Combine(dir, "ftp")) With {.UseShellExecute = False})
+            Try
+                Threading.Thread.Sleep(1500)
+                Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
+                Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
+                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 0
+                Using f As New A11華山主程式Form(False, False)
+                    ShowAndPump(f)
+                    Assert.Equal(code, T_Module.T_客戶代號)
+                    ' what subp準備下單 does once the rename dialog returns OK: one queue row and its OT傳檔
+                    Dim t = GetType(A11華山主程式Form)
+                    Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                    Dim ds = CType(t.GetField("m_ds傳檔佇列", flags).GetValue(f), vvDataSet傳檔佇列)
+                    Dim row = ds.傳檔佇列.New傳檔佇列Row()
+                    row.本地檔名 = local : row.傳檔日期 = Date.Now : row.遠端檔名 = remote : row.檔案大小 = "1 KB" : row.狀態 = "待傳" : row.指標 = 0
+                    ds.傳檔佇列.Add傳檔佇列Row(row)
+                    Dim ot As New OK.A3訂單.OT傳檔()
+                    ot.日期 = Date.Now : ot.客戶代號 = code : ot.檔名 = remote : ot.備註 = "單面"
+                    CType(t.GetField("mLst_OT傳檔", flags).GetValue(f), IList).Add(ot)
+                    t.GetField("mLst_Point", flags).SetValue(f, 0)
+                    t.GetMethod("subp啟動上傳", flags).Invoke(f, New Object() {"待傳"})
+                    Dim sent = Path.Combine(dir, "ftp", remote)
+                    Assert.True(PumpUntil(Function() File.Exists(sent) AndAlso
+                                              CInt(Sql("SELECT COUNT(*) FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code)) = 1, 30))
+                    Assert.Equal("design", File.ReadAllText(sent))
+                    Assert.Equal(remote, Sql("SELECT 檔名 FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code))
+                End Using
+            Finally
+                ftp.Kill()
+            End Try
         End Using
     End Sub
 End Class

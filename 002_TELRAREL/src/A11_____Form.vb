@@ -555,7 +555,7 @@ Public Class A11華山主程式Form
     Dim sResult As String = String.Empty
     Dim sType As String = String.Empty
     Dim sVolName As String = String.Empty
-    Dim sDrive As String = d.Name.Substring(0, 2).ToUpper
+    Dim sDrive As String = Strings.Left(d.Name, 2).ToUpper ' a mount point such as "/" is shorter than "C:"
     Select Case d.DriveType
       Case System.IO.DriveType.Removable
         If sDrive > "B:" Then

@@ -21,7 +21,7 @@ Partial Class S03傳檔記錄Form
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
         Dim DataGridViewCellStyle1 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Me.m_Bs傳檔 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.m_Bs傳檔 = New Mono.BindingSource(Me.components)
         Me.vvPanel傳檔紀錄 = New System.Windows.Forms.Panel
         Me.vvDgv傳擋紀錄 = New Vic.VDataGridView
         Me.日期DataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn

@@ -78,7 +78,7 @@ Public Class StatementParser
                     If lead = "WITH" AndAlso Not sawMain Then sawMain = True : Continue For
                     Return j
                 Case "INSERT", "UPDATE", "DELETE"
-                    If atStart OrElse prevU = "ON" OrElse prevU = "FOR" Then Continue For
+                    If atStart OrElse (prevU = "ON" AndAlso lead <> "SET") OrElse prevU = "FOR" Then Continue For
                     If lead = "WITH" AndAlso Not sawMain Then sawMain = True : Continue For
                     Return j
                 Case "SET"
@@ -429,6 +429,8 @@ Public Class ExecContext
                               If Not Vars.TryGetValue(name, v) AndAlso AutoDeclare Then v = New Variable With {.Name = name} : Vars(name) = v
                               If v Is Nothing Then Throw New TsqlError("Must declare the scalar variable """ & name & """.", 137)
                               params.Add(Backend.Param(v.PgType, v.Value))
+                              ' a NULL of no fixed type is written as NULL (PostgreSQL cannot type "$1 IS NULL" of an unknown parameter)
+                              If params(params.Count - 1).NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Unknown AndAlso TypeOf v.Value Is DBNull Then params.RemoveAt(params.Count - 1) : Return "NULL"
                               ' a value of no fixed type gets a placeholder per use, so that each use takes its type from its context
                               If params(params.Count - 1).NpgsqlDbType = NpgsqlTypes.NpgsqlDbType.Unknown Then Return "$" & params.Count.ToString()
                       End Select

@@ -347,8 +347,17 @@ Public Class TdsType
     Private Function Decode(b As Byte()) As Object
         Select Case Code
             Case BIGVARBIN, BIGBINARY, IMAGE : Return b
+            Case XML : Return XmlContent(StringEncoding().GetString(b))
         End Select
         Return StringEncoding().GetString(b)
+    End Function
+
+    ''' <summary>SQL Server parses an xml value: its byte order mark and XML declaration are not kept (Mono's
+    ''' SqlClient writes an xml parameter through an XmlWriter that puts U+FEFF in front).</summary>
+    Private Shared Function XmlContent(s As String) As String
+        s = s.TrimStart(ChrW(&HFEFF))
+        If s.StartsWith("<?xml", StringComparison.Ordinal) Then s = s.Substring(s.IndexOf("?>", StringComparison.Ordinal) + 2).TrimStart()
+        Return s
     End Function
 
     ' ---- values written in ROW and RETURNVALUE tokens ----
