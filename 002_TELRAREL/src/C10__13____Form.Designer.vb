@@ -30,7 +30,7 @@ Partial Class C10傳檔13指定材料Form
         Me.vvPanel條件 = New System.Windows.Forms.Panel()
         Me.VicText品名規格 = New Vic.VicText()
         Me.vvDgvA = New Vic.VDataGridView()
-        Me.m_Bs材料 = New System.Windows.Forms.BindingSource(Me.components)
+        Me.m_Bs材料 = New Mono.BindingSource(Me.components)
         Me.Panel6 = New System.Windows.Forms.Panel()
         Me.vvLabel備註 = New System.Windows.Forms.Label()
         Me.vvLabel1 = New System.Windows.Forms.Label()
@@ -272,7 +272,7 @@ Partial Class C10傳檔13指定材料Form
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents vvPanel條件 As System.Windows.Forms.Panel
     Friend WithEvents VicText品名規格 As Vic.VicText
-    Friend WithEvents m_Bs材料 As System.Windows.Forms.BindingSource
+    Friend WithEvents m_Bs材料 As Mono.BindingSource
     Friend WithEvents vvDgvA As Vic.VDataGridView
     Friend WithEvents Panel6 As System.Windows.Forms.Panel
     Friend WithEvents vvLabel備註 As System.Windows.Forms.Label
