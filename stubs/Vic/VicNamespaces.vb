@@ -1,8 +1,6 @@
 ' Stand-in for the maker's library (Vic): modules that callers import but use nothing of, so their
-' Imports lines resolve, plus the few helpers of VicLINQ / VIDDef that callers use; VicPlaceholder is kept for tests/SmokeTests.vb.
+' Imports lines resolve, plus the few helpers of VicLINQ / VIDDef that callers use.
 Namespace Vic
-    Public Module VicPlaceholder
-    End Module
     ''' <summary>Imported by callers, nothing used.</summary>
     Public Module VicTool
     End Module
