@@ -12,26 +12,6 @@ End Module
 Public Module SYS_系統設定
     Public SYS As New SYS_Class
     ''' <summary>
-    ''' The member values are the row keys in the settings table, so renumbering one makes that
-    ''' setting read a different row.
-    ''' </summary>
-    Public Enum SYE
-        合版_加工群組寬度 = 1051
-        合版_加工群組高度 = 1052
-        合版_選單資料寬度 = 1053
-        公版圖_取用分類 = 1091
-        公版圖_階層要分 = 1092
-        公版圖_階層資料 = 1093
-        公版圖_的附檔名 = 1094
-        Version = 2001
-        VersionRename = 2002
-        VersionSender = 2003
-
-        參數A_E1決算幣別 = 2131
-        參數A_E2合版幣別 = 2132
-        參數A_I3公版URL = 2158
-    End Enum
-    ''' <summary>
     ''' The initial values are the fallbacks kept when the table has no row for a key, e.g.
     ''' width 244 and height 268.
     ''' </summary>
