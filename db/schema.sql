@@ -14894,7 +14894,7 @@ SELECT P.[序號], P.[項目], P.[資料型態], P.[停用],
 FROM [dbo].[PP印品分類] AS P
 GO
 
--- one row per gang-run product (PA2合版產品 leaf) with the settings of its main level (the PA1主分類 node
+-- one row per gang-run product (PA2合版產品 leaf) with the settings of its main level (the nearest PA1主分類 node
 -- above it in the tree): DC訂單.VPP合版明細, DC價目.VPP明細, Ds合版價目.VPP明細.
 CREATE VIEW [dbo].[VPP合版明細] AS
 SELECT PA1.[PP序號] AS [PA1PP], PA2.[PP序號], PP.[項目] AS [品名],
@@ -14908,6 +14908,9 @@ INNER JOIN [dbo].[VPP階層] AS H ON H.[序號] = PA2.[PP序號]
 INNER JOIN [dbo].[PP印品分類] AS PP ON PP.[序號] = PA2.[PP序號]
 INNER JOIN [dbo].[PP印品分類] AS P1 ON PP.[階層] LIKE P1.[階層] + N'%' AND PP.[序號] <> P1.[序號]
 INNER JOIN [dbo].[PA1主分類] AS PA1 ON PA1.[PP序號] = P1.[序號]
+-- the nearest PA1 node above (a group carries a PA1 row of its own too)
+WHERE NOT EXISTS (SELECT 1 FROM [dbo].[PP印品分類] AS Q INNER JOIN [dbo].[PA1主分類] AS QA ON QA.[PP序號] = Q.[序號]
+                  WHERE PP.[階層] LIKE Q.[階層] + N'%' AND Q.[序號] <> PP.[序號] AND LEN(Q.[階層]) > LEN(P1.[階層]))
 GO
 
 -- the products of VPP合版明細 that are switched off (停用), with their main-level settings (OK DC價目.VPP停用)

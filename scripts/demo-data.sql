@@ -48,6 +48,8 @@ GO
 -- a small gang-run catalog for the rename/order dialog (A12華山傳檔更名Form): group 名片 > main level 一般名片
 -- (PA1主分類: sold by 盒, price table 單價, printed) > product 銅版紙300磅 (PA2合版產品, file code M) with prices for
 -- 1, 2 and 5 boxes (PA3合版價格, tier 1: one side Pa1, both sides Pb1, base price Pc1)
+-- The group carries a PA1主分類 row too (大圖 0, 公版 0): PP印品.大圖/公版 are parent(PA1_PP) values, and the order
+-- dialog's group list (A11: bs 發佈 Filter "大圖 = 0") shows only nodes that have one.
 INSERT INTO [dbo].[PP印品分類] ([項目], [資料型態], [停用], [階層], [父階層], [Order])
 SELECT N'名片', 0, 0, N'/1/', N'/', 1 WHERE NOT EXISTS (SELECT 1 FROM [dbo].[PP印品分類] WHERE [階層] = N'/1/')
 GO
@@ -59,7 +61,7 @@ SELECT N'銅版紙300磅', 0, 0, N'/1/1/1/', N'/1/1/', 1 WHERE NOT EXISTS (SELEC
 GO
 INSERT INTO [dbo].[PA1主分類] ([PP序號], [單位], [任意數量], [價格表], [價格區分], [類型], [免運費], [說明], [點數], [價格位數], [價格取捨], [公版], [大圖])
 SELECT P.[序號], N'盒', 0, 0, 0, 0, 0, N'示範名片', 0, 0, 0, 0, 0 FROM [dbo].[PP印品分類] AS P
-WHERE P.[階層] = N'/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA1主分類] AS A WHERE A.[PP序號] = P.[序號])
+WHERE P.[階層] IN (N'/1/', N'/1/1/') AND NOT EXISTS (SELECT 1 FROM [dbo].[PA1主分類] AS A WHERE A.[PP序號] = P.[序號])
 GO
 INSERT INTO [dbo].[PA2合版產品] ([PP序號], [檔名代號], [計價參考], [說明], [免運費金額])
 SELECT P.[序號], N'M', 0, N'銅版紙300磅', 0 FROM [dbo].[PP印品分類] AS P
@@ -76,4 +78,9 @@ GO
 INSERT INTO [dbo].[PA3合版價格] ([PP序號], [數量], [Pa1], [Pb1], [Pc1])
 SELECT P.[序號], 5, 1200, 2000, 300 FROM [dbo].[PP印品分類] AS P
 WHERE P.[階層] = N'/1/1/1/' AND NOT EXISTS (SELECT 1 FROM [dbo].[PA3合版價格] AS A WHERE A.[PP序號] = P.[序號] AND A.[數量] = 5)
+GO
+-- a shipment of this month for DEMO01 (S02出貨記錄Form lists the month's shipments by 應收月份, yyMM)
+INSERT INTO [POrder].[S1出貨單] ([客戶代號], [出貨日期], [出貨時間], [送貨方式], [送貨簽單], [出貨進度], [折讓], [代收金額], [代收處理], [手續費], [已列印], [稅率], [收件人], [應收月份])
+SELECT 'DEMO01', GETDATE(), '10:00', 0, 0, 0, 0, 0, 0, 0, 0, 0.05, N'示範收件人', RIGHT(CONVERT(char(6), GETDATE(), 112), 4)
+WHERE NOT EXISTS (SELECT 1 FROM [POrder].[S1出貨單] WHERE [客戶代號] = 'DEMO01' AND [收件人] = N'示範收件人' AND [應收月份] = RIGHT(CONVERT(char(6), GETDATE(), 112), 4))
 GO

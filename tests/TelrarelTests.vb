@@ -164,4 +164,56 @@ Public Class TelrarelTests
             End Try
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 傳檔更名_選定印品後組成遠端檔名()
+        ' a group with a main level (PA1, not large-format) and one product (PA2, file code M) with a price
+        Sql("DELETE FROM dbo.PA3合版價格 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
+        Sql("DELETE FROM dbo.PA2合版產品 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
+        Sql("DELETE FROM dbo.PA1主分類 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
+        Sql("DELETE FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%'")
+        For Each n In {"海報9912|/9912/|/", "合版海報|/9912/1/|/9912/", "A4海報|/9912/1/1/|/9912/1/"}
+            Dim f = n.Split("|"c)
+            Sql("INSERT INTO dbo.PP印品分類 (項目, 資料型態, 停用, 階層, 父階層, [Order]) VALUES (@p0, 0, 0, @p1, @p2, 1)", f(0), f(1), f(2))
+        Next
+        Sql("INSERT INTO dbo.PA1主分類 (PP序號, 單位, 任意數量, 價格表, 價格區分, 類型, 免運費, 說明, 點數, 價格位數, 價格取捨, 公版, 大圖) " &
+            "SELECT 序號, N'盒', 0, 0, 0, 0, 0, N'', 0, 0, 0, 0, 0 FROM dbo.PP印品分類 WHERE 階層 IN (N'/9912/', N'/9912/1/')")
+        Sql("INSERT INTO dbo.PA2合版產品 (PP序號, 檔名代號, 計價參考, 說明, 免運費金額) SELECT 序號, N'M', 0, N'A4海報', 0 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
+        Sql("INSERT INTO dbo.PA3合版價格 (PP序號, 數量, Pa1, Pb1, Pc1) SELECT 序號, 1, 300, 500, 300 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
+        Dim group = CInt(Sql("SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/'"))
+        Assert.True(Login(NewCustomer(), "1234"))
+        Dim file = Path.Combine(Path.GetTempPath(), "海報設計.cdr")
+        System.IO.File.WriteAllText(file, "design")
+        ' as A11華山主程式Form.Form_Shown prepares the catalog and subp更名 opens the dialog
+        Dim ds私版 As New OK.A22價目.合版DataTier(TOP_Module.TOP_ConnectionBuilder)
+        ds私版.EmptyItemVisible = True
+        ds私版.FillBy大圖發佈L(False)
+        ds私版.BindingSource分類(OK.A22價目.E_分類.發佈).Filter = "大圖 = 0"
+        Dim ds加工 As New OK.A22價目.加工DataTier(TOP_Module.TOP_ConnectionBuilder)
+        ds加工.FillAll()
+        Using f As New A12華山傳檔更名Form()
+            f.vSetData(ds私版, ds加工, file)
+            ShowAndPump(f)
+            ds私版.BindingSource分類(OK.A22價目.E_分類.發佈).Position = ds私版.BindingSource分類(OK.A22價目.E_分類.發佈).Find("序號", group)
+            Application.DoEvents()
+            Assert.Equal("海報9912", f.vvListBox群組.Text)
+            Assert.Equal("合版海報", f.vvListBox大分類.Text)
+            Assert.Equal("A4海報", f.vvListBox1.Text)
+            Assert.Equal("TT-測試客戶-海報設計_合版海報_A4海報(未指定)-M-1V1.cdr", f.VicText更名.Text)
+            Assert.True(f.vvBtn確定下單.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 出貨記錄_列出本月的出貨單()
+        Dim code = NewCustomer()
+        Sql("INSERT INTO POrder.S1出貨單 (客戶代號, 出貨日期, 出貨時間, 送貨方式, 送貨簽單, 出貨進度, 折讓, 代收金額, 代收處理, 手續費, 已列印, 稅率, 收件人, 應收月份) " &
+            "VALUES (@p0, GETDATE(), '10:00', 0, 0, 0, 0, 0, 0, 0, 0, 0.05, N'收貨人甲', @p1)", code, Date.Today.ToString("yyMM"))
+        Assert.True(Login(code, "1234"))
+        Using f As New S02出貨記錄Form
+            ShowAndPump(f)
+            Assert.Equal(1, f.m_BsVS1出貨.Count)
+            Assert.Equal("收貨人甲", f.vvDgvVS1出貨.Rows(0).Cells(3).Value)
+        End Using
+    End Sub
 End Class

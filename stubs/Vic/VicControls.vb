@@ -677,10 +677,10 @@ Namespace Vic
                 If Date.TryParse(value, d) Then Me.Value = d Else Me.Value = Nothing
             End Set
         End Property
-        ''' <summary>"yyyyMM" of Value ("" when no date).</summary>
+        ''' <summary>"yyMM" of Value ("" when no date): the caller (TELRAREL S02) compares it with 應收月份, Char(4) "yyMM".</summary>
         Public Function vvGet年月() As String
             If Not m_hasValue Then Return ""
-            Return Box.Value.ToString("yyyyMM")
+            Return Box.Value.ToString("yyMM")
         End Function
     End Class
 
