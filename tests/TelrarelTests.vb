@@ -216,4 +216,53 @@ Public Class TelrarelTests
             Assert.Equal("收貨人甲", f.vvDgvVS1出貨.Rows(0).Cells(3).Value)
         End Using
     End Sub
+
+    <Fact>
+    Public Sub 傳檔佇列_上傳成功後檔案搬到當日OK資料夾()
+        Dim code = NewCustomer()
+        Dim dir = Path.Combine(Path.GetTempPath(), "tel-" & code)
+        Directory.CreateDirectory(Path.Combine(dir, "ftp"))
+        Dim local = Path.Combine(dir, "design.cdr")
+        File.WriteAllText(local, "design")
+        Dim remote = "T-測試客戶-名片-1V500.cdr"
+        Using ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u demo -P demo -d " & Path.Combine(dir, "ftp")) With {.UseShellExecute = False})
+            Try
+                Threading.Thread.Sleep(1500)
+                Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
+                Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
+                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 1
+                Using f As New A11華山主程式Form(False, False)
+                    ShowAndPump(f)
+                    Dim t = GetType(A11華山主程式Form)
+                    Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
+                    Dim ds = CType(t.GetField("m_ds傳檔佇列", flags).GetValue(f), vvDataSet傳檔佇列)
+                    Dim row = ds.傳檔佇列.New傳檔佇列Row()
+                    row.本地檔名 = local : row.傳檔日期 = Date.Now : row.遠端檔名 = remote : row.檔案大小 = "1 KB" : row.狀態 = "待傳" : row.指標 = 0
+                    ds.傳檔佇列.Add傳檔佇列Row(row)
+                    Dim ot As New OK.A3訂單.OT傳檔()
+                    ot.日期 = Date.Now : ot.客戶代號 = code : ot.檔名 = remote : ot.備註 = "單面"
+                    CType(t.GetField("mLst_OT傳檔", flags).GetValue(f), IList).Add(ot)
+                    t.GetField("mLst_Point", flags).SetValue(f, 0)
+                    t.GetMethod("subp啟動上傳", flags).Invoke(f, New Object() {"待傳"})
+                    Dim moved = Path.Combine(dir, Date.Now.ToString("yyyyMMdd") & "-OK", "design.cdr")
+                    Assert.True(PumpUntil(Function() File.Exists(moved), 30))
+                    Assert.False(File.Exists(local))
+                    Assert.Equal("design", File.ReadAllText(Path.Combine(dir, "ftp", remote)))
+                End Using
+            Finally
+                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 0
+                ftp.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 崇源_使用崇源彩印資料庫並顯示華廣標題()
+        Using f As New A11華山主程式Form(False, True)
+            ' Load only (its Shown would log in and load the catalog)
+            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+            Assert.Equal("崇源彩印", New SqlConnectionStringBuilder(Vic.VFunction.ConnString).InitialCatalog)
+            Assert.StartsWith("華廣彩印 傳檔系統", f.Text)
+        End Using
+    End Sub
 End Class
