@@ -217,6 +217,58 @@ Public Class TelrarelTests
         End Using
     End Sub
 
+    ''' <summary>Runs act on the next modal dialog (ShowDialog, MsgBox) once it is open.</summary>
+    Private Shared Sub OnNextDialog(act As Action(Of Form))
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               Dim d = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(x) x.Modal)
+                               If d Is Nothing Then Return
+                               t.Stop()
+                               act(d)
+                           End Sub
+        t.Start()
+    End Sub
+
+    Private Shared Sub SaveAddress(d As Form, shortName As String, name As String, address As String)
+        Dim f = CType(d, A10系統414送貨選單增修FormC)
+        f.簡稱TextBox.Text = shortName : f.送貨稱呼TextBox.Text = name : f.送貨地址TextBox.Text = address
+        For Each c As Control In {f.簡稱TextBox, f.送貨稱呼TextBox, f.送貨地址TextBox}
+            c.DataBindings(0).WriteValue()
+        Next
+        CType(f.Controls.Find("vBas儲存Button", True)(0), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub 送貨選單_新增修改刪除收貨地址()
+        Dim code = NewCustomer()
+        Dim count = Function() CInt(Sql("SELECT COUNT(*) FROM X12送貨地點 WHERE 客戶代號 = @p0", code))
+        Using f As New A10系統414送貨選單FormC(code)
+            ShowAndPump(f)
+            OnNextDialog(Sub(d) SaveAddress(d, "門市", "收貨人甲", "博愛路2號"))
+            f.vvBtn新增.PerformClick()
+            Assert.Equal(1, count())
+            Assert.Equal("博愛路2號", Sql("SELECT 送貨地址 FROM X12送貨地點 WHERE 客戶代號 = @p0 AND 簡稱 = N'門市'", code))
+            ' a second 門市 is refused with a message and the dialog stays open
+            Dim keptOpen = False
+            OnNextDialog(Sub(d)
+                             OnNextDialog(Sub(m) m.Close())
+                             SaveAddress(d, "門市", "收貨人丙", "中山路3號")
+                             keptOpen = d.Visible AndAlso d.DialogResult = DialogResult.None
+                             d.Close()
+                         End Sub)
+            f.vvBtn新增.PerformClick()
+            Assert.True(keptOpen)
+            Assert.Equal(1, count())
+            OnNextDialog(Sub(d) SaveAddress(d, "倉庫", "收貨人乙", "重慶南路1號"))
+            f.vvBtn修改.PerformClick()
+            Assert.Equal(1, count())
+            Assert.Equal("重慶南路1號", Sql("SELECT 送貨地址 FROM X12送貨地點 WHERE 客戶代號 = @p0 AND 簡稱 = N'倉庫'", code))
+            OnNextDialog(Sub(d) d.DialogResult = DialogResult.Yes)
+            f.vvBtn刪除.PerformClick()
+            Assert.Equal(0, count())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub 傳檔佇列_上傳成功後檔案搬到當日OK資料夾()
         Dim code = NewCustomer()

@@ -173,16 +173,38 @@ Public Class frm基底增修傳檔
         m_Is繼續新增 = False
         ' Handlers run before the dialog closes and may set DialogResult back to None to keep it
         ' open.
+        m_按鈕處理中 = True
         Me.DialogResult = Windows.Forms.DialogResult.OK
         RaiseEvent v1儲存Click(Me, e)
+        m_按鈕處理中 = False
+        MyBase.DialogResult = m_按鈕結果
     End Sub
+
+    Private m_按鈕處理中 As Boolean = False
+    Private m_按鈕結果 As DialogResult
+    ''' <summary>
+    ''' Mono raises a modal form's FormClosing and FormClosed as soon as its DialogResult is set, and
+    ''' a later None does not keep it open; .NET closes it once the click is handled. While a save
+    ''' button's handlers run, the result is held here and handed on after them.
+    ''' </summary>
+    Public Shadows Property DialogResult() As DialogResult
+        Get
+            Return If(m_按鈕處理中, m_按鈕結果, MyBase.DialogResult)
+        End Get
+        Set(ByVal value As DialogResult)
+            If m_按鈕處理中 Then m_按鈕結果 = value Else MyBase.DialogResult = value
+        End Set
+    End Property
 
     Private Sub vBas儲存繼續Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vBas儲存繼續Button.Click
         ' Callers read this through vIs繼續新增 after the dialog closes to tell save-and-continue
         ' apart from a plain save.
         m_Is繼續新增 = True
+        m_按鈕處理中 = True
         Me.DialogResult = Windows.Forms.DialogResult.OK
         RaiseEvent v1儲存繼續Click(Me, e)
+        m_按鈕處理中 = False
+        MyBase.DialogResult = m_按鈕結果
     End Sub
 
     Private Sub vBas取消Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vBas取消Button.Click
