@@ -19,7 +19,7 @@ GO
 INSERT INTO [dbo].[X11客戶資料] ([客戶代號], [客戶簡稱], [客戶寶號], [電話], [接洽人員], [郵遞區號], [縣市鄉鎮], [公司地址],
     [營業稅別], [帳款幣別], [結帳方式], [營業稅率], [客戶等級], [送貨方式], [檔名前導], [查貨密碼], [傳檔網址], [傳檔帳號], [傳檔密碼], [大圖人員])
 SELECT 'DEMO01', N'示範客戶', N'示範客戶有限公司', '02-1234-5678', N'王小明', '100', N'台北市中正區', N'重慶南路一段1號',
-    1, 2, 2, 0.05, (SELECT MIN([序]) FROM [dbo].[XL1客戶等級] WHERE [等級代碼] = N'DM'),
+    1, 0, 2, 0.05, (SELECT MIN([序]) FROM [dbo].[XL1客戶等級] WHERE [等級代碼] = N'DM'),
     (SELECT MIN([序號]) FROM [POrder].[SS送貨方式] WHERE [名稱] = N'宅配'), N'D', '1234', N'ftp://127.0.0.1', 'demo', 'demo', 0
 WHERE NOT EXISTS (SELECT 1 FROM [dbo].[X11客戶資料] WHERE [客戶代號] = 'DEMO01')
 GO
@@ -39,7 +39,7 @@ INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2158, N'http://
 GO
 INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 1094, N'jpg' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 1094)
 GO
-INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2132, N'2' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 2132)
+INSERT INTO [VPublic].[系統設定] ([序號], [資料]) SELECT 2132, N'0' WHERE NOT EXISTS (SELECT 1 FROM [VPublic].[系統設定] WHERE [序號] = 2132)
 GO
 -- a finished good the customer can buy (A21採購商品材料Form): on sale, tier-1 price 120, base price 100
 INSERT INTO [Stock].[M1商品材料] ([料號], [品名規格], [單位], [備註], [上架], [可銷售], [單價1], [基本價1])

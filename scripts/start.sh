@@ -1,8 +1,8 @@
 #!/usr/bin/env bash
 # Starts the program (002_TELRAREL) with every host it reaches on this machine:
 #   1. the database: scripts/db-up.sh (PostgreSQL + the SQL Server stand-in on 127.0.0.1:1433 + db/schema.sql),
-#      then the demo rows of scripts/demo-data.sql through scripts/sqlrun (a customer who can log in, the settings
-#      rows, delivery methods, a product to buy, a small gang-run catalog);
+#      then the demo rows of scripts/demo-data.sql through scripts/sqlrun into 華山彩印 and 崇源彩印 (/崇源) (a customer
+#      who can log in, the settings rows, delivery methods, a product to buy, a small gang-run catalog);
 #   2. the FTP host the uploads go to: Debian's pyftpdlib on 127.0.0.1:21 (the port is fixed in the program),
 #      user demo / demo, writing into $FTP_DIR;
 #   3. the HTTP host of the template pictures: python3 -m http.server on 127.0.0.1:$HTTP_PORT serving $PIC_DIR;
@@ -20,7 +20,7 @@ cd "$ROOT"
 [ -f 002_TELRAREL/src/bin/Debug/TELRAREL.exe ] || dotnet build TELRAREL.slnx -nologo -v q
 [ -f scripts/sqlrun/bin/Debug/SqlRun.exe ] || dotnet build scripts/sqlrun/SqlRun.vbproj -nologo -v q
 scripts/db-up.sh
-mono scripts/sqlrun/bin/Debug/SqlRun.exe scripts/demo-data.sql 華山彩印
+for db in 華山彩印 崇源彩印; do mono scripts/sqlrun/bin/Debug/SqlRun.exe scripts/demo-data.sql "$db"; done
 # the file tree starts at the Desktop and the documents folder: a design file to send
 mkdir -p "$HOME/Desktop"
 [ -e "$HOME/Desktop/示範名片.cdr" ] || echo "demo design" >"$HOME/Desktop/示範名片.cdr"
@@ -36,4 +36,6 @@ if ! running "$STATE_DIR/http.pid"; then
 fi
 
 export MONO_IOMAP=all
+# with no input method on the display (Xvfb), Mono's X11 keyboard crashes in Xutf8LookupString at the first key
+export MONO_WINFORMS_XIM_STYLE=disabled
 exec mono 002_TELRAREL/src/bin/Debug/TELRAREL.exe "$@"

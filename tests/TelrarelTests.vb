@@ -34,7 +34,7 @@ Public Class TelrarelTests
         Sql("INSERT INTO XL1客戶等級 (價格序號, 等級代碼, 等級名稱, 是否會員, 加工免費, 啟用等級, 啟用超額, 超額提醒, 超額鎖定, 提醒文字, 出貨備註, 順序) " &
             "SELECT 1, N'TT', N'測試等級', 0, 0, 1, 0, 0, 0, N'', N'', 1 WHERE NOT EXISTS (SELECT 1 FROM XL1客戶等級 WHERE 等級代碼 = N'TT')")
         Sql("INSERT INTO X11客戶資料 (客戶代號, 客戶簡稱, 客戶寶號, 營業稅別, 帳款幣別, 結帳方式, 營業稅率, 客戶等級, 大圖人員, 檔名前導, 查貨密碼, 傳檔網址, 傳檔帳號, 傳檔密碼) " &
-            "SELECT @p0, N'測試客戶', N'測試客戶公司', 1, 2, 2, 0.05, MIN(序), 0, N'T', '1234', N'ftp://127.0.0.1', 'demo', 'demo' FROM XL1客戶等級 WHERE 等級代碼 = N'TT'", code)
+            "SELECT @p0, N'測試客戶', N'測試客戶公司', 1, 0, 2, 0.05, MIN(序), 0, N'T', '1234', N'ftp://127.0.0.1', 'demo', 'demo' FROM XL1客戶等級 WHERE 等級代碼 = N'TT'", code)
         Return code
     End Function
 
@@ -229,43 +229,55 @@ Public Class TelrarelTests
         t.Start()
     End Sub
 
-    Private Shared Sub SaveAddress(d As Form, shortName As String, name As String, address As String)
+    ''' <summary>Types an address into the add / edit dialog (each box written as on leaving it) and saves.</summary>
+    Private Shared Sub SaveAddress(d As Form, shortName As String, name As String, address As String, ByRef saveShown As Boolean)
         Dim f = CType(d, A10系統414送貨選單增修FormC)
         f.簡稱TextBox.Text = shortName : f.送貨稱呼TextBox.Text = name : f.送貨地址TextBox.Text = address
         For Each c As Control In {f.簡稱TextBox, f.送貨稱呼TextBox, f.送貨地址TextBox}
             c.DataBindings(0).WriteValue()
         Next
-        CType(f.Controls.Find("vBas儲存Button", True)(0), Button).PerformClick()
+        Dim save = CType(f.Controls.Find("vBas儲存Button", True)(0), Button)
+        saveShown = save.Parent.ClientRectangle.Contains(save.Bounds)
+        save.PerformClick()
     End Sub
 
     <Fact>
     Public Sub 送貨選單_新增修改刪除收貨地址()
         Dim code = NewCustomer()
+        Sql("INSERT INTO X12送貨地點 (客戶代號, 稱呼, 簡稱, 電話, 送貨地址) VALUES (@p0, N'收貨人甲', N'門市', '02-1111', N'博愛路2號')", code)
         Dim count = Function() CInt(Sql("SELECT COUNT(*) FROM X12送貨地點 WHERE 客戶代號 = @p0", code))
+        Dim addressOf倉庫 = Function() Sql("SELECT 送貨地址 FROM X12送貨地點 WHERE 客戶代號 = @p0 AND 簡稱 = N'倉庫'", code)
+        Dim saveShown = False
         Using f As New A10系統414送貨選單FormC(code)
             ShowAndPump(f)
-            OnNextDialog(Sub(d) SaveAddress(d, "門市", "收貨人甲", "博愛路2號"))
+            ' 新增 opens on a new row; the listed 門市 keeps its address
+            OnNextDialog(Sub(d) SaveAddress(d, "倉庫", "收貨人乙", "重慶南路1號", saveShown))
             f.vvBtn新增.PerformClick()
-            Assert.Equal(1, count())
+            Assert.True(saveShown)
+            Assert.Equal(2, count())
+            Assert.Equal("重慶南路1號", addressOf倉庫())
             Assert.Equal("博愛路2號", Sql("SELECT 送貨地址 FROM X12送貨地點 WHERE 客戶代號 = @p0 AND 簡稱 = N'門市'", code))
-            ' a second 門市 is refused with a message and the dialog stays open
+            ' a second 倉庫 is refused with a message and the dialog stays open
             Dim keptOpen = False
             OnNextDialog(Sub(d)
                              OnNextDialog(Sub(m) m.Close())
-                             SaveAddress(d, "門市", "收貨人丙", "中山路3號")
+                             SaveAddress(d, "倉庫", "收貨人丙", "中山路3號", saveShown)
                              keptOpen = d.Visible AndAlso d.DialogResult = DialogResult.None
                              d.Close()
                          End Sub)
             f.vvBtn新增.PerformClick()
             Assert.True(keptOpen)
-            Assert.Equal(1, count())
-            OnNextDialog(Sub(d) SaveAddress(d, "倉庫", "收貨人乙", "重慶南路1號"))
+            Assert.Equal(2, count())
+            ' 修改 and 刪除 act on the row chosen in the list
+            f.vvDgvA.CurrentCell = f.vvDgvA.Rows.Cast(Of DataGridViewRow)().First(Function(r) CStr(r.Cells(0).Value) = "倉庫").Cells(0)
+            OnNextDialog(Sub(d) SaveAddress(d, "倉庫", "收貨人乙", "中山路3號", saveShown))
             f.vvBtn修改.PerformClick()
-            Assert.Equal(1, count())
-            Assert.Equal("重慶南路1號", Sql("SELECT 送貨地址 FROM X12送貨地點 WHERE 客戶代號 = @p0 AND 簡稱 = N'倉庫'", code))
+            Assert.Equal(2, count())
+            Assert.Equal("中山路3號", addressOf倉庫())
             OnNextDialog(Sub(d) d.DialogResult = DialogResult.Yes)
             f.vvBtn刪除.PerformClick()
-            Assert.Equal(0, count())
+            Assert.Equal(1, count())
+            Assert.Null(addressOf倉庫())
         End Using
     End Sub
 

@@ -3,12 +3,14 @@
 ' Values: where a member name carries its number (X1_…, 0_RMB …) that number; else the order in which
 ' the callers' Select Case lists them. An enum that no caller names a member of holds 未定義 = 0 only.
 
+' 台幣 = 0: TELRAREL shows the name of value 0 (Rep_SYTAREX.TOP_合版幣別 before the settings are read)
+' where its Simplified screens say 台币, and T_Module starts with "台幣".
 Public Enum E0_幣別
-    人民幣 = 0
+    台幣 = 0
+    TWD = 0
     日圓 = 1
     日幣 = 1
-    台幣 = 2
-    TWD = 2
+    人民幣 = 2
     美金 = 3
     美元 = 3
     英鎊 = 4

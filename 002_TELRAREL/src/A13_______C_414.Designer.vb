@@ -76,15 +76,15 @@ Partial Class A10系統414送貨選單增修FormC
         '
         'vBas取消Button
         '
-        Me.vBas取消Button.Location = New System.Drawing.Point(1020, 8)
+        Me.vBas取消Button.Location = New System.Drawing.Point(668, 8)
         '
         'vBas儲存Button
         '
-        Me.vBas儲存Button.Location = New System.Drawing.Point(887, 8)
+        Me.vBas儲存Button.Location = New System.Drawing.Point(535, 8)
         '
         'vBas儲存繼續Button
         '
-        Me.vBas儲存繼續Button.Location = New System.Drawing.Point(754, 8)
+        Me.vBas儲存繼續Button.Location = New System.Drawing.Point(402, 8)
         '
         'vBas最底層Panel
         '

@@ -1,4 +1,4 @@
-' Stand-in for two behaviours of the .NET Framework's BindingSource that Mono's Windows Forms lacks.
+' Stand-in for behaviours of the .NET Framework's BindingSource that Mono's Windows Forms lacks.
 ' 1. A source bound to another BindingSource through a relation follows the parent's current row:
 '    Mono resolves the related list once, when the source is made, and never again; while the parent
 '    has no row it gives a list that can't be sorted, and setting Sort then throws ArgumentException.
@@ -7,6 +7,8 @@
 '    and applied to the first list that can; Mono throws ArgumentException.
 ' 3. .NET raises PositionChanged when the position moves; Mono also raises it at every change of an
 '    empty list (position -1 before and after), before the data tiers have made all their sources.
+' 4. .NET moves the position to the item AddNew adds, so controls bound to the source show the new row;
+'    Mono leaves the position where it was.
 ' The data tiers make such sources and set their Sort before they are filled. Linked into a part's
 ' build, this class stands before System.Windows.Forms.BindingSource in the part's own namespace, so
 ' the part's code keeps its lines. A part whose public members name the framework's BindingSource
@@ -87,6 +89,13 @@ Public Class BindingSource
         ' the current row may be another one now: the sources below follow it
         OnCurrentChanged(EventArgs.Empty)
     End Sub
+
+    Public Overrides Function AddNew() As Object
+        Dim item = MyBase.AddNew()
+        Dim index = List.IndexOf(item)
+        If index >= 0 Then Position = index
+        Return item
+    End Function
 
     Protected Overrides Sub OnPositionChanged(e As EventArgs)
         If Position = -1 AndAlso m_LastPosition = -1 Then Return
