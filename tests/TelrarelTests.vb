@@ -101,6 +101,33 @@ Public Class TelrarelTests
     End Sub
 
     <Fact>
+    Public Sub 檔案總管_桌面子資料夾列出檔案並回上一層()
+        Dim code = NewCustomer()
+        Dim desktop = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
+        Dim folder = Path.Combine(desktop, "tel-" & code)
+        Directory.CreateDirectory(folder)
+        File.WriteAllText(Path.Combine(folder, "名片.cdr"), "design")
+        Try
+            Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
+            Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
+            Using f As New A11華山主程式Form(False, False)
+                ShowAndPump(f)
+                Dim listed = Function() f.vvListFile.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text).ToArray()
+                Dim desktopFiles = Directory.GetFiles(desktop).Select(Function(p) Path.GetFileName(p)).ToArray()
+                f.vvBtn桌面.PerformClick()
+                Assert.Equal(desktopFiles, listed())
+                f.vvTreeDisk.SelectedNode = f.vvTreeDisk.Nodes(0).Nodes.Cast(Of TreeNode)().Single(Function(n) CStr(n.Tag) = folder)
+                Assert.Equal({"名片.cdr"}, listed())
+                Assert.Equal("1 KB", f.vvListFile.Items(0).SubItems(1).Text)
+                f.vBtn上一層.PerformClick()
+                Assert.Equal(desktopFiles, listed())
+            End Using
+        Finally
+            Directory.Delete(folder, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub 傳檔記錄_列出今天的上傳()
         Dim code = NewCustomer()
         Sql("INSERT INTO POrder.OT傳檔 (日期, 客戶代號, 檔名, 狀態, 備註) VALUES (GETDATE(), @p0, N'T-測試客戶-名片-1V500.cdr', 0, N'單面')", code)
@@ -165,9 +192,11 @@ Public Class TelrarelTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub 傳檔更名_選定印品後組成遠端檔名()
-        ' a group with a main level (PA1, not large-format) and one product (PA2, file code M) with a price
+    ''' <summary>
+    ''' A group with a main level (PA1, not large-format; 公版 when templated) and one product (PA2, file code M)
+    ''' with a price; a new customer logs in and the rename dialog opens on a design file with the group chosen.
+    ''' </summary>
+    Private Shared Sub WithRenameDialog(templated As Boolean, act As Action(Of A12華山傳檔更名Form))
         Sql("DELETE FROM dbo.PA3合版價格 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA2合版產品 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA1主分類 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
@@ -177,7 +206,7 @@ Public Class TelrarelTests
             Sql("INSERT INTO dbo.PP印品分類 (項目, 資料型態, 停用, 階層, 父階層, [Order]) VALUES (@p0, 0, 0, @p1, @p2, 1)", f(0), f(1), f(2))
         Next
         Sql("INSERT INTO dbo.PA1主分類 (PP序號, 單位, 任意數量, 價格表, 價格區分, 類型, 免運費, 說明, 點數, 價格位數, 價格取捨, 公版, 大圖) " &
-            "SELECT 序號, N'盒', 0, 0, 0, 0, 0, N'', 0, 0, 0, 0, 0 FROM dbo.PP印品分類 WHERE 階層 IN (N'/9912/', N'/9912/1/')")
+            "SELECT 序號, N'盒', 0, 0, 0, 0, 0, N'', 0, 0, 0, @p0, 0 FROM dbo.PP印品分類 WHERE 階層 IN (N'/9912/', N'/9912/1/')", templated)
         Sql("INSERT INTO dbo.PA2合版產品 (PP序號, 檔名代號, 計價參考, 說明, 免運費金額) SELECT 序號, N'M', 0, N'A4海報', 0 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
         Sql("INSERT INTO dbo.PA3合版價格 (PP序號, 數量, Pa1, Pb1, Pc1) SELECT 序號, 1, 300, 500, 300 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
         Dim group = CInt(Sql("SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/'"))
@@ -196,11 +225,57 @@ Public Class TelrarelTests
             ShowAndPump(f)
             ds私版.BindingSource分類(OK.A22價目.E_分類.發佈).Position = ds私版.BindingSource分類(OK.A22價目.E_分類.發佈).Find("序號", group)
             Application.DoEvents()
-            Assert.Equal("海報9912", f.vvListBox群組.Text)
-            Assert.Equal("合版海報", f.vvListBox大分類.Text)
-            Assert.Equal("A4海報", f.vvListBox1.Text)
-            Assert.Equal("TT-測試客戶-海報設計_合版海報_A4海報(未指定)-M-1V1.cdr", f.VicText更名.Text)
-            Assert.True(f.vvBtn確定下單.Enabled)
+            act(f)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub 傳檔更名_選定印品後組成遠端檔名()
+        WithRenameDialog(False,
+            Sub(f)
+                Assert.Equal("海報9912", f.vvListBox群組.Text)
+                Assert.Equal("合版海報", f.vvListBox大分類.Text)
+                Assert.Equal("A4海報", f.vvListBox1.Text)
+                Assert.Equal("TT-測試客戶-海報設計_合版海報_A4海報(未指定)-M-1V1.cdr", f.VicText更名.Text)
+                Assert.True(f.vvBtn確定下單.Enabled)
+                ' 計算費用: the price of the quantity at the customer's tier, plus 5 % tax
+                f.vvBtn計算費用.PerformClick()
+                Assert.Equal("300", f.vv91Label印刷費.Text)
+                Assert.Equal("315", f.vv91Label總計.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 公版圖_從HTTP主機載入並放大()
+        ' the template pictures' host (python3 -m http.server) serves <product>.jpg
+        Dim dir = Path.Combine(Path.GetTempPath(), "tel-pictures-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Using bmp As New Bitmap(40, 30)
+            bmp.Save(Path.Combine(dir, "A4海報.jpg"), Imaging.ImageFormat.Jpeg)
+        End Using
+        Using http = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m http.server 8765 --bind 127.0.0.1 --directory " & dir) With {.UseShellExecute = False})
+            Try
+                Threading.Thread.Sleep(1500)
+                ' what Form_Starting reads from the settings: the base URL; the picture is named after the product level
+                Rep_SYTAREX.TOP_公版URL = "http://127.0.0.1:8765"
+                SYS_系統設定.SYS.公版圖_取用分類 = 1
+                WithRenameDialog(True,
+                    Sub(f)
+                        Assert.True(PumpUntil(Function() f.vvPictureBoxA.Image IsNot Nothing, 10))
+                        Assert.Equal(40, f.vvPictureBoxA.Image.Width)
+                        Dim shown = False
+                        OnNextDialog(Sub(d)
+                                         shown = TypeOf d Is frm.A1.A10系統41秀出網路圖檔Form AndAlso
+                                             CType(d.Controls.Find("vvPictureBoxA", True)(0), PictureBox).Image IsNot Nothing
+                                         d.Close()
+                                     End Sub)
+                        f.vvBtn放大圖片.PerformClick()
+                        Assert.True(shown)
+                    End Sub)
+            Finally
+                SYS_系統設定.SYS.公版圖_取用分類 = 3
+                http.Kill()
+            End Try
         End Using
     End Sub
 
@@ -279,6 +354,36 @@ Public Class TelrarelTests
             Assert.Equal(1, count())
             Assert.Null(addressOf倉庫())
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub 採購成品_指定商品後下單寫入訂單與OT傳檔()
+        Dim code = NewCustomer()
+        Dim item = "T" & code.Substring(1)
+        Sql("INSERT INTO Stock.M1商品材料 (料號, 品名規格, 單位, 備註, 上架, 可銷售, 單價1, 基本價1) VALUES (@p0, N'測試收納盒', N'個', N'', 1, 1, 120, 0)", item)
+        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
+        Sql("UPDATE X11客戶資料 SET 接洽人員 = N'王小明', 送貨方式 = (SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配') WHERE 客戶代號 = @p0", code)
+        Assert.True(Login(code, "1234"))
+        ' the product picker opens at Shown: the user picks the product and confirms
+        OnNextDialog(Sub(d)
+                         Dim picker = CType(d, C10傳檔13指定材料Form)
+                         picker.m_Bs材料.Position = picker.m_Bs材料.List.Cast(Of M1商品材料)().ToList().FindIndex(Function(m) m.料號 = item)
+                         picker.vBtn確定.PerformClick()
+                     End Sub)
+        Using f As New A21採購商品材料Form()
+            ShowAndPump(f)
+            Assert.Equal(item, f.VicLabel採購料號.Text)
+            f.VicNumeric數量.Value = 3
+            Assert.Equal("360", f.VicLabel金額.Text)
+            ' 確定 → the confirmation (確認下單) → the message that the order is stored
+            OnNextDialog(Sub(d)
+                             OnNextDialog(Sub(m) m.Close())
+                             CType(d, C10傳檔12確認下單Form).vvBtn確認.PerformClick()
+                         End Sub)
+            f.vbtnOK.PerformClick()
+        End Using
+        Assert.Equal(item & " 測試收納盒", Sql("SELECT d.品名 FROM POrder.O2訂單明細 d JOIN POrder.O1訂單 o ON o.序號 = d.O1序號 WHERE o.客戶代號 = @p0 AND d.數量 = 3 AND d.金額 = 360", code))
+        Assert.Equal(item & " 測試收納盒", Sql("SELECT t.檔名 FROM POrder.OT傳檔 t JOIN POrder.O1訂單 o ON o.序號 = t.O1序號 WHERE t.客戶代號 = @p0", code))
     End Sub
 
     <Fact>
