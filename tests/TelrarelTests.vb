@@ -150,53 +150,8 @@ Public Class TelrarelTests
         Return cond()
     End Function
 
-    <Fact>
-    Public Sub 傳檔佇列_檔案上傳到FTP並寫入OT傳檔()
-        Dim code = NewCustomer()
-        Dim dir = Path.Combine(Path.GetTempPath(), "tel-" & code)
-        Directory.CreateDirectory(Path.Combine(dir, "ftp"))
-        Dim local = Path.Combine(dir, "design.cdr")
-        File.WriteAllText(local, "design")
-        Dim remote = "T-測試客戶-名片-1V500.cdr"
-        ' the customer's FTP host (傳檔網址 ftp://127.0.0.1, port 21 as the program fixes it)
-        Using ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u demo -P demo -d " & Path.Combine(dir, "ftp")) With {.UseShellExecute = False})
-            Try
-                Threading.Thread.Sleep(1500)
-                Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
-                Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
-                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 0
-                Using f As New A11華山主程式Form(False, False)
-                    ShowAndPump(f)
-                    Assert.Equal(code, T_Module.T_客戶代號)
-                    ' what subp準備下單 does once the rename dialog returns OK: one queue row and its OT傳檔
-                    Dim t = GetType(A11華山主程式Form)
-                    Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-                    Dim ds = CType(t.GetField("m_ds傳檔佇列", flags).GetValue(f), vvDataSet傳檔佇列)
-                    Dim row = ds.傳檔佇列.New傳檔佇列Row()
-                    row.本地檔名 = local : row.傳檔日期 = Date.Now : row.遠端檔名 = remote : row.檔案大小 = "1 KB" : row.狀態 = "待傳" : row.指標 = 0
-                    ds.傳檔佇列.Add傳檔佇列Row(row)
-                    Dim ot As New OK.A3訂單.OT傳檔()
-                    ot.日期 = Date.Now : ot.客戶代號 = code : ot.檔名 = remote : ot.備註 = "單面"
-                    CType(t.GetField("mLst_OT傳檔", flags).GetValue(f), IList).Add(ot)
-                    t.GetField("mLst_Point", flags).SetValue(f, 0)
-                    t.GetMethod("subp啟動上傳", flags).Invoke(f, New Object() {"待傳"})
-                    Dim sent = Path.Combine(dir, "ftp", remote)
-                    Assert.True(PumpUntil(Function() File.Exists(sent) AndAlso
-                                              CInt(Sql("SELECT COUNT(*) FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code)) = 1, 30))
-                    Assert.Equal("design", File.ReadAllText(sent))
-                    Assert.Equal(remote, Sql("SELECT 檔名 FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code))
-                End Using
-            Finally
-                ftp.Kill()
-            End Try
-        End Using
-    End Sub
-
-    ''' <summary>
-    ''' A group with a main level (PA1, not large-format; 公版 when templated) and one product (PA2, file code M)
-    ''' with a price; a new customer logs in and the rename dialog opens on a design file with the group chosen.
-    ''' </summary>
-    Private Shared Sub WithRenameDialog(templated As Boolean, act As Action(Of A12華山傳檔更名Form))
+    ''' <summary>A group with a main level (PA1, not large-format; 公版 when templated) and one product (PA2, file code M) with a price.</summary>
+    Private Shared Function GangRunCatalog(templated As Boolean) As Integer
         Sql("DELETE FROM dbo.PA3合版價格 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA2合版產品 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA1主分類 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
@@ -209,7 +164,12 @@ Public Class TelrarelTests
             "SELECT 序號, N'盒', 0, 0, 0, 0, 0, N'', 0, 0, 0, @p0, 0 FROM dbo.PP印品分類 WHERE 階層 IN (N'/9912/', N'/9912/1/')", templated)
         Sql("INSERT INTO dbo.PA2合版產品 (PP序號, 檔名代號, 計價參考, 說明, 免運費金額) SELECT 序號, N'M', 0, N'A4海報', 0 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
         Sql("INSERT INTO dbo.PA3合版價格 (PP序號, 數量, Pa1, Pb1, Pc1) SELECT 序號, 1, 300, 500, 300 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
-        Dim group = CInt(Sql("SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/'"))
+        Return CInt(Sql("SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/'"))
+    End Function
+
+    ''' <summary>A new customer logs in and the rename dialog opens on a design file with the catalog's group chosen.</summary>
+    Private Shared Sub WithRenameDialog(templated As Boolean, act As Action(Of A12華山傳檔更名Form))
+        Dim group = GangRunCatalog(templated)
         Assert.True(Login(NewCustomer(), "1234"))
         Dim file = Path.Combine(Path.GetTempPath(), "海報設計.cdr")
         System.IO.File.WriteAllText(file, "design")
@@ -386,43 +346,74 @@ Public Class TelrarelTests
         Assert.Equal(item & " 測試收納盒", Sql("SELECT t.檔名 FROM POrder.OT傳檔 t JOIN POrder.O1訂單 o ON o.序號 = t.O1序號 WHERE t.客戶代號 = @p0", code))
     End Sub
 
-    <Fact>
-    Public Sub 傳檔佇列_上傳成功後檔案搬到當日OK資料夾()
+    ''' <summary>
+    ''' J5 from the main window: a customer with the FTP host of the tests (pyftpdlib on 127.0.0.1:21, the port the
+    ''' program fixes) logs in, picks a design file, 確認檔案 opens the rename dialog, the user chooses the gang-run
+    ''' product, works out the cost and confirms the order; the queue then uploads the file. check gets the folder
+    ''' of the design file (its ftp subfolder is the host's) and the remote name the dialog showed.
+    ''' </summary>
+    Private Shared Sub SendThroughMainWindow(afterUpload As Integer, check As Action(Of String, String, String))
+        Dim group = GangRunCatalog(False)
         Dim code = NewCustomer()
+        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
+        Sql("UPDATE X11客戶資料 SET 送貨方式 = (SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配') WHERE 客戶代號 = @p0", code)
         Dim dir = Path.Combine(Path.GetTempPath(), "tel-" & code)
         Directory.CreateDirectory(Path.Combine(dir, "ftp"))
         Dim local = Path.Combine(dir, "design.cdr")
         File.WriteAllText(local, "design")
-        Dim remote = "T-測試客戶-名片-1V500.cdr"
         Using ftp = Process.Start(New ProcessStartInfo("/usr/bin/python3", "-m pyftpdlib -i 127.0.0.1 -p 21 -w -u demo -P demo -d " & Path.Combine(dir, "ftp")) With {.UseShellExecute = False})
             Try
                 Threading.Thread.Sleep(1500)
                 Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
                 Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
-                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 1
+                Global.TELRAREL.My.MySettings.Default.vv傳後動作 = afterUpload
                 Using f As New A11華山主程式Form(False, False)
                     ShowAndPump(f)
-                    Dim t = GetType(A11華山主程式Form)
-                    Dim flags = BindingFlags.NonPublic Or BindingFlags.Instance
-                    Dim ds = CType(t.GetField("m_ds傳檔佇列", flags).GetValue(f), vvDataSet傳檔佇列)
-                    Dim row = ds.傳檔佇列.New傳檔佇列Row()
-                    row.本地檔名 = local : row.傳檔日期 = Date.Now : row.遠端檔名 = remote : row.檔案大小 = "1 KB" : row.狀態 = "待傳" : row.指標 = 0
-                    ds.傳檔佇列.Add傳檔佇列Row(row)
-                    Dim ot As New OK.A3訂單.OT傳檔()
-                    ot.日期 = Date.Now : ot.客戶代號 = code : ot.檔名 = remote : ot.備註 = "單面"
-                    CType(t.GetField("mLst_OT傳檔", flags).GetValue(f), IList).Add(ot)
-                    t.GetField("mLst_Point", flags).SetValue(f, 0)
-                    t.GetMethod("subp啟動上傳", flags).Invoke(f, New Object() {"待傳"})
-                    Dim moved = Path.Combine(dir, Date.Now.ToString("yyyyMMdd") & "-OK", "design.cdr")
-                    Assert.True(PumpUntil(Function() File.Exists(moved), 30))
-                    Assert.False(File.Exists(local))
-                    Assert.Equal("design", File.ReadAllText(Path.Combine(dir, "ftp", remote)))
+                    f.VicLabel目前檔案.Text = local
+                    Dim remote = ""
+                    OnNextDialog(Sub(d)
+                                     Dim a12 = CType(d, A12華山傳檔更名Form)
+                                     a12.vvListBox群組.SelectedValue = group
+                                     Application.DoEvents()
+                                     a12.vvBtn計算費用.PerformClick()
+                                     remote = a12.VicText更名.Text
+                                     OnNextDialog(Sub(c) CType(c, C10傳檔12確認下單Form).vvBtn確認.PerformClick())
+                                     a12.vvBtn確定下單.PerformClick()
+                                 End Sub)
+                    f.vbtn確認檔案.PerformClick()
+                    Assert.StartsWith("TT-測試客戶-design_合版海報_A4海報", remote)
+                    check(code, dir, remote)
                 End Using
             Finally
                 Global.TELRAREL.My.MySettings.Default.vv傳後動作 = 0
                 ftp.Kill()
             End Try
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub 傳檔佇列_確認下單後檔案上傳到FTP並寫入OT傳檔()
+        SendThroughMainWindow(0,
+            Sub(code, dir, remote)
+                Dim sent = Path.Combine(dir, "ftp", remote)
+                Assert.True(PumpUntil(Function() File.Exists(sent) AndAlso
+                                          CInt(Sql("SELECT COUNT(*) FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code)) = 1, 30))
+                Assert.Equal("design", File.ReadAllText(sent))
+                ' the record keeps the name from its first "-", without the extension, and the order's items as XML
+                Assert.Equal(Module合版更名.Sub_傳檔_OT檔名(remote), Sql("SELECT 檔名 FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code))
+                Assert.Contains("A4海報", CStr(Sql("SELECT 內容 FROM POrder.OT傳檔 WHERE 客戶代號 = @p0", code)))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 傳檔佇列_上傳成功後檔案搬到當日OK資料夾()
+        SendThroughMainWindow(1,
+            Sub(code, dir, remote)
+                Dim moved = Path.Combine(dir, Date.Now.ToString("yyyyMMdd") & "-OK", "design.cdr")
+                Assert.True(PumpUntil(Function() File.Exists(moved), 30))
+                Assert.False(File.Exists(Path.Combine(dir, "design.cdr")))
+                Assert.Equal("design", File.ReadAllText(Path.Combine(dir, "ftp", remote)))
+            End Sub)
     End Sub
 
     <Fact>
