@@ -417,12 +417,84 @@ Public Class TelrarelTests
     End Sub
 
     <Fact>
-    Public Sub 崇源_使用崇源彩印資料庫並顯示華廣標題()
+    Public Sub 離開_記住用過的資料夾下次啟動列出()
+        Dim code = NewCustomer()
+        Dim folder = Path.Combine(Path.GetTempPath(), "tel-" & code)
+        Dim kept = If(File.Exists(T_Module.T_操作位置檔), File.ReadAllBytes(T_Module.T_操作位置檔), Nothing)
+        Try
+            Global.TELRAREL.My.MySettings.Default.vv客戶代號 = code
+            Global.TELRAREL.My.MySettings.Default.vv登入密碼 = "1234"
+            Using f As New A11華山主程式Form(False, False)
+                ShowAndPump(f)
+                ' the folder of a file sent with 確認檔案 joins the location list
+                f.VicCombo目前位置.Items.Add(folder)
+                f.vbtn離開.PerformClick()
+                Assert.False(f.Visible)
+            End Using
+            Using f As New A11華山主程式Form(False, False)
+                ShowAndPump(f)
+                Assert.Contains(folder, f.VicCombo目前位置.Items.Cast(Of String)())
+            End Using
+        Finally
+            If kept Is Nothing Then File.Delete(T_Module.T_操作位置檔) Else File.WriteAllBytes(T_Module.T_操作位置檔, kept)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 錯誤訊息_寫入記錄檔只留最近的筆數並顯示清單()
+        Dim logFile = TOP_Module.TOP_錯誤訊息檔名
+        Dim kept = If(File.Exists(logFile), File.ReadAllBytes(logFile), Nothing)
+        Try
+            ' 51 earlier entries: the oldest one goes when the next is written
+            Dim old As New frm.A1.App錯誤訊息DataSet()
+            For i = 0 To 50
+                Dim r = old.App錯誤訊息.NewApp錯誤訊息Row()
+                r.v22錯誤訊息 = "舊訊息" & i
+                old.App錯誤訊息.AddApp錯誤訊息Row(r)
+            Next
+            old.WriteXml(logFile)
+            Dim listShown = False
+            OnNextDialog(Sub(d)
+                             listShown = TypeOf d Is frm.A1.A10系統21錯誤訊息Form
+                             d.Close()
+                         End Sub)
+            Try
+                Throw New InvalidOperationException("測試錯誤")
+            Catch ex As Exception
+                App錯誤訊息.Write_錯誤訊息(ex)
+            End Try
+            Assert.True(listShown)
+            Dim written As New frm.A1.App錯誤訊息DataSet()
+            written.ReadXml(logFile)
+            Dim messages = written.App錯誤訊息.Select(Function(r) r.v22錯誤訊息).ToList()
+            Assert.Equal(51, messages.Count)
+            Assert.Equal("舊訊息1", messages.First())
+            Assert.Equal("測試錯誤", messages.Last())
+            Assert.Contains("Tests.TelrarelTests", written.App錯誤訊息.Last().v23堆疊追蹤)
+        Finally
+            If kept Is Nothing Then File.Delete(logFile) Else File.WriteAllBytes(logFile, kept)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub 啟動旗標_簡體畫面與崇源資料庫()
+        ' Load only (its Shown would log in and load the catalog)
+        Dim load = Sub(f As Form) GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+        Try
+            Using f As New A11華山主程式Form(True, False)
+                load(f)
+                Assert.Equal("華山彩印", New SqlConnectionStringBuilder(Vic.VFunction.ConnString).InitialCatalog)
+                Assert.StartsWith("华山彩印 传档系统", f.Text)
+                Assert.Equal("确认档案", f.vbtn確認檔案.Text)
+            End Using
+        Finally
+            T_Module.T_是否_開啟簡体字 = False
+        End Try
         Using f As New A11華山主程式Form(False, True)
-            ' Load only (its Shown would log in and load the catalog)
-            GetType(Form).GetMethod("OnLoad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, New Object() {EventArgs.Empty})
+            load(f)
             Assert.Equal("崇源彩印", New SqlConnectionStringBuilder(Vic.VFunction.ConnString).InitialCatalog)
             Assert.StartsWith("華廣彩印 傳檔系統", f.Text)
+            Assert.Equal("確認檔案", f.vbtn確認檔案.Text)
         End Using
     End Sub
 End Class
