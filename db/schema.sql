@@ -15203,19 +15203,20 @@ END
 GO
 
 -- size area of a product in mm²: the nearest node on its path whose 資料型態 is 規格 (1) holds the size as
--- text N'90x54' (or 90*54, 90×54); the area is width × height.
+-- text N'90x54' (or 90*54, 90×54); the area is width × height, 0 with no such node (OK's 加工DataTier reads it
+-- into an Integer).
 CREATE FUNCTION [dbo].[vfn_GetPP規格面積] (@序 int)
 RETURNS int
 AS
 BEGIN
-    RETURN (SELECT TOP (1) CAST(LEFT(S.[t], CHARINDEX(N'x', S.[t]) - 1) AS int)
+    RETURN ISNULL((SELECT TOP (1) CAST(LEFT(S.[t], CHARINDEX(N'x', S.[t]) - 1) AS int)
                          * CAST(SUBSTRING(S.[t], CHARINDEX(N'x', S.[t]) + 1, 20) AS int)
             FROM (SELECT REPLACE(REPLACE(LOWER(A.[項目]), N'*', N'x'), N'×', N'x') AS [t], LEN(A.[階層]) AS [d]
                   FROM [dbo].[PP印品分類] AS P
                   INNER JOIN [dbo].[PP印品分類] AS A ON P.[階層] LIKE A.[階層] + N'%'
                   WHERE P.[序號] = @序 AND A.[資料型態] = 1) AS S
             WHERE CHARINDEX(N'x', S.[t]) > 1
-            ORDER BY S.[d] DESC)
+            ORDER BY S.[d] DESC), 0)
 END
 GO
 

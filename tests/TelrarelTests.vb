@@ -152,6 +152,7 @@ Public Class TelrarelTests
 
     ''' <summary>A group with a main level (PA1, not large-format; 公版 when templated) and one product (PA2, file code M) with a price.</summary>
     Private Shared Function GangRunCatalog(templated As Boolean) As Integer
+        Sql("DELETE FROM dbo.PAB加工對應 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA3合版價格 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA2合版產品 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
         Sql("DELETE FROM dbo.PA1主分類 WHERE PP序號 IN (SELECT 序號 FROM dbo.PP印品分類 WHERE 階層 LIKE N'/9912/%')")
@@ -168,8 +169,9 @@ Public Class TelrarelTests
     End Function
 
     ''' <summary>A new customer logs in and the rename dialog opens on a design file with the catalog's group chosen.</summary>
-    Private Shared Sub WithRenameDialog(templated As Boolean, act As Action(Of A12華山傳檔更名Form))
+    Private Shared Sub WithRenameDialog(templated As Boolean, act As Action(Of A12華山傳檔更名Form), Optional addToCatalog As Action = Nothing)
         Dim group = GangRunCatalog(templated)
+        If addToCatalog IsNot Nothing Then addToCatalog()
         Assert.True(Login(NewCustomer(), "1234"))
         Dim file = Path.Combine(Path.GetTempPath(), "海報設計.cdr")
         System.IO.File.WriteAllText(file, "design")
@@ -202,6 +204,32 @@ Public Class TelrarelTests
                 f.vvBtn計算費用.PerformClick()
                 Assert.Equal("300", f.vv91Label印刷費.Text)
                 Assert.Equal("315", f.vv91Label總計.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub 加工項目_勾選後計入檔名與加工費()
+        WithRenameDialog(False,
+            Sub(f)
+                OnNextDialog(Sub(d)
+                                 Dim c = CType(d, C10傳檔11選加工項目Form)
+                                 c.Ret_LstCHK.Single(Function(x) x.Text = "上光9912").Checked = True
+                                 c.vvBtn確認.PerformClick()
+                             End Sub)
+                f.vvBtn加工項目.PerformClick()
+                Assert.Contains("上光9912", f.VicText更名.Text)
+                ' 50 a sheet for one sheet, with the print price and 5 % tax: (300 + 50) × 1.05 = 367.5
+                f.vvBtn計算費用.PerformClick()
+                Assert.Equal("50", f.vv91Label加工費.Text)
+                Assert.Equal("368", f.vv91Label總計.Text)
+            End Sub,
+            Sub()
+                ' a processing group priced per item (計價方式 0) with one item mapped onto the product
+                Sql("INSERT INTO dbo.PB1加工群組 (項目, 計價方式, 順序) VALUES (N'表面9912', 0, 1)")
+                Sql("INSERT INTO dbo.PB2一般計價 (PB1序號, 項目, 單價, 單位, 計價基數, 基本價, 附加費用, 順序, 會員免費) " &
+                    "SELECT MAX(序號), N'上光9912', 50, N'張', 1, 0, 0, 1, 0 FROM dbo.PB1加工群組 WHERE 項目 = N'表面9912'")
+                Sql("INSERT INTO dbo.PAB加工對應 (PP序號, PB序號, 項目, 對應PB, 順序, 分組) " &
+                    "SELECT 序號, (SELECT MAX(序號) FROM dbo.PB2一般計價 WHERE 項目 = N'上光9912'), N'上光9912', 1, 1, 0 FROM dbo.PP印品分類 WHERE 階層 = N'/9912/1/1/'")
             End Sub)
     End Sub
 
