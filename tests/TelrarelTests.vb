@@ -345,6 +345,36 @@ Public Class TelrarelTests
     End Sub
 
     <Fact>
+    Public Sub 收貨地址_指定送貨時寫入一次之後沿用()
+        Dim code = NewCustomer()
+        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'指定9912', 2, 0, 0, 0, 9, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'指定9912')")
+        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
+        Dim count = Function() CInt(Sql("SELECT COUNT(*) FROM X12送貨地點 WHERE 客戶代號 = @p0", code))
+        ' the delivery fields of the order dialogs (A12, A21), filled as SetCombo送貨方式 fills them
+        Using f As New Form()
+            Dim method As New Vic.VicCombo(), name As New Vic.VicText(), phone As New Vic.VicText(), postcode As New Vic.VicText(), district As New Vic.VicText(), street As New Vic.VicText()
+            f.Controls.AddRange({method, name, phone, postcode, district, street})
+            ShowAndPump(f)
+            Dim dc As New OK.DC訂單DataContext(Cs)
+            dc.SetCombo送貨方式(method)
+            Dim write = Function(way As String, street2 As String)
+                            method.SelectedValue = CInt(Sql("SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = @p0", way))
+                            name.Text = "收貨人丁" : phone.Text = "02-3333" : postcode.Text = "100" : district.Text = "台北市中正區" : street.Text = street2
+                            Return Module合版更名.Sub_傳檔_寫入收貨地址(code, method, name, phone, postcode, district, street)
+                        End Function
+            Dim first = write("指定9912", "延平南路3號")
+            Assert.True(first > 0)
+            Assert.Equal(first, write("指定9912", "延平南路3號"))
+            Assert.Equal(1, count())
+            Assert.NotEqual(first, write("指定9912", "延平南路5號"))
+            Assert.Equal(2, count())
+            ' a method that needs no address writes none
+            Assert.Equal(0, write("宅配", "延平南路7號"))
+            Assert.Equal(2, count())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub 採購成品_指定商品後下單寫入訂單與OT傳檔()
         Dim code = NewCustomer()
         Dim item = "T" & code.Substring(1)
