@@ -38,6 +38,12 @@ Public Class TelrarelTests
         Return code
     End Function
 
+    ''' <summary>The 序號 of the delivery method called name, added with the given 送貨地點 when it is not there yet.</summary>
+    Private Shared Function DeliveryMethod(name As String, place As Integer) As Integer
+        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT @p0, @p1, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = @p0)", name, place)
+        Return CInt(Sql("SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = @p0", name))
+    End Function
+
     Private Shared Function Login(code As String, password As String) As Boolean
         Return Lib_傳檔.Sub_取得_傳檔簡稱(New DC傳檔DataContext(Cs), code, password)
     End Function
@@ -347,8 +353,7 @@ Public Class TelrarelTests
     <Fact>
     Public Sub 收貨地址_指定送貨時寫入一次之後沿用()
         Dim code = NewCustomer()
-        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'指定9912', 2, 0, 0, 0, 9, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'指定9912')")
-        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
+        Dim methods = New Dictionary(Of String, Integer) From {{"指定9912", DeliveryMethod("指定9912", 2)}, {"宅配", DeliveryMethod("宅配", 0)}}
         Dim count = Function() CInt(Sql("SELECT COUNT(*) FROM X12送貨地點 WHERE 客戶代號 = @p0", code))
         ' the delivery fields of the order dialogs (A12, A21), filled as SetCombo送貨方式 fills them
         Using f As New Form()
@@ -358,7 +363,7 @@ Public Class TelrarelTests
             Dim dc As New OK.DC訂單DataContext(Cs)
             dc.SetCombo送貨方式(method)
             Dim write = Function(way As String, street2 As String)
-                            method.SelectedValue = CInt(Sql("SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = @p0", way))
+                            method.SelectedValue = methods(way)
                             name.Text = "收貨人丁" : phone.Text = "02-3333" : postcode.Text = "100" : district.Text = "台北市中正區" : street.Text = street2
                             Return Module合版更名.Sub_傳檔_寫入收貨地址(code, method, name, phone, postcode, district, street)
                         End Function
@@ -379,8 +384,7 @@ Public Class TelrarelTests
         Dim code = NewCustomer()
         Dim item = "T" & code.Substring(1)
         Sql("INSERT INTO Stock.M1商品材料 (料號, 品名規格, 單位, 備註, 上架, 可銷售, 單價1, 基本價1) VALUES (@p0, N'測試收納盒', N'個', N'', 1, 1, 120, 0)", item)
-        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
-        Sql("UPDATE X11客戶資料 SET 接洽人員 = N'王小明', 送貨方式 = (SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配') WHERE 客戶代號 = @p0", code)
+        Sql("UPDATE X11客戶資料 SET 接洽人員 = N'王小明', 送貨方式 = @p1 WHERE 客戶代號 = @p0", code, DeliveryMethod("宅配", 0))
         Assert.True(Login(code, "1234"))
         ' the product picker opens at Shown: the user picks the product and confirms
         OnNextDialog(Sub(d)
@@ -413,8 +417,7 @@ Public Class TelrarelTests
     Private Shared Sub SendThroughMainWindow(afterUpload As Integer, check As Action(Of String, String, String))
         Dim group = GangRunCatalog(False)
         Dim code = NewCustomer()
-        Sql("INSERT INTO POrder.SS送貨方式 (名稱, 送貨地點, 收款, 單獨打包, 運費到付, 順序, 停用) SELECT N'宅配', 0, 0, 0, 0, 1, 0 WHERE NOT EXISTS (SELECT 1 FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配')")
-        Sql("UPDATE X11客戶資料 SET 送貨方式 = (SELECT MIN(序號) FROM POrder.SS送貨方式 WHERE 名稱 = N'宅配') WHERE 客戶代號 = @p0", code)
+        Sql("UPDATE X11客戶資料 SET 送貨方式 = @p1 WHERE 客戶代號 = @p0", code, DeliveryMethod("宅配", 0))
         Dim dir = Path.Combine(Path.GetTempPath(), "tel-" & code)
         Directory.CreateDirectory(Path.Combine(dir, "ftp"))
         Dim local = Path.Combine(dir, "design.cdr")
